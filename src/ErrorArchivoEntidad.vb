@@ -166,4 +166,20 @@ Public Class ErrorArchivoEntidad
             m_CodigoEnvio = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' A file-level error (Tipo 6): it names no cell, so the entity's sigla goes into Valor.
+    ''' </summary>
+    Public Sub New(ByVal NombreTabla As String, ByVal DescripcionTabla As String, ByVal NombreArchivo As String, ByVal cEntidad As Integer, ByVal DescripcionError As String, ByVal Valor As String, ByVal cCodigoEntidad As String, ByVal cTipoEntidad As String, ByVal CodigoEnvio As String)
+        m_NombreTabla = NombreTabla
+        m_DescripcionTabla = DescripcionTabla
+        m_NombreArchivo = NombreArchivo
+        m_cEntidad = cEntidad
+        m_DescripcionError = DescripcionError
+        m_Valor = Valor
+        m_cCodigoEntidad = cCodigoEntidad
+        m_cTipoEntidad = cTipoEntidad
+        m_CodigoEnvio = CodigoEnvio
+        m_Tipo = 6
+    End Sub
 End Class

@@ -1,6 +1,8 @@
 Imports System.Data
 Imports System.Data.SqlTypes
 
+Namespace DotNet.Utilities
+
 ''' <summary>
 ''' Values are implicit (KeepOpen = 0), so reordering members changes them.
 ''' </summary>
@@ -16,3 +18,4 @@ Public Enum Providers
     ODBC
     ConfigDefined
 End Enum
+End Namespace

@@ -208,7 +208,7 @@ Public Class frmReporte
 
         ' Read before the Try, so the key must exist in appSettings or the handler fails outside
         ' any Catch.
-        Dim UrlRegistroLlegadas As String = Configuration.ConfigurationManager.AppSettings("UrlRegistroLlegadas").Trim
+        Dim UrlRegistroLlegadas As String = System.Configuration.ConfigurationManager.AppSettings("UrlRegistroLlegadas").Trim
 
         Dim CodigoEnvio As String = String.Empty
         Dim MensajeEnvio As String = String.Empty
@@ -225,7 +225,7 @@ Public Class frmReporte
 
             Dim dtFTP As DataTable = objValidacion.GetFTP(cVersion)
             ' CInt of a missing key gives 0.
-            intPuertoFtp = CInt(Configuration.ConfigurationManager.AppSettings("FtpPuerto"))
+            intPuertoFtp = CInt(System.Configuration.ConfigurationManager.AppSettings("FtpPuerto"))
 
             Try
                 ' Only the first row of the FTP table is used.

@@ -65,7 +65,7 @@ Module modCliente
         Dim _return As String = Environment.SystemDirectory
         ' The first three characters are the system drive root, e.g. "C:\" from
         ' "C:\Windows\system32", giving "C:\SeguridadQUAVIBEX".
-        _return = _return.Substring(0, 3)
+        _return = If(_return = "", "/", _return.Substring(0, 3))
         _return &= "SeguridadQUAVIBEX"
         'No existe carpeta ? la creamos 
         If Not System.IO.Directory.Exists(_return) Then _
