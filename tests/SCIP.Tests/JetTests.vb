@@ -33,7 +33,7 @@ Public Class JetTests
 
     <Fact>
     Public Sub RegistroRelacionadoFaltanteNombraLaTabla()
-        objGlobal.AddDelUpdRegistro("INSERT INTO mctrArchivoEntidad VALUES (1, 2, 999, 'BCO')")
-        Assert.Equal("'mctrEntidad'", New clsGestionArchivo().TraducirMensaje(objGlobal.pDescripcionError, "x", "mctrArchivoEntidad"))
+        objGlobal.AddDelUpdRegistro("INSERT INTO Cartera (CodEnvio, Moneda) VALUES ('BCO', 9)")
+        Assert.Equal("'Moneda'", New clsGestionArchivo().TraducirMensaje(objGlobal.pDescripcionError, "x", "Cartera"))
     End Sub
 End Class
