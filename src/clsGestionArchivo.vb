@@ -1774,7 +1774,7 @@ Public Class clsGestionArchivo
 
     Public Function ExisteXML() As Boolean
         Dim bConfiguracion As Boolean
-        Dim strArchivoXML As String = "Administracion.asfi"
+        Dim strArchivoXML As String = "Administracion.quavibex"
         bConfiguracion = False
         If (System.IO.File.Exists(gblUnidadSistema & strArchivoXML)) Then
             bConfiguracion = True

@@ -452,7 +452,7 @@ Partial Class frmUsuario
         '
         Me.BindingNavigatorPositionItem.AccessibleName = "Position"
         Me.BindingNavigatorPositionItem.AutoSize = False
-        Me.BindingNavigatorPositionItem.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BindingNavigatorPositionItem.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.BindingNavigatorPositionItem.Enabled = False
         Me.BindingNavigatorPositionItem.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BindingNavigatorPositionItem.ForeColor = System.Drawing.SystemColors.HotTrack

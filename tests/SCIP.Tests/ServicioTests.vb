@@ -32,6 +32,29 @@ Public Class ServicioTests
     End Sub
 
     <Fact>
+    Public Sub IngresaUnUsuarioDeLaEntidadUnoPorElServicio()
+        Dim ds As DataSet = UsuariosConEntidad()
+        Dim u As New clsUsuario()
+        u.EliminaEntidad(ds)
+        u.AdicionaEntidad(ds, 1, "001", "ASF", "Autoridad de Supervisión", "REG")
+        u.ReescribeLeeDataSet(ds)
+        Dim login As New frmLogin()
+        Abre(login)
+        login.txtUsuario.Text = "supervisor"
+        login.txtContrasenia.Text = "Clave#Errada1"
+        Assert.StartsWith("El usuario o contraseña del usuario no es válido.", Responde(Sub() login.btAceptar.PerformClick())(0))
+        Dim menu As frmMenu = Nothing
+        login.txtContrasenia.Text = "Supervisor2026"
+        Responde(Sub() login.btAceptar.PerformClick(), alVentana:=Sub(f)
+                                                                    menu = TryCast(f, frmMenu)
+                                                                    f.Hide()
+                                                                End Sub)
+        Assert.NotNull(menu)
+        Assert.Equal("Operador", menu.tsslRolUsuario.Text)
+        Assert.Equal("2026.1", menu.tsslBaseDatos.Text)
+    End Sub
+
+    <Fact>
     Public Sub CambiaLaClaveDelAutorizadorEnElServicio()
         Dim servicio As New ServicioRecepcion.ServicioClient("EP_ServicioLlegadas")
         Dim f As New frmCambiarSeguridad("operador", "BCO", 1001, "Banco de Prueba S.A.")

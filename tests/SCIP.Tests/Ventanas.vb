@@ -6,6 +6,9 @@ Imports SCIP
 ''' Drives the program's windows as a user would, for the jobs' tests.
 ''' </summary>
 Friend Module Ventanas
+    ' Whether a window's Load has ended and it has been shown (Mono keeps it in this field).
+    Private ReadOnly Mostrada As FieldInfo = GetType(Form).GetField("shown_raised", BindingFlags.NonPublic Or BindingFlags.Instance)
+
     ''' <summary>
     ''' Runs a step that opens modal windows and answers them: each message box gets the next
     ''' answer (the text of one of its buttons; "OK" once none is left) and its text is kept;
@@ -19,17 +22,17 @@ Friend Module Ventanas
         Dim reloj As New Timer With {.Interval = 100}
         AddHandler reloj.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If vistas.Contains(f) OrElse Not f.Visible Then Continue For
+                                       If vistas.Contains(f) OrElse Not f.Visible OrElse Not CBool(Mostrada.GetValue(f)) Then Continue For
                                        vistas.Add(f)
                                        If f.GetType().Name = "MessageBoxForm" Then
                                            textos.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                                            Dim texto As String = If(cola.Count > 0, cola.Dequeue(), "OK")
                                            Dim boton As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = texto)
                                            If boton Is Nothing Then f.Close() Else boton.PerformClick()
-                                       ElseIf alVentana IsNot Nothing Then
-                                           alVentana(f)
                                        Else
-                                           f.Close()
+                                           ' Later, from the window's own message loop, so that
+                                           ' what it opens is answered in turn.
+                                           f.BeginInvoke(If(alVentana, Sub(v As Form) v.Close()), f)
                                        End If
                                    Next
                                End Sub
@@ -57,5 +60,28 @@ Friend Module Ventanas
 
     Public Function Consulta(ByVal sql As String) As DataTable
         Return New clsGlobal().GetDataTable(sql)
+    End Function
+End Module
+
+''' <summary>The user file of the program, in the state a job starts from.</summary>
+Friend Module Usuarios
+    Public Sub BorraArchivoUsuarios()
+        For Each extension In {".xml", ".quavibex"}
+            IO.File.Delete(modCliente.gblUnidadSistema & "Administracion" & extension)
+        Next
+    End Sub
+
+    ''' <summary>administrador, two signers (ana, beto), an operator (ciro) and the entity BCO chosen; all on first access.</summary>
+    Public Function UsuariosConEntidad() As DataSet
+        BorraArchivoUsuarios()
+        Dim u As New clsUsuario()
+        u.CreaDataSet()
+        Dim ds As DataSet = u.LeeDataSet()
+        u.AdicionaUsuario(ds, "Ana", "Firma", 2, "ana.firma", gblContrasenia, "", "", True, True, False)
+        u.AdicionaUsuario(ds, "Beto", "Firma", 2, "beto.firma", gblContrasenia, "", "", True, True, False)
+        u.AdicionaUsuario(ds, "Ciro", "Opera", 3, "ciro.opera", gblContrasenia, "", "", True, True, False)
+        u.VerificaEntidadActiva(ds)
+        u.AdicionaEntidad(ds, 1001, "1001", "BCO", "Banco de Prueba S.A.", "BCO")
+        Return u.ReescribeLeeDataSet(ds)
     End Function
 End Module
