@@ -75,7 +75,7 @@ Public Class frmUsuario
 
             'Se lee Administración de Usuarios y se graba el contenido de las tablas al archivo Administracion_Usuario.xml
             dsAdministracionUsuario = objUsuario.ReescribeLeeDataSet(dsAdministracionUsuario)
-            Me.Dispose()
+            Me.Hide()
             Me.Close()
 
             'Verifico si existen rutas activas(registro activo).
