@@ -102,6 +102,12 @@ Namespace Global.System.Data.OleDb
             fin = Nothing
             While i < t.Count
                 Dim k As String = t(i)
+                ' A qualified name (alias.column, [db].[table]) is one unit.
+                While (Char.IsLetter(k(0)) OrElse k(0) = "_"c OrElse k(0) = "["c) AndAlso i + 2 < t.Count AndAlso t(i + 1) = "."
+                    k &= "." & t(i + 2)
+                    t.RemoveRange(i + 1, 2)
+                    t(i) = k
+                End While
                 Dim unidad As String = Nothing
                 Dim avanza As Boolean = True
                 If k = ")" OrElse (enArgs AndAlso k = ",") Then
