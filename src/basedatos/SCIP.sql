@@ -276,7 +276,7 @@ INSERT INTO mctrArchivoNombreGrupo (cArchivoNombreGrupo, tArchivoNombreGrupo, tA
   VALUES (1, 'Prefijo', 'VALOR FIJO', 'C'),
          (2, 'Entidad', 'REF', 'SELECT CodigoEnvio FROM mctrEntidad WHERE bEntidadSeleccionada=1'),
          (3, 'Fecha', 'FECHA', 'yyyyMMdd'),
-         (4, 'Extensión', 'VALOR FIJO', '.txt');
+         (4, 'Extensión', 'VALOR FIJO', '.CAR');
 INSERT INTO mctrArchivoNombre (cVersion, cArchivo, nOrden, cArchivoNombreGrupo, nArchivoNombreGrupoLetrasMin, nArchivoNombreGrupoLetrasMax)
   VALUES (1, 1, 1, 1, 1, 1), (1, 1, 2, 2, 3, 5), (1, 1, 3, 3, 8, 8), (1, 1, 4, 4, 4, 4);
 INSERT INTO mctrValidacion (cIdValidacion, cVersion, cArchivo, cValidacionTipo, cValidacionOperador, bValidacionSoloQUAVIBEX, tValidacionCriticidad, tValidacionTitulo, tValidacionDescripcion, tValidacionDescripcionError, tFormulaOQueryOConstante, tQueryOConstante)

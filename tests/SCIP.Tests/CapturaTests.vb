@@ -54,7 +54,7 @@ Public Class CapturaTests
     Public Sub ExaminarMarcaLosArchivosEncontrados()
         Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "scip-examinar")
         IO.Directory.CreateDirectory(carpeta)
-        Dim archivo As String = IO.Path.Combine(carpeta, "CBCO20261214.txt")
+        Dim archivo As String = IO.Path.Combine(carpeta, "CBCO20261214.CAR")
         IO.File.WriteAllText(archivo, "BCO|14/12/2026|1|CON|1500.50" & vbCrLf)
         Dim f As frmPrincipal = Principal()
         EligeFechaYGrupo(f, #12/14/2026#, "1;1")
