@@ -54,21 +54,20 @@ Public Class ServicioTests
         Assert.Equal("2026.1", menu.tsslBaseDatos.Text)
     End Sub
 
-    <Fact>
-    Public Sub CambiaLaClaveDelAutorizadorEnElServicio()
-        Dim servicio As New ServicioRecepcion.ServicioClient("EP_ServicioLlegadas")
+    Private Shared Function CambiaClave(ByVal anterior As String, ByVal nueva As String) As List(Of String)
         Dim f As New frmCambiarSeguridad("operador", "BCO", 1001, "Banco de Prueba S.A.")
         Abre(f)
         f.txtNombreUsuarioAutorizador.Text = "autorizador.bco"
-        f.txtClaveAnterior.Text = "Autoriza2026"
-        f.txtClaveNueva.Text = "Autoriza2027"
-        f.txtConfirmarClaveNueva.Text = "Autoriza2027"
-        Try
-            Assert.Equal({"El cambio de Clave ha sido satisfactorio."}, Responde(Sub() f.btnAceptar.PerformClick()))
-            Assert.Equal("BCO", servicio.Autenticacion("autorizador.bco", "Autoriza2027", 1))
-            Assert.Equal("", servicio.Autenticacion("autorizador.bco", "Autoriza2026", 1))
-        Finally
-            servicio.CambioDeContrasenia("autorizador.bco", "Autoriza2027", "Autoriza2026")
-        End Try
+        f.txtClaveAnterior.Text = anterior
+        f.txtClaveNueva.Text = nueva
+        f.txtConfirmarClaveNueva.Text = nueva
+        Return Responde(Sub() f.btnAceptar.PerformClick())
+    End Function
+
+    <Fact>
+    Public Sub CambiaLaClaveDelAutorizadorEnElServicio()
+        Assert.Equal({"El cambio de Clave ha sido satisfactorio."}, CambiaClave("Autoriza2026", "Autoriza2027"))
+        Assert.StartsWith("El usuario que esta intentando cambiar su Clave, no es válido.", CambiaClave("Autoriza2026", "Autoriza2028").Single())
+        Assert.Equal({"El cambio de Clave ha sido satisfactorio."}, CambiaClave("Autoriza2027", "Autoriza2026"))
     End Sub
 End Class
