@@ -13,6 +13,7 @@ Partial Public Class frmReporte
         Dim strRutaEnvio As String = fiRutaDirectorio.DirectoryName
         Dim dsUsuarios As DataSet = objUsuario.LeeDataSet
         Dim bOk As Boolean = True
+        Dim imagenEnviado As Byte() = ReadBinaryFile(strRutaProyectoGlobal & "\imagenes\button_ok.ico")
         lista.Clear()
         strMsjEnviado = String.Empty
 
@@ -68,7 +69,7 @@ Partial Public Class frmReporte
                 dtEntidadEnvio.Rows.Add(CodigoEnvio, True)
                 For Each drArchivo As DataRow In drArchivos
                     drArchivo("bEnviado") = True
-                    drArchivo("Enviado") = ReadBinaryFile(strRutaProyectoGlobal & "\imagenes\button_ok.ico")
+                    drArchivo("Enviado") = imagenEnviado
                 Next
             Catch ex As Exception
                 bOk = False
