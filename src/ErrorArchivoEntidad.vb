@@ -168,7 +168,8 @@ Public Class ErrorArchivoEntidad
     End Property
 
     ''' <summary>
-    ''' A file-level error (Tipo 6): it names no cell, so the entity's sigla goes into Valor.
+    ''' A file-level error (Tipo 6): it names no cell, so the entity's sigla goes into Valor; the
+    ''' grid shows it with the error icon.
     ''' </summary>
     Public Sub New(ByVal NombreTabla As String, ByVal DescripcionTabla As String, ByVal NombreArchivo As String, ByVal cEntidad As Integer, ByVal DescripcionError As String, ByVal Valor As String, ByVal cCodigoEntidad As String, ByVal cTipoEntidad As String, ByVal CodigoEnvio As String)
         m_NombreTabla = NombreTabla
@@ -181,5 +182,6 @@ Public Class ErrorArchivoEntidad
         m_cTipoEntidad = cTipoEntidad
         m_CodigoEnvio = CodigoEnvio
         m_Tipo = 6
+        m_Imagen = IO.File.ReadAllBytes(strRutaProyectoGlobal & "\imagenes\Error.ico")
     End Sub
 End Class

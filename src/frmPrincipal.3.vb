@@ -67,7 +67,7 @@ Partial Public Class frmPrincipal
         Next
 
         Dim rwError = From iDato In dtTablaError.AsEnumerable()
-                     Where ((iDato.Item("Tipo")) = 5)
+                     Where ((iDato.Item("Tipo")) = 1)
                      Select CodigoEnvio = iDato.Field(Of String)("CodigoEnvio"), cArchivo = iDato.Field(Of Integer)("cArchivo")
         ' Anonymous types built by a query Select compare on all their properties. Distinct
         ' therefore works by value, and a file with many errors looks up its groups once per
@@ -114,9 +114,9 @@ Partial Public Class frmPrincipal
 
             Dim lstDetalleError As New List(Of ErrorArchivoEntidad)
             lstDetalleError = (From detalle In dtErrorDetalle.AsEnumerable()
-                              Where CInt(detalle.Item("Tipo")) = 6
+                              Where CInt(detalle.Item("Tipo")) = 1
                               Order By CInt(detalle.Item("cEntidad"))
-                              Select New ErrorArchivoEntidad(detalle.Field(Of String)("NombreTabla"), detalle.Field(Of String)("DescripcionTabla"), detalle.Field(Of String)("NombreArchivo"), detalle.Field(Of Integer)("cArchivo"), detalle.Field(Of String)("DescripcionError"), detalle.Field(Of String)("tSiglaEntidad"), detalle.Field(Of String)("cCodigoEntidad"), detalle.Field(Of String)("cTipoEntidad"), detalle.Field(Of String)("CodigoEnvio"))).Distinct().ToList()
+                              Select New ErrorArchivoEntidad(detalle.Field(Of String)("NombreTabla"), detalle.Field(Of String)("DescripcionTabla"), detalle.Field(Of String)("NombreArchivo"), detalle.Field(Of Integer)("cArchivo"), detalle.Field(Of String)("DescripcionError"), detalle.Field(Of String)("Entidad"), detalle.Field(Of String)("cCodigoEntidad"), detalle.Field(Of String)("cTipoEntidad"), detalle.Field(Of String)("CodigoEnvio"))).Distinct().ToList()
 
             gvListaError.DataSource = lstDetalleError
 
@@ -133,8 +133,8 @@ Partial Public Class frmPrincipal
             Dim rwCorrecto1 = (From detalle In dtTablaError.AsEnumerable()
                                   Join entidad In dtGrupoEntidad.AsEnumerable()
                                   On detalle.Field(Of String)("CodigoEnvio") Equals entidad.Field(Of String)("CodigoEnvio")
-                                  Where detalle.Field(Of Integer)("Tipo") = 5
-                                  Select NombreTabla = detalle.Field(Of String)("NombreTabla"), DescripcionTabla = detalle.Field(Of String)("DescripcionTabla"), NombreArchivo = detalle.Field(Of String)("NombreArchivo"), Advertencia = detalle.Field(Of String)("Advertencia"), tSiglaEntidad = detalle.Field(Of String)("tSiglaEntidad"), cArchivo = detalle.Field(Of Integer)("cArchivo"), cEntidad = detalle.Field(Of Integer)("cEntidad"), cCodigoEntidad = detalle.Field(Of String)("cCodigoEntidad"), cTipoEntidad = detalle.Field(Of String)("cTipoEntidad"), CodigoEnvio = detalle.Field(Of String)("CodigoEnvio")).Distinct().ToList()
+                                  Where detalle.Field(Of Short)("Tipo") = 3
+                                  Select NombreTabla = detalle.Field(Of String)("NombreTabla"), DescripcionTabla = detalle.Field(Of String)("DescripcionTabla"), NombreArchivo = detalle.Field(Of String)("NombreArchivo"), Advertencia = detalle.Field(Of String)("Advertencia"), tSiglaEntidad = detalle.Field(Of String)("Entidad"), cArchivo = detalle.Field(Of Integer)("cArchivo"), cEntidad = detalle.Field(Of Integer)("cEntidad"), cCodigoEntidad = detalle.Field(Of String)("cCodigoEntidad"), cTipoEntidad = detalle.Field(Of String)("cTipoEntidad"), CodigoEnvio = detalle.Field(Of String)("CodigoEnvio")).Distinct().ToList()
 
             Dim rwCorrecto3 = rwCorrecto1.ToList().GroupBy(Function(x) (New With {Key .NombreTabla = x.NombreTabla, Key .DescripcionTabla = x.DescripcionTabla, Key .NombreArchivo = x.NombreArchivo, Key .Advertencia = x.Advertencia, Key .cArchivo = x.cArchivo, Key .cEntidad = x.cEntidad, Key .tSiglaEntidad = x.tSiglaEntidad, Key .cCodigoEntidad = x.cCodigoEntidad, Key .cTipoEntidad = x.cTipoEntidad, Key .CodigoEnvio = x.CodigoEnvio}))
 

@@ -47,7 +47,7 @@ Namespace Global.System.Data.OleDb
                         Dim campos As List(Of String) = If(separador = ControlChars.NullChar, New List(Of String) From {linea.TrimEnd()}, Divide(linea, separador))
                         c.Parameters.Clear()
                         For n As Integer = 0 To columnas.Count - 1
-                            c.Parameters.AddWithValue("@p" & n, If(n < campos.Count AndAlso campos(n) <> String.Empty, Valor(campos(n)), DBNull.Value))
+                            c.Parameters.AddWithValue("@p" & n, If(n < campos.Count AndAlso campos(n) <> String.Empty, CObj(campos(n)), DBNull.Value))
                         Next
                         c.ExecuteNonQuery()
                     Next
@@ -76,13 +76,38 @@ Namespace Global.System.Data.OleDb
             Return campos
         End Function
 
-        ' A day written as text becomes the form in which the database keeps dates.
-        Private Function Valor(ByVal texto As String) As Object
-            Dim d As Date
-            If Regex.IsMatch(texto, "^\d{1,2}/\d{1,2}/\d{4}$") AndAlso (Date.TryParseExact(texto, "d/M/yyyy", CultureInfo.InvariantCulture, DateTimeStyles.None, d)) Then
-                Return d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
-            End If
-            Return texto
-        End Function
+        ' Jet turns a day written as text into a date when it goes into a date column, reading it
+        ' by the regional settings; here, after an INSERT, those columns of its table get the form
+        ' in which the database keeps dates.
+        Public Sub FechasDeTexto(ByVal sql As String, ByVal cn As SqliteConnection)
+            Dim m As Match = Regex.Match(sql, "^\s*INSERT\s+INTO\s+\[?(\w+)\]?", RegexOptions.IgnoreCase)
+            If Not m.Success Then Return
+            Dim columnas As New List(Of String)
+            Using c As SqliteCommand = cn.CreateCommand()
+                c.CommandText = "PRAGMA table_info([" & m.Groups(1).Value & "])"
+                Using r As SqliteDataReader = c.ExecuteReader()
+                    While r.Read()
+                        If r("type").ToString().ToUpperInvariant() = "DATETIME" Then columnas.Add(r("name").ToString())
+                    End While
+                End Using
+                For Each columna As String In columnas
+                    Dim cambios As New Dictionary(Of Long, String)
+                    c.CommandText = "SELECT rowid, CAST([" & columna & "] AS TEXT) FROM [" & m.Groups(1).Value & "] WHERE [" & columna & "] LIKE '%/%'"
+                    Using r As SqliteDataReader = c.ExecuteReader()
+                        While r.Read()
+                            Dim d As Date
+                            If Date.TryParse(r.GetString(1), CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then cambios(r.GetInt64(0)) = d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
+                        End While
+                    End Using
+                    c.CommandText = "UPDATE [" & m.Groups(1).Value & "] SET [" & columna & "] = @d WHERE rowid = @id"
+                    For Each cambio In cambios
+                        c.Parameters.Clear()
+                        c.Parameters.AddWithValue("@d", cambio.Value)
+                        c.Parameters.AddWithValue("@id", cambio.Key)
+                        c.ExecuteNonQuery()
+                    Next
+                Next
+            End Using
+        End Sub
     End Module
 End Namespace

@@ -88,7 +88,9 @@ Namespace Global.System.Data.OleDb
         Public Function ExecuteNonQuery() As Integer
             Using c As SqliteCommand = Comando()
                 Try
-                    Return c.ExecuteNonQuery()
+                    Dim n As Integer = c.ExecuteNonQuery()
+                    JetIsam.FechasDeTexto(CommandText, Connection.Conexion)
+                    Return n
                 Catch ex As SqliteException
                     Throw JetSql.ErrorJet(ex, c)
                 End Try

@@ -269,7 +269,7 @@ INSERT INTO mctrTablasCamposDeReferencia (cVersion, cTablaDeReferencia, tCampoDe
 INSERT INTO mctrFormatoArchivo (cVersion, cArchivo, nOrden, tNombreCampo, tDescripcionCampo, cTipoDato, nLongitudMin, nLongitudMax, nCantidadDecimales, tFormatoFecha, bPermiteVacio, bUnico, tCampoEncerradoEntre, cValidaContraPeriodoEnvio, bFechaDelPeriodoDeEnvio, tValidaCampo, cTablaReferencia, tCampoReferencia)
   VALUES (1, 1, 1, 'CodEnvio', 'Código de envío de la entidad', 1, 3, 5, 0, '', 0, 0, '', 0, 0, 'CodigoEnvio', NULL, NULL),
          (1, 1, 2, 'FechaCorte', 'Fecha de corte', 3, 10, 10, 0, 'dd/MM/yyyy', 0, 0, '', 1, 1, '', NULL, NULL),
-         (1, 1, 3, 'Moneda', 'Código de moneda', 2, 1, 2, 0, '', 0, 0, '', 0, 0, '', 1, 'CodMoneda'),
+         (1, 1, 3, 'Moneda', 'Código de moneda', 2, 1, 99, 0, '', 0, 0, '', 0, 0, '', 1, 'CodMoneda'),
          (1, 1, 4, 'CodigoTipoCredito', 'Tipo de crédito', 1, 1, 3, 0, '', 1, 0, '', 0, 0, '', NULL, NULL),
          (1, 1, 5, 'MontoCredito', 'Monto del crédito', 2, 0, 999999999, 2, '', 0, 0, '', 0, 0, '', NULL, NULL);
 INSERT INTO mctrArchivoNombreGrupo (cArchivoNombreGrupo, tArchivoNombreGrupo, tArchivoNombreGrupoTipo, tArchivoNombreGrupoTipoDetalle)

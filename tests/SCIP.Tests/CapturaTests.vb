@@ -50,17 +50,61 @@ Public Class CapturaTests
         controles.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
     End Sub
 
-    <Fact>
-    Public Sub ExaminarMarcaLosArchivosEncontrados()
+    ''' <summary>Writes the day's file in a folder of its own, examines it and processes it, until the worker ends.</summary>
+    Private Shared Function Procesa(ByVal contenido As String) As frmPrincipal
         Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "scip-examinar")
+        If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
         IO.Directory.CreateDirectory(carpeta)
         Dim archivo As String = IO.Path.Combine(carpeta, "CBCO20261214.CAR")
-        IO.File.WriteAllText(archivo, "BCO|14/12/2026|1|CON|1500.50" & vbCrLf)
+        IO.File.WriteAllText(archivo, contenido)
         Dim f As frmPrincipal = Principal()
         EligeFechaYGrupo(f, #12/14/2026#, "1;1")
-        Dim textos = Responde(Sub() f.btnAdicionarArchivo.PerformClick(), alVentana:=Sub(v) EligeArchivo(v, archivo))
-        Assert.Empty(textos)
+        Assert.Empty(Responde(Sub() f.btnAdicionarArchivo.PerformClick(), alVentana:=Sub(v) EligeArchivo(v, archivo)))
         Assert.Equal({archivo}, f.lstRutaArchivo.Items.Cast(Of String)())
         Assert.Equal(1, f.dgvArchivo.Rows.Count)
+        Assert.Empty(Responde(Sub()
+                                  f.btnAdicionar.PerformClick()
+                                  While f.bgpProgreso.IsBusy OrElse f.pbxFormato.Visible
+                                      Application.DoEvents()
+                                  End While
+                                  Application.DoEvents()
+                              End Sub))
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ProcesarCargaUnArchivoCorrecto()
+        Dim f As frmPrincipal = Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf & "BCO|14/12/2026|2|CON|20" & vbCrLf)
+        Assert.Equal(0, f.gvListaError.Rows.Count)
+        Assert.Equal(1, f.dgvCorrectos.Rows.Count)
+        Assert.True(f.btnValidar.Visible)
+        Dim filas As DataTable = Consulta("SELECT CodEnvio, FechaCorte, Moneda, MontoCredito FROM Cartera ORDER BY Moneda")
+        Assert.Equal(2, filas.Rows.Count)
+        Assert.Equal(#12/14/2026#, filas.Rows(0)("FechaCorte"))
+        Assert.Equal(1500.5, CDbl(filas.Rows(0)("MontoCredito")))
+    End Sub
+
+    <Fact>
+    Public Sub ProcesarListaLosErroresConSuFila()
+        Dim f As frmPrincipal = Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf &
+                                        "BCO|14/12/2026|1|CON" & vbCrLf &
+                                        "BCO|31/02/2026|1|CON|10.00" & vbCrLf &
+                                        "BCO|14/12/2026|1|CON|12.345" & vbCrLf &
+                                        "BCO|14/12/2026||CON|10.00" & vbCrLf &
+                                        "BCO|14/12/2026|1|CON|1X" & vbCrLf)
+        Dim errores As List(Of String) = f.gvListaError.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("DescripcionError").Value)).ToList()
+        For Each texto In {"EN LA FILA: 2, EL NUMERO DE COLUMNAS", "LA FECHA NO ES VALIDA", "EN LA FILA: 5, EL CAMPO NO DEBER SER VACIO", "'12.345' TIENE MAS DIGITOS DECIMALES", "'1X' NO ES UN NUMERO VALIDO", "VALORES (31/02/2026) NO PERTENECEN"}
+            Assert.Contains(errores, Function(e) e.Contains(texto))
+        Next
+        Assert.Equal(0, f.dgvCorrectos.Rows.Count)
+        Assert.Equal(0, Consulta("SELECT * FROM Cartera").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ProcesarRechazaUnValorAjenoALaTablaDeReferencia()
+        Dim f As frmPrincipal = Procesa("BCO|14/12/2026|9|CON|1500.50" & vbCrLf)
+        Assert.Equal(1, f.gvListaError.Rows.Count)
+        Assert.Equal("LOS DATOS DE LOS CAMPOS: Moneda, NO ESTAN DE ACUERDO A Monedas.", f.gvListaError.Rows(0).Cells("DescripcionError").Value)
+        Assert.Equal(0, Consulta("SELECT * FROM Cartera").Rows.Count)
     End Sub
 End Class
