@@ -29,9 +29,17 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Open()
             Dim archivo As String = JetSql.Valor(ConnectionString, "Data Source")
-            If Not File.Exists(archivo) Then JetSql.CreaBaseDatos(archivo)
+            Dim libro As String = Nothing
+            ' An Excel workbook: its sheets are read into a database in memory (see JetIsam).
+            If ConnectionString.IndexOf("Properties=""Excel", StringComparison.OrdinalIgnoreCase) >= 0 Then
+                libro = archivo
+                archivo = ":memory:"
+            ElseIf Not File.Exists(archivo) Then
+                JetSql.CreaBaseDatos(archivo)
+            End If
             Conexion = New SqliteConnection("Data Source=" & archivo & ";Version=3;Default Timeout=30")
             Conexion.Open()
+            If libro IsNot Nothing Then JetIsam.Libros.Add(Conexion, libro)
             Using c As SqliteCommand = Conexion.CreateCommand()
                 c.CommandText = "PRAGMA foreign_keys = ON"
                 c.ExecuteNonQuery()
@@ -89,7 +97,7 @@ Namespace Global.System.Data.OleDb
             Using c As SqliteCommand = Comando()
                 Try
                     Dim n As Integer = c.ExecuteNonQuery()
-                    JetIsam.FechasDeTexto(CommandText, Connection.Conexion)
+                    JetIsam.FechasDeTexto(c.CommandText, Connection.Conexion)
                     Return n
                 Catch ex As SqliteException
                     Throw JetSql.ErrorJet(ex, c)

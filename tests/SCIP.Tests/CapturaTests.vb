@@ -107,4 +107,44 @@ Public Class CapturaTests
         Assert.Equal("LOS DATOS DE LOS CAMPOS: Moneda, NO ESTAN DE ACUERDO A Monedas.", f.gvListaError.Rows(0).Cells("DescripcionError").Value)
         Assert.Equal(0, Consulta("SELECT * FROM Cartera").Rows.Count)
     End Sub
+
+    ''' <summary>Writes a workbook with one sheet whose cells are all text.</summary>
+    Private Shared Sub EscribeLibro(ByVal ruta As String, ByVal hoja As String, ByVal filas As String()())
+        Const principal As String = "http://schemas.openxmlformats.org/spreadsheetml/2006/main"
+        Const relaciones As String = "http://schemas.openxmlformats.org/package/2006/relationships"
+        Const tipos As String = "http://schemas.openxmlformats.org/officeDocument/2006/relationships/"
+        Dim partes As New Dictionary(Of String, String) From {
+            {"[Content_Types].xml", "<Types xmlns=""http://schemas.openxmlformats.org/package/2006/content-types""><Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/><Default Extension=""xml"" ContentType=""application/xml""/><Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/><Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>"},
+            {"_rels/.rels", "<Relationships xmlns=""" & relaciones & """><Relationship Id=""rId1"" Type=""" & tipos & "officeDocument"" Target=""xl/workbook.xml""/></Relationships>"},
+            {"xl/workbook.xml", "<workbook xmlns=""" & principal & """ xmlns:r=""" & tipos.TrimEnd("/"c) & """><sheets><sheet name=""" & hoja & """ sheetId=""1"" r:id=""rId1""/></sheets></workbook>"},
+            {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""" & relaciones & """><Relationship Id=""rId1"" Type=""" & tipos & "worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"},
+            {"xl/worksheets/sheet1.xml", "<worksheet xmlns=""" & principal & """><sheetData>" & String.Concat(filas.Select(Function(f) "<row>" & String.Concat(f.Select(Function(v) "<c t=""inlineStr""><is><t>" & v & "</t></is></c>")) & "</row>")) & "</sheetData></worksheet>"}}
+        IO.File.Delete(ruta)
+        Using zip As IO.Compression.ZipArchive = IO.Compression.ZipFile.Open(ruta, IO.Compression.ZipArchiveMode.Create)
+            For Each parte In partes
+                Using w As New IO.StreamWriter(zip.CreateEntry(parte.Key).Open())
+                    w.Write(parte.Value)
+                End Using
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExcelSeLeePorHojaYSeCopiaALaBaseDeCaptura()
+        Dim captura As String = IO.Path.Combine(modCliente.strRutaProyectoGlobal, "basedatos", "bdModuloGenericoCaptura.mdb")
+        IO.File.Delete(captura)
+        Dim libro As String = IO.Path.Combine(IO.Path.GetTempPath(), "CBCO20261214.xlsx")
+        EscribeLibro(libro, "Cartera", {New String() {"CodEnvio", "FechaCorte", "Moneda", "CodigoTipoCredito", "MontoCredito"},
+                                        New String() {"BCO", "14/12/2026", "1", "CON", "1500.50"}})
+        Dim campos As String = "CodEnvio, FechaCorte, Moneda, CodigoTipoCredito, MontoCredito"
+        Dim g As New clsGlobal()
+        Dim hoja As DataTable = g.GetTablaExcel(campos, libro, "CBCO20261214.xlsx", 1, 1, "", "2026/12/14", "BCO", "CBCO20261214.xlsx", ".xlsx", "Cartera")
+        Assert.Equal({"BCO", "14/12/2026", "1", "CON", "1500.50"}, hoja.Rows(0).ItemArray.Cast(Of String)())
+        Assert.Null(g.GetTablaExcel(campos, libro, "CBCO20261214.xlsx", 1, 1, "", "2026/12/14", "BCO", "CBCO20261214.xlsx", ".xlsx", "Garantia"))
+
+        Assert.Equal("", g.InsertaExcel(campos, libro, "CBCO20261214.xlsx", "14/12/2026", "BCO", "CBCO20261214.xlsx", ".xlsx", "Cartera"))
+        Dim cargadas As DataTable = New DotNet.Utilities.DatabaseHelper("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & captura, DotNet.Utilities.Providers.OleDb).ExecuteDataSet("SELECT FechaCorte, MontoCredito FROM Cartera").Tables(0)
+        Assert.Equal(#12/14/2026#, cargadas.Rows(0)("FechaCorte"))
+        Assert.Equal(1500.5, CDbl(cargadas.Rows(0)("MontoCredito")))
+    End Sub
 End Class
