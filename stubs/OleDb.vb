@@ -108,8 +108,20 @@ Namespace Global.System.Data.OleDb
         Public Function ExecuteReader() As OleDbDataReader
             Dim t As New DataTable()
             Using c As SqliteCommand = Comando()
+                ' Built by hand: the key columns of the tables a join reads are no keys of its result.
                 Using r As SqliteDataReader = c.ExecuteReader()
-                    t.Load(r)
+                    For n As Integer = 0 To r.FieldCount - 1
+                        Dim nombre As String = r.GetName(n)
+                        While t.Columns.Contains(nombre)
+                            nombre &= "1"
+                        End While
+                        t.Columns.Add(nombre, r.GetFieldType(n))
+                    Next
+                    Dim valores(r.FieldCount - 1) As Object
+                    While r.Read()
+                        r.GetValues(valores)
+                        t.Rows.Add(valores)
+                    End While
                 End Using
             End Using
             Return New OleDbDataReader(t.CreateDataReader())

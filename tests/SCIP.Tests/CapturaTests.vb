@@ -51,7 +51,7 @@ Public Class CapturaTests
     End Sub
 
     ''' <summary>Writes the day's file in a folder of its own, examines it and processes it, until the worker ends.</summary>
-    Private Shared Function Procesa(ByVal contenido As String) As frmPrincipal
+    Friend Shared Function Procesa(ByVal contenido As String) As frmPrincipal
         Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "scip-examinar")
         If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
         IO.Directory.CreateDirectory(carpeta)
