@@ -58,8 +58,8 @@ Public Class frmCorreo
             ' Tells the caller that a valid address was accepted; it stays False if the form is
             ' closed any other way.
             bSW = True
-            Me.Dispose()
             Me.Close()
+            Me.Dispose()
         Else
             MsgBox("El correo que intenta enviar no es válido.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
         End If

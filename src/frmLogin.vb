@@ -232,8 +232,8 @@ Public Class frmLogin
                                     dsAdministracionUsuario = objUsuario.ReescribeLeeDataSet(dsAdministracionUsuario)
                                     Dim dtUsuario As DataTable = dsAdministracionUsuario.Tables("Firmante")
 
-                                    Me.Dispose()
                                     Me.Close()
+                                    Me.Dispose()
                                 Else
                                     txtUsuario.Text = strNombreUsuario
                                     txtContrasenia.Focus()
@@ -315,8 +315,8 @@ Public Class frmLogin
                                     UserName = txtUsuario.Text.Trim()
                                     Password = txtContrasenia.Text.Trim()
 
-                                    Me.Dispose()
                                     Me.Close()
+                                    Me.Dispose()
                                 Else
                                     MsgBox("El usuario autorizador no es válido." & vbCrLf & vbCrLf & "El usuario que intenta enviar no pertecene a la Entidad Seleccionada.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
                                     txtUsuario.Text = String.Empty
@@ -431,8 +431,8 @@ Public Class frmLogin
         If bSW Then
             bSalir = True
 
-            Me.Dispose()
             Me.Close()
+            Me.Dispose()
         Else
             Me.Dispose()
             Me.Close()

@@ -5,8 +5,9 @@ Partial Public Class frmReporte
 
     ''' <summary>
     ''' The send itself, run by bgwEnvio. For each entity and group of dtEntidadGrupo that has files
-    ''' in dtArchivoHashInicial: writes the hash and signer files, zips them with the group's files,
-    ''' uploads the zip over SFTP, registers the reception with the service, and marks the files sent.
+    ''' in dtArchivoHashInicial: checks that the files are those that were processed, writes the hash
+    ''' and signer files, zips them with the group's files, uploads the zip over SFTP, registers the
+    ''' reception with the service and marks the files sent in dtHashArchivoFinalParaEnvio.
     ''' Returns the detail of every file for frmDetalleProceso; strMsjEnviado keeps the outcome.
     ''' </summary>
     Private Function ListaEnvios() As List(Of EntidadDetalleProceso)
@@ -14,17 +15,28 @@ Partial Public Class frmReporte
         Dim dsUsuarios As DataSet = objUsuario.LeeDataSet
         Dim bOk As Boolean = True
         Dim imagenEnviado As Byte() = ReadBinaryFile(strRutaProyectoGlobal & "\imagenes\button_ok.ico")
+        Dim imagenNoEnviado As Byte() = ReadBinaryFile(strRutaProyectoGlobal & "\imagenes\Error.ico")
         lista.Clear()
         strMsjEnviado = String.Empty
 
         For Each drGrupo As DataRow In dtEntidadGrupo.Rows
             Dim CodigoEnvio As String = drGrupo("CodigoEnvio").ToString()
             Dim cGrupo As Integer = CInt(drGrupo("cGrupo"))
-            Dim drArchivos As DataRow() = dtArchivoHashInicial.Select("CodigoEnvio = '" & CodigoEnvio.Replace("'", "''") & "' AND cGrupo = " & cGrupo)
-            If drArchivos.Length = 0 OrElse dtEntidadEnvio.Select("CodigoEnvio = '" & CodigoEnvio.Replace("'", "''") & "'").Length > 0 Then Continue For
+            Dim strFiltro As String = "CodigoEnvio = '" & CodigoEnvio.Replace("'", "''") & "' AND cGrupo = " & cGrupo
+            Dim drArchivos As DataRow() = dtArchivoHashInicial.Select(strFiltro)
+            If drArchivos.Length = 0 OrElse dtHashArchivoFinalParaEnvio.Select(strFiltro).Length > 0 Then Continue For
             Dim cPeriodicidad As Integer = CInt(drArchivos(0)("cPeriodicidad"))
+            Dim tGrupo As String = objGestionArchivo.ObtieneNombreGrupo(cGrupo)
+
+            Dim drFinales As New List(Of DataRow)
+            For Each drArchivo As DataRow In drArchivos
+                drFinales.Add(dtHashArchivoFinalParaEnvio.Rows.Add(drArchivo("NombreArchivo"), drArchivo("HashMD5"), drArchivo("HashSHA"), gblcEntidad, strcCodigoEntidad,
+                                                                    gblSiglaEntidad, strcTipoEntidad, CodigoEnvio, cPeriodicidad, cGrupo, tGrupo, Nothing, False))
+            Next
 
             Try
+                bIntegridad = objGestionArchivo.VerificaHashArchivos(dtArchivoHashInicial, dtArchivoHashIntermedio, fiRutaDirectorio, CodigoEnvio, CShort(cGrupo))
+                If Not bIntegridad Then Throw New ApplicationException("Los archivos cambiaron después de ser procesados, vuelva a procesarlos.")
                 bCanalAperturado = cliente.VerificaCanal(gblcEntidad, cGrupo, dFechaCorte)
                 strMsjCanal = cliente.Verificacanalhabilitado(gblcEntidad, cGrupo, dFechaCorte)
                 If Not bCanalAperturado Then Throw New ApplicationException(strMsjCanal)
@@ -39,9 +51,7 @@ Partial Public Class frmReporte
                 objSeguridad.CreaArchivoHash(dtHash, strRutaEnvio, CodigoEnvio, 2, cPeriodicidad, cGrupo)
                 objSeguridad.CreaArchivoHashFirmante(dsUsuarios, dtHash, strRutaEnvio, CShort(cGrupo), CodigoEnvio)
                 For Each drHash As DataRow In dtHash.Rows
-                    If CInt(drHash("cGrupo")) = -1 Then drHash("cGrupo") = cGrupo
                     If CInt(drHash("cPeriodicidad")) = -1 Then drHash("cPeriodicidad") = cPeriodicidad
-                    If drHash("CodigoEnvio").ToString() = "NNNNN" Then drHash("CodigoEnvio") = CodigoEnvio
                 Next
 
                 strNombreArchivoEnviar = CodigoEnvio.ToUpper() & "-" & cGrupo & "-" & dFechaCorte.ToString("yyyyMMdd") & "-" & dFechaActual.ToString("HHmmss") & ".zip"
@@ -67,9 +77,9 @@ Partial Public Class frmReporte
                 cliente.UpdateCanal(gblcEntidad, cGrupo, dFechaCorte)
 
                 dtEntidadEnvio.Rows.Add(CodigoEnvio, True)
-                For Each drArchivo As DataRow In drArchivos
-                    drArchivo("bEnviado") = True
-                    drArchivo("Enviado") = imagenEnviado
+                For Each drFinal As DataRow In drFinales
+                    drFinal("bEnviado") = True
+                    drFinal("Enviado") = imagenEnviado
                 Next
             Catch ex As Exception
                 bOk = False
@@ -77,9 +87,9 @@ Partial Public Class frmReporte
                 strMsjEnviado &= CodigoEnvio & ": " & ex.Message & vbNewLine
             End Try
 
-            For Each drArchivo As DataRow In drArchivos
-                lista.Add(New EntidadDetalleProceso With {.Enviado = TryCast(drArchivo("Enviado"), Byte()), .tArchivo = drArchivo("NombreArchivo").ToString(),
-                          .tEntidad = CodigoEnvio, .tGrupo = drArchivo("tGrupo").ToString()})
+            For Each drFinal As DataRow In drFinales
+                lista.Add(New EntidadDetalleProceso With {.Enviado = If(TryCast(drFinal("Enviado"), Byte()), imagenNoEnviado), .tArchivo = drFinal("NombreArchivo").ToString(),
+                          .tEntidad = CodigoEnvio, .tGrupo = tGrupo})
             Next
         Next
 

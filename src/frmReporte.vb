@@ -328,10 +328,9 @@ Public Class frmReporte
                                                 ReportViewerArchivos.Dispose()
                                             End If
 
-                                            Dispose()
+                                            MsgBox("El usuario Firmante: '" + dr("NombreUsuario").ToString + "', debe cambiar su contraseña : " + gblContrasenia + ", debido a que es la contraseña por defecto." & vbNewLine & vbNewLine & "NOTA: No se puede utilizar la contraseña por defecto para el envío de la información.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
                                             Close()
 
-                                            MsgBox("El usuario Firmante: '" + dr("NombreUsuario").ToString + "', debe cambiar su contraseña : " + gblContrasenia + ", debido a que es la contraseña por defecto." & vbNewLine & vbNewLine & "NOTA: No se puede utilizar la contraseña por defecto para el envío de la información.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
                                             Return
                                         End If
 
