@@ -172,7 +172,7 @@ Public Class frmReporteGeneral
         strSQLReporte = strSQLReporte.Replace("¿¡?", "'")
         strSQLReporte = strSQLReporte.Replace("¿!?", "'")
 
-        strSQLReporte = strSQLReporte.Replace("@TipoCambio", gblTipoCambio)
+        strSQLReporte = strSQLReporte.Replace("@TipoCambio", gblTipoCambio.ToString(Globalization.CultureInfo.InvariantCulture))
         'busco Entidad en la Consulta
         indEntidad = InStr(strSQLReporte, ".@Entidad")
         siglaRef = String.Empty

@@ -143,7 +143,7 @@ Public Class frmReporteMenu
             Me.ddlReporte.DisplayMember = "Nombre"
             ' This selects the placeholder. Storing its "0" next lifts the "-1" guard, so only
             ' choices made after loading open a report.
-            ddlReporte.SelectedValue = 0
+            ddlReporte.SelectedValue = "0"
             cReporte = ddlReporte.SelectedValue.ToString
 
         Else

@@ -306,7 +306,7 @@ Public Class frmValidacion
                     strConsulta = strConsulta.Replace("@CTENT", strTipoEntidad)
                     strConsulta = strConsulta.Replace("@NCENT", strCodigoEntidad)
                     ' The exchange rate is inserted as-is, without quotes.
-                    strConsulta = strConsulta.Replace("@TipoCambio", gblTipoCambio)
+                    strConsulta = strConsulta.Replace("@TipoCambio", gblTipoCambio.ToString(Globalization.CultureInfo.InvariantCulture))
 
                     strCNumeroFormula = drConsulta("tQueryOConstante").ToString
 
@@ -316,7 +316,7 @@ Public Class frmValidacion
                     strCNumeroFormula = strCNumeroFormula.Replace("¿¡?", "'")
                     strCNumeroFormula = strCNumeroFormula.Replace("@CTENT", strTipoEntidad)
                     strCNumeroFormula = strCNumeroFormula.Replace("@NCENT", strCodigoEntidad)
-                    strCNumeroFormula = strCNumeroFormula.Replace("@TipoCambio", gblTipoCambio)
+                    strCNumeroFormula = strCNumeroFormula.Replace("@TipoCambio", gblTipoCambio.ToString(Globalization.CultureInfo.InvariantCulture))
 
                     ' ########## Inicio - Cambios Votaciones 2da llegada
                     ' Valida sólo si el formato cuenta con Query

@@ -85,12 +85,55 @@ Namespace Global.System.Data.OleDb
             Return lista
         End Function
 
+        <SqliteFunction(Name:="JET", FuncType:=FunctionType.Collation)>
+        Public Class OrdenRegional
+            Inherits SqliteFunction
+
+            Public Overrides Function Compare(ByVal a As String, ByVal b As String) As Integer
+                Return CultureInfo.CurrentCulture.CompareInfo.Compare(a, b, CompareOptions.IgnoreCase)
+            End Function
+        End Class
+
         Public Function Traduce(ByVal sql As String, ByVal cn As SqliteConnection) As String
             Dim t As List(Of String) = Tokens(sql)
             Dim i As Integer = 0
             Dim fin As String = Nothing
             Dim r As String = Nivel(t, i, False, fin, cn)
-            Return r
+            Return OrdenJet(r)
+        End Function
+
+        ' Jet sorts text by the regional settings (signs before digits before letters): each term
+        ' of the statement's last ORDER BY outside parentheses sorts with the collation JET.
+        Private Function OrdenJet(ByVal sql As String) As String
+            Dim nivelActual As Integer = 0
+            Dim inicio As Integer = -1
+            Dim comilla As Boolean = False
+            For n As Integer = 0 To sql.Length - 1
+                Dim ch As Char = sql(n)
+                If ch = "'"c Then comilla = Not comilla
+                If comilla Then Continue For
+                If ch = "("c Then nivelActual += 1
+                If ch = ")"c Then nivelActual -= 1
+                If nivelActual = 0 AndAlso String.Compare(sql, n, "ORDER BY ", 0, 9, StringComparison.OrdinalIgnoreCase) = 0 Then inicio = n + 9
+            Next
+            If inicio < 0 Then Return sql
+            Dim terminos As New List(Of String)
+            nivelActual = 0
+            Dim actual As New Text.StringBuilder()
+            For Each ch As Char In sql.Substring(inicio)
+                If ch = "("c Then nivelActual += 1
+                If ch = ")"c Then nivelActual -= 1
+                If ch = ","c AndAlso nivelActual = 0 Then
+                    terminos.Add(actual.ToString()) : actual.Clear()
+                Else
+                    actual.Append(ch)
+                End If
+            Next
+            terminos.Add(actual.ToString())
+            ' A compound SELECT (UNION) takes a collation only on a term that is a column number.
+            Dim compuesta As Boolean = Regex.IsMatch(sql.Substring(0, inicio), "\bUNION\b", RegexOptions.IgnoreCase)
+            Return sql.Substring(0, inicio) & String.Join(", ", terminos.Select(Function(x) If(compuesta AndAlso Not Regex.IsMatch(x, "^\s*\d+\b"), x.Trim(),
+                Regex.Replace(x.Trim(), "^(.*?)(\s+(ASC|DESC))?(\s+LIMIT\s+\d+)?$", "$1 COLLATE JET$2$4", RegexOptions.IgnoreCase Or RegexOptions.Singleline))))
         End Function
 
         ' Translates the tokens of one level (up to its closing parenthesis, or a comma in a

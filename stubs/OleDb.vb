@@ -13,6 +13,7 @@ Namespace Global.System.Data.OleDb
 
         Public Property ConnectionString As String
         Friend Conexion As SqliteConnection
+        Private Shared ordenRegistrado As Boolean = False
 
         Public Sub New()
         End Sub
@@ -37,6 +38,8 @@ Namespace Global.System.Data.OleDb
             ElseIf Not File.Exists(archivo) Then
                 JetSql.CreaBaseDatos(archivo)
             End If
+            If Not ordenRegistrado Then SqliteFunction.RegisterFunction(GetType(JetSql.OrdenRegional))
+            ordenRegistrado = True
             Conexion = New SqliteConnection("Data Source=" & archivo & ";Version=3;Default Timeout=30")
             Conexion.Open()
             If libro IsNot Nothing Then JetIsam.Libros.Add(Conexion, libro)
@@ -108,20 +111,41 @@ Namespace Global.System.Data.OleDb
         Public Function ExecuteReader() As OleDbDataReader
             Dim t As New DataTable()
             Using c As SqliteCommand = Comando()
-                ' Built by hand: the key columns of the tables a join reads are no keys of its result.
+                ' Built by hand: the key columns of the tables a join reads are no keys of its result,
+                ' and a column holding a value that its first type can't take (a UNION of a number
+                ' and a text) is text, as in Jet.
                 Using r As SqliteDataReader = c.ExecuteReader()
+                    Dim filas As New List(Of Object())
+                    Dim tipos As New List(Of Type)
+                    For n As Integer = 0 To r.FieldCount - 1
+                        tipos.Add(r.GetFieldType(n))
+                    Next
+                    While r.Read()
+                        Dim valores(r.FieldCount - 1) As Object
+                        r.GetValues(valores)
+                        filas.Add(valores)
+                    End While
                     For n As Integer = 0 To r.FieldCount - 1
                         Dim nombre As String = r.GetName(n)
                         While t.Columns.Contains(nombre)
                             nombre &= "1"
                         End While
-                        t.Columns.Add(nombre, r.GetFieldType(n))
+                        Dim columna As Integer = n
+                        Dim tipo As Type = tipos(n)
+                        Dim cabe As Func(Of Object, Boolean) = Function(v)
+                                                                     Try
+                                                                         Convert.ChangeType(v, tipo, CultureInfo.InvariantCulture)
+                                                                         Return True
+                                                                     Catch ex As Exception
+                                                                         Return False
+                                                                     End Try
+                                                                 End Function
+                        If Not filas.All(Function(f) IsDBNull(f(columna)) OrElse cabe(f(columna))) Then tipo = GetType(String)
+                        t.Columns.Add(nombre, tipo)
                     Next
-                    Dim valores(r.FieldCount - 1) As Object
-                    While r.Read()
-                        r.GetValues(valores)
-                        t.Rows.Add(valores)
-                    End While
+                    For Each f As Object() In filas
+                        t.Rows.Add(f)
+                    Next
                 End Using
             End Using
             Return New OleDbDataReader(t.CreateDataReader())

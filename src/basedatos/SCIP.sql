@@ -285,6 +285,11 @@ INSERT INTO mctrValidacion (cIdValidacion, cVersion, cArchivo, cValidacionTipo, 
          (2, 1, 1, 1, 1, 1, 'A', 'Tipo de crédito', 'Conviene informar el tipo de crédito.', 'CREDITO SIN TIPO DE CREDITO.',
           'SELECT ''Monto '' & C.MontoCredito & '' sin tipo de crédito'' FROM Cartera AS C WHERE C.@Entidad AND C.FechaCorte = @Fecha AND (C.CodigoTipoCredito IS NULL OR C.CodigoTipoCredito = '''')', '');
 
+INSERT INTO ArchivoReporte (IdReporte, cVersion, cArchivo, TipoInformacion, Periodicidad, Nombre, Consulta, Plantilla, Formulario, TieneTipoCambio, Metodos, NecesitaFecha, EstadoRegistro)
+  VALUES (1, 1, 1, 'CIC', 1, 'Cartera por moneda',
+          'SELECT M.Descripcion AS Moneda, COUNT(*) AS Creditos, SUM(C.MontoCredito) AS Monto, SUM(C.MontoCredito) / @TipoCambio AS MontoDolares FROM Cartera AS C, Moneda AS M WHERE C.Moneda = M.CodMoneda AND C.@Entidad AND C.FechaCorte = @Fecha GROUP BY M.Descripcion ORDER BY M.Descripcion',
+          'rptCarteraMoneda', 'dsCarteraMoneda', 1, '', 0, 'A');
+
 INSERT INTO Moneda (CodMoneda, Descripcion) VALUES (1, 'Bolivianos'), (2, 'Dólares');
 INSERT INTO mctrFtp (cVersion, tFtp, tFtpIp, tFtpUsuario, tFtpContrasenia, bActivo) VALUES (1, 'sftp', '127.0.0.1', 'scip', 'scip2026', 1);
 INSERT INTO mcvrFechaHabil (fHabil) VALUES ('2026-12-01 00:00:00'), ('2026-12-02 00:00:00'), ('2026-12-03 00:00:00'), ('2026-12-04 00:00:00'),
