@@ -33,4 +33,17 @@ Public Class ReporteTests
         Assert.Contains("lblTipoCambioReporte: 6.96", reporte.rpvReporteGeneral.lblParametros.Text.Replace(",", "."))
         reporte.Close()
     End Sub
+
+    <Fact>
+    Public Sub ReporteQuincenalSoloAceptaUnLunes()
+        Dim fecha As New frmReporteFecha(False)
+        Abre(fecha)
+        fecha.mcFechaReporte.SetDate(#12/15/2026#)
+        Assert.Equal({"Debe seleccionar dia LUNES"}, Responde(Sub() fecha.btnVerificaConsulta.PerformClick()))
+        Assert.True(fecha.Visible)
+        fecha.mcFechaReporte.SetDate(#12/14/2026#)
+        Assert.Empty(Responde(Sub() fecha.btnVerificaConsulta.PerformClick()))
+        Assert.True(fecha.IsDisposed)
+        Assert.Equal(#12/14/2026#, CDate(gblFechaReporte))
+    End Sub
 End Class
