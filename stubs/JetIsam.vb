@@ -145,7 +145,8 @@ Namespace Global.System.Data.OleDb
         ' in which the database keeps dates.
         Public Sub FechasDeTexto(ByVal sql As String, ByVal cn As SqliteConnection)
             Dim m As Match = Regex.Match(sql, "^\s*INSERT\s+INTO\s+((?:\w+\.)?)\[?(\w+)\]?", RegexOptions.IgnoreCase)
-            If Not m.Success Then Return
+            ' Only rows read from a file or a sheet (a temporary table of TablaTemporal) bring such text.
+            If Not m.Success OrElse Not Regex.IsMatch(sql, "\bFROM\s+texto\d+\b", RegexOptions.IgnoreCase) Then Return
             Dim tabla As String = m.Groups(1).Value & "[" & m.Groups(2).Value & "]"
             Dim columnas As New List(Of String)
             Using c As SqliteCommand = cn.CreateCommand()
