@@ -89,6 +89,12 @@ Public Class frmReporteGeneral
         Dim campoAux As String
         Dim valCampoAux As String
 
+        ' The amounts below go into SQL text: this thread writes numbers with the invariant format,
+        ' and keeps the regional dates, until the query has run.
+        Dim culturaProceso As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Dim cultura As Globalization.CultureInfo = CType(culturaProceso.Clone(), Globalization.CultureInfo)
+        cultura.NumberFormat = Globalization.CultureInfo.InvariantCulture.NumberFormat
+        Threading.Thread.CurrentThread.CurrentCulture = cultura
         cArchivo = 0
         strTablaDeDatos = String.Empty
         Dim strNombreReporte = String.Empty
@@ -172,7 +178,7 @@ Public Class frmReporteGeneral
         strSQLReporte = strSQLReporte.Replace("¿¡?", "'")
         strSQLReporte = strSQLReporte.Replace("¿!?", "'")
 
-        strSQLReporte = strSQLReporte.Replace("@TipoCambio", gblTipoCambio.ToString(Globalization.CultureInfo.InvariantCulture))
+        strSQLReporte = strSQLReporte.Replace("@TipoCambio", gblTipoCambio)
         'busco Entidad en la Consulta
         indEntidad = InStr(strSQLReporte, ".@Entidad")
         siglaRef = String.Empty
@@ -236,6 +242,7 @@ Public Class frmReporteGeneral
         dtDatosPlantilla = New Data.DataTable(strPlantilla)
 
         dtDatosPlantilla = Me.objdbGlobal.ObtieneConsultaGeneral(strSQLReporte)
+        Threading.Thread.CurrentThread.CurrentCulture = culturaProceso
         rpvReporteGeneral.BeginInvoke(New InvocaDelegado(AddressOf CargaDetalleReporte), dtDatosPlantilla)
     End Sub
     Delegate Sub InvocaDelegado(dtDatosReporte As Data.DataTable)

@@ -230,6 +230,29 @@ CREATE TABLE TipoCambioDolar (
 CREATE TABLE Moneda (
   CodMoneda INT PRIMARY KEY,
   Descripcion TEXT COLLATE NOCASE);
+-- The reserve (encaje) reports: the positional INSERTs of frmReporteGeneral fill these columns in
+-- this order; the two groupings of accounts say which balances count for the reserve.
+CREATE TABLE EncajeLegal (
+  Moneda INT,
+  TipoMoneda TEXT COLLATE NOCASE,
+  Fecha DATETIME,
+  OSE100 DOUBLE, OSETitulos DOUBLE, OSE DOUBLE, RequeridoEfectivo DOUBLE, AdicionaDeduceEfectivo DOUBLE, RequeridoTotalEfectivo DOUBLE,
+  ConstituidoEfectivo DOUBLE, RequeridoTitulos DOUBLE, AdicionaDeduceTitulos DOUBLE, RequeridoTotalTitulos DOUBLE, ConstituidoTitulos DOUBLE,
+  MontoOtros DOUBLE, MontoRequerido DOUBLE, MontoConstituido DOUBLE, Requerido40 DOUBLE, Constituido40 DOUBLE, DeficienciaExcedente40 DOUBLE,
+  Requerido60 DOUBLE, Constituido60 DOUBLE, DeficienciaExcedente60 DOUBLE);
+CREATE TABLE EncajeMultas (
+  Moneda INT,
+  TipoMoneda TEXT COLLATE NOCASE,
+  TipoEncaje TEXT COLLATE NOCASE,
+  Requerido DOUBLE, Constituido DOUBLE, Tasa DOUBLE, ExcedenteDeficiencia DOUBLE, Multa DOUBLE,
+  LiteralMulta TEXT COLLATE NOCASE,
+  MultasNegativas DOUBLE);
+CREATE TABLE vAgrupacionEncaje (
+  Capitulo TEXT COLLATE NOCASE, Grupo TEXT COLLATE NOCASE, Cuenta TEXT COLLATE NOCASE, SubCuenta TEXT COLLATE NOCASE,
+  Moneda TEXT COLLATE NOCASE, Agrupador TEXT COLLATE NOCASE);
+CREATE TABLE vCuentaEncaje (
+  Capitulo TEXT COLLATE NOCASE, Grupo TEXT COLLATE NOCASE, Cuenta TEXT COLLATE NOCASE, SubCuenta TEXT COLLATE NOCASE,
+  Moneda TEXT COLLATE NOCASE, Analitica TEXT COLLATE NOCASE, CodigoDiferenciacion TEXT COLLATE NOCASE, CuentaEncajeAdicional TEXT COLLATE NOCASE);
 CREATE TABLE Cartera (
   CodEnvio TEXT COLLATE NOCASE,
   FechaCorte DATETIME,
@@ -241,6 +264,12 @@ CREATE TABLE Cartera (
   CodigoOtorgacionCredito TEXT COLLATE NOCASE,
   CodigoTipoCartera TEXT COLLATE NOCASE,
   CodigoTipoReduccion TEXT COLLATE NOCASE);
+CREATE TABLE BalanceDiario (
+  CodEnvio TEXT COLLATE NOCASE,
+  FechaCorte DATETIME,
+  Capitulo TEXT COLLATE NOCASE, Grupo TEXT COLLATE NOCASE, Cuenta TEXT COLLATE NOCASE, SubCuenta TEXT COLLATE NOCASE,
+  Moneda TEXT COLLATE NOCASE, CodigoDiferenciacion TEXT COLLATE NOCASE, Analitica TEXT COLLATE NOCASE,
+  SaldoActual DOUBLE);
 
 INSERT INTO mctrVersion (cVersion, tVersion, dFechaVersion) VALUES (1, '2026.1', '2026-01-01 00:00:00');
 INSERT INTO mctrPeriodicidad (cPeriodicidad, tPeriodicidad) VALUES (1, 'Diaria'), (2, 'Semanal'), (3, 'Mensual');
@@ -289,6 +318,32 @@ INSERT INTO ArchivoReporte (IdReporte, cVersion, cArchivo, TipoInformacion, Peri
   VALUES (1, 1, 1, 'CIC', 1, 'Cartera por moneda',
           'SELECT M.Descripcion AS Moneda, COUNT(*) AS Creditos, SUM(C.MontoCredito) AS Monto, SUM(C.MontoCredito) / @TipoCambio AS MontoDolares FROM Cartera AS C, Moneda AS M WHERE C.Moneda = M.CodMoneda AND C.@Entidad AND C.FechaCorte = @Fecha GROUP BY M.Descripcion ORDER BY M.Descripcion',
           'rptCarteraMoneda', 'dsCarteraMoneda', 1, '', 0, 'A');
+
+-- The daily balance (file 2) and the two-week reserve penalties report, which computes the reserve
+-- from the balance and the service's reserve data.
+INSERT INTO mctrArchivo (cVersion, cArchivo, tArchivo, tTablaDeDatos, tArchivoIdentificador, tArchivoIdentificadorParaEnvio, tSeparadorDeCampos, cTipoArchivo, cPeriodicidad, cMercado, cOrigenDatos, bActivo, bPermiteVacio, Accion, dFechaCrea, tUsuarioCrea)
+  VALUES (1, 2, 'Balance diario', 'BalanceDiario', 'B', 'B', '|', 1, 1, 1, 1, 1, 0, 1, '2026-01-01 00:00:00', 'administrador');
+INSERT INTO mctrArchivoEntidad (cVersion, cArchivo, cEntidad, cTipoEntidad, cCodigoEntidad, tSiglaEntidad, tUsuario, dUltimaModificacion)
+  VALUES (1, 2, 1001, 'BCO', '1001', 'BCO', 'administrador', '2026-01-01 00:00:00');
+INSERT INTO mctrFormatoArchivo (cVersion, cArchivo, nOrden, tNombreCampo, tDescripcionCampo, cTipoDato, nLongitudMin, nLongitudMax, nCantidadDecimales, tFormatoFecha, bPermiteVacio, bUnico, tCampoEncerradoEntre, cValidaContraPeriodoEnvio, bFechaDelPeriodoDeEnvio, tValidaCampo, cTablaReferencia, tCampoReferencia)
+  VALUES (1, 2, 1, 'CodEnvio', 'Código de envío de la entidad', 1, 3, 5, 0, '', 0, 0, '', 0, 0, 'CodigoEnvio', NULL, NULL),
+         (1, 2, 2, 'FechaCorte', 'Fecha de corte', 3, 10, 10, 0, 'dd/MM/yyyy', 0, 0, '', 1, 1, '', NULL, NULL),
+         (1, 2, 3, 'Capitulo', 'Capítulo', 1, 1, 1, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
+         (1, 2, 4, 'Grupo', 'Grupo', 1, 1, 1, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
+         (1, 2, 5, 'Cuenta', 'Cuenta', 1, 1, 1, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
+         (1, 2, 6, 'SubCuenta', 'Subcuenta', 1, 2, 2, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
+         (1, 2, 7, 'Moneda', 'Código de moneda', 1, 1, 1, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
+         (1, 2, 8, 'CodigoDiferenciacion', 'Código de diferenciación', 1, 1, 1, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
+         (1, 2, 9, 'Analitica', 'Analítica', 1, 2, 2, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
+         (1, 2, 10, 'SaldoActual', 'Saldo actual', 2, 0, 999999999999, 2, '', 0, 0, '', 0, 0, '', NULL, NULL);
+INSERT INTO ArchivoReporte (IdReporte, cVersion, cArchivo, TipoInformacion, Periodicidad, Nombre, Consulta, Plantilla, Formulario, TieneTipoCambio, Metodos, NecesitaFecha, EstadoRegistro)
+  VALUES (2, 1, 2, 'SIF', 2, 'Multas de encaje legal',
+          'SELECT Moneda, TipoMoneda, TipoEncaje, Requerido, Constituido, Tasa, ExcedenteDeficiencia, Multa, LiteralMulta FROM EncajeMultas ORDER BY Moneda, TipoEncaje',
+          'rptEncajeMultas', 'dsEncajeMultas', 0, 'ObtenerMultasEncaje', 1, 'A');
+-- Deposits (211.01) are the obligations subject to reserve, and count for the additional reserve.
+INSERT INTO vAgrupacionEncaje (Capitulo, Grupo, Cuenta, SubCuenta, Moneda, Agrupador) VALUES ('2', '1', '1', '01', '1', '01'), ('2', '1', '1', '01', '2', '01');
+INSERT INTO vCuentaEncaje (Capitulo, Grupo, Cuenta, SubCuenta, Moneda, Analitica, CodigoDiferenciacion, CuentaEncajeAdicional)
+  VALUES ('2', '1', '1', '01', '1', '00', '0', '1'), ('2', '1', '1', '01', '2', '00', '0', '1');
 
 INSERT INTO Moneda (CodMoneda, Descripcion) VALUES (1, 'Bolivianos'), (2, 'Dólares');
 INSERT INTO mctrFtp (cVersion, tFtp, tFtpIp, tFtpUsuario, tFtpContrasenia, bActivo) VALUES (1, 'sftp', '127.0.0.1', 'scip', 'scip2026', 1);

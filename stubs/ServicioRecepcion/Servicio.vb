@@ -198,11 +198,12 @@ Namespace ServicioRecepcion
             Return String.Empty
         End Function
 
-        ' Reserve (encaje) data of an entity.
+        ' Reserve (encaje) data of an entity, from the two-week period before the date on: the client
+        ' reads the day eight days back and keeps the days of the period it asks for.
         Public Function ListaEncajeLegal(ByVal codigoEnvio As String, ByVal fecha As Date) As DTOEncajeLegal() Implements IServicio.ListaEncajeLegal
             Dim lista As New List(Of DTOEncajeLegal)
             For Each r As DataRow In d.Tables("EncajeLegal").Rows
-                If r("CodigoEnvio") <> codigoEnvio OrElse CDate(r("Fecha")).Date > fecha.Date Then Continue For
+                If r("CodigoEnvio") <> codigoEnvio OrElse CDate(r("Fecha")).Date < fecha.Date.AddDays(-14) Then Continue For
                 Dim e As New DTOEncajeLegal()
                 For Each c As DataColumn In d.Tables("EncajeLegal").Columns
                     Dim p = GetType(DTOEncajeLegal).GetProperty(c.ColumnName)

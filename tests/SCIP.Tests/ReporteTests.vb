@@ -11,26 +11,59 @@ Public Class ReporteTests
         UsuariosConEntidad()
     End Sub
 
-    <Fact>
-    Public Sub ReporteDeConsultaMuestraSusFilas()
-        CapturaTests.Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf & "BCO|14/12/2026|2|CON|696" & vbCrLf & "BCO|14/12/2026|1|CON|100" & vbCrLf).Close()
+    ''' <summary>Chooses a kind of information and a report in the menu, answers what it asks, and waits for the report.</summary>
+    Private Shared Function AbreReporte(ByVal tipo As String, ByVal valor As String, Optional ByVal alVentana As Action(Of Form) = Nothing) As frmReporteGeneral
         Dim menu As New frmReporteMenu("ciro.opera", "Operador", 1, "1001", "1001", "BCO", "BCO", "Banco de Prueba S.A.")
         Abre(menu)
-        menu.ddlTipoInformacion.SelectedValue = "CIC"
+        menu.ddlTipoInformacion.SelectedValue = tipo
         GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu.ddlTipoInformacion, {EventArgs.Empty})
         Dim reporte As frmReporteGeneral = Nothing
         Assert.Empty(Responde(Sub()
-                                  menu.ddlReporte.SelectedValue = "1|1"
+                                  menu.ddlReporte.SelectedValue = valor
                                   reporte = Application.OpenForms.OfType(Of frmReporteGeneral)().Single()
                                   While reporte.bgwReporteGeneral.IsBusy OrElse reporte.pbxReporteGeneral.Visible
                                       Application.DoEvents()
                                   End While
                                   Application.DoEvents()
-                              End Sub, propia:=Nothing))
+                              End Sub, alVentana:=alVentana))
+        Return reporte
+    End Function
+
+    <Fact>
+    Public Sub ReporteDeConsultaMuestraSusFilas()
+        CapturaTests.Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf & "BCO|14/12/2026|2|CON|696" & vbCrLf & "BCO|14/12/2026|1|CON|100" & vbCrLf).Close()
+        Dim reporte As frmReporteGeneral = AbreReporte("CIC", "1|1")
         Dim filas As DataTable = DirectCast(reporte.rpvReporteGeneral.grdDatos.DataSource, DataTable)
         Assert.Equal({"Bolivianos 2 1600.5 229.96", "Dólares 1 696 100"},
                      filas.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3:0.##}", r.ItemArray)))
         Assert.Contains("lblTipoCambioReporte: 6.96", reporte.rpvReporteGeneral.lblParametros.Text.Replace(",", "."))
+        reporte.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The two-week period from Monday 07/12/2026, with the balance of 14/12/2026 loaded: that day's
+    ''' requirement comes from the deposits and the service's rates, the penalty from the period's
+    ''' averages (the service's day 15/12 completes them), and the ME securities deficiency is covered
+    ''' by the 60% cash surplus.
+    ''' </summary>
+    <Fact>
+    Public Sub ReporteDeEncajeCalculaRequeridoYMultas()
+        ' Deposits (211.01), cash (111.01), reserve in the central bank (112.05) and in securities (127.11), in MN and ME.
+        For Each cuenta In {"'2','1','1','01','1','0','00',10000", "'1','1','1','01','1','0','00',300", "'1','1','2','05','1','9','00',800", "'1','2','7','11','1','9','00',450",
+                            "'2','1','1','01','2','0','00',5000", "'1','1','1','01','2','0','00',100", "'1','1','2','05','2','9','00',350", "'1','2','7','11','2','9','00',600"}
+            Call New clsGlobal().AddDelUpdRegistro("INSERT INTO BalanceDiario VALUES ('BCO', #2026-12-14#, " & cuenta & ")")
+        Next
+        gblCodigoEnvio = "BCO"
+        Dim reporte As frmReporteGeneral = AbreReporte("SIF", "2|2", Sub(v)
+                                                                       Dim fecha As frmReporteFecha = DirectCast(v, frmReporteFecha)
+                                                                       fecha.mcFechaReporte.SetDate(#12/7/2026#)
+                                                                       fecha.btnVerificaConsulta.PerformClick()
+                                                                   End Sub)
+        Dim filas As DataTable = DirectCast(reporte.rpvReporteGeneral.grdDatos.DataSource, DataTable)
+        Assert.Equal({"1 ENCAJE EFECTIVO 200 100 -100 2", "1 ENCAJE TITULO 50 75 25 0", "2 ENCAJE EFECTIVO (40%) 30 30 0 0",
+                      "2 ENCAJE EFECTIVO (60%) 50 100 30 0", "2 ENCAJE TITULO 100 80 0 0"},
+                     filas.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {2} {3:0.##} {4:0.##} {6:0.##} {7:0.##}", r.ItemArray)))
+        Assert.Equal("DOS 00/100", filas.Rows(0)("LiteralMulta"))
         reporte.Close()
     End Sub
 
