@@ -8,13 +8,9 @@ Imports SCIP
 Public Class EnvioTests
     Public Sub New()
         BaseDeDatosNueva()
-        Dim ds As DataSet = UsuariosConEntidad()
-        Dim u As New clsUsuario()
-        u.ModificaContrasenia(ds, "ana.firma", gblContrasenia, "Firma#2027", "Firma#2027", "Color", "rojo")
-        u.ModificaContrasenia(ds, "beto.firma", gblContrasenia, "Firma#2028", "Firma#2028", "Color", "azul")
-        u.ReescribeLeeDataSet(ds)
-        For Each r As DataRow In u.ObtieneFirmantes(u.LeeDataSet()).Rows
-        Next
+        UsuariosConEntidad()
+        CambiaContrasenia("ana.firma", "Firma#2027", "Color", "rojo")
+        CambiaContrasenia("beto.firma", "Firma#2028", "Color", "azul")
     End Sub
 
     ''' <summary>

@@ -60,10 +60,8 @@ Public Class UsuarioTests
 
     <Fact>
     Public Sub IngresoLocalValidaLongitudClaveYPrimerAcceso()
-        Dim ds As DataSet = UsuariosConEntidad()
-        Dim u As New clsUsuario()
-        Assert.True(u.ModificaContrasenia(ds, "ciro.opera", gblContrasenia, "Opera#2026", "Opera#2026", "Color", "rojo"))
-        u.ReescribeLeeDataSet(ds)
+        UsuariosConEntidad()
+        Assert.True(CambiaContrasenia("ciro.opera", "Opera#2026", "Color", "rojo"))
         Dim login As New frmLogin()
         Abre(login)
         Dim vistas As New List(Of Form)
@@ -109,10 +107,9 @@ Public Class UsuarioTests
 
     <Fact>
     Public Sub RestableceLaContraseniaConLaPreguntaDeSeguridad()
-        Dim ds As DataSet = UsuariosConEntidad()
+        UsuariosConEntidad()
+        CambiaContrasenia("beto.firma", "Firma#2027", "Mascota", "toby")
         Dim u As New clsUsuario()
-        u.ModificaContrasenia(ds, "beto.firma", gblContrasenia, "Firma#2027", "Firma#2027", "Mascota", "toby")
-        u.ReescribeLeeDataSet(ds)
         Dim login As New frmLogin()
         Abre(login)
         login.cbResetearContrasenia.Checked = True
@@ -134,10 +131,9 @@ Public Class UsuarioTests
 
     <Fact>
     Public Sub AdministradorEditaBorraYRestableceUsuarios()
-        Dim ds As DataSet = UsuariosConEntidad()
+        UsuariosConEntidad()
+        CambiaContrasenia("beto.firma", "Firma#2027", "Mascota", "toby")
         Dim u As New clsUsuario()
-        u.ModificaContrasenia(ds, "beto.firma", gblContrasenia, "Firma#2027", "Firma#2027", "Mascota", "toby")
-        u.ReescribeLeeDataSet(ds)
         Dim f As New frmUsuario()
         Abre(f)
         f.dgvUsuarios.CurrentCell = f.dgvUsuarios.Rows(3).Cells(1)
@@ -148,7 +144,7 @@ Public Class UsuarioTests
         Responde(Sub() f.btnGuardar.PerformClick())
         f.dgvUsuarios.CurrentCell = f.dgvUsuarios.Rows(1).Cells(1)
         Responde(Sub() f.btnEliminar.PerformClick(), {"Yes"})
-        ds = u.LeeDataSet()
+        Dim ds As DataSet = u.LeeDataSet()
         Assert.Equal("Ciro Andrés", ds.Tables("Usuario").Select("NombreUsuario = 'ciro.opera'")(0)("NombresPersona"))
         Assert.Empty(ds.Tables("Usuario").Select("NombreUsuario = 'alba.opera'"))
         Responde(Sub() f.Close())

@@ -84,4 +84,12 @@ Friend Module Usuarios
         u.AdicionaEntidad(ds, 1001, "1001", "BCO", "Banco de Prueba S.A.", "BCO")
         Return u.ReescribeLeeDataSet(ds)
     End Function
+
+    ''' <summary>A user's first change of the default password, with their security question, written to the user file.</summary>
+    Public Function CambiaContrasenia(ByVal usuario As String, ByVal nueva As String, ByVal pregunta As String, ByVal respuesta As String) As Boolean
+        Dim u As New clsUsuario()
+        Dim ds As DataSet = u.LeeDataSet()
+        CambiaContrasenia = u.ModificaContrasenia(ds, usuario, gblContrasenia, nueva, nueva, pregunta, respuesta)
+        u.ReescribeLeeDataSet(ds)
+    End Function
 End Module
