@@ -165,12 +165,12 @@ Public Class frmCambiaContrasenia
             ' Itera las ventanas desde la ultima hasta la segunda
             For i As Integer = System.Windows.Forms.Application.OpenForms.Count - 1 To 1 Step -1
                 frm = System.Windows.Forms.Application.OpenForms.Item(i)
-                frm.Dispose()
                 frm.Close()
+                frm.Dispose()
             Next
         Else
-            Me.Dispose()
             Me.Close()
+            Me.Dispose()
         End If
     End Sub
 

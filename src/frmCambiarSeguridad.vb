@@ -101,8 +101,8 @@ Public Class frmCambiarSeguridad
                                 ' Actualiza el cambio de la Clave
                                 If clienteSeguridad.CambioDeContrasenia(txtNombreUsuarioAutorizador.Text.ToString.Trim, txtClaveAnterior.Text.ToString.Trim, txtClaveNueva.Text.Trim) Then
                                     MsgBox("El cambio de Clave ha sido satisfactorio.", MsgBoxStyle.Information, My.Settings.TituloSistema)
-                                    Dispose()
                                     Close()
+                                    Dispose()
                                 Else
                                     ' Control de errores
                                     txtClaveAnterior.Text = String.Empty
@@ -155,8 +155,8 @@ Public Class frmCambiarSeguridad
         For idx As Integer = (Application.OpenForms.Count - 1) To 1 Step -1
             ' Descartar Formulario
             Dim frmMdi As Form = DirectCast(Application.OpenForms(idx), Form)
-            frmMdi.Dispose()
             frmMdi.Close()
+            frmMdi.Dispose()
             Exit Sub
         Next
     End Sub

@@ -253,6 +253,7 @@ Public Class frmLogin
                                     objfrmCambiaContrasenia.ShowDialog()
                                     objfrmCambiaContrasenia.Dispose()
                                     objfrmCambiaContrasenia.Close()
+                                    If IsDisposed Then End
                                     txtContrasenia.Focus()
                                 Else
                                     gblfrmLogin.txtContrasenia.Focus()
@@ -263,6 +264,7 @@ Public Class frmLogin
                                     Dim objfrmMenu As New frmMenu(Usuario, Contrasenia, RolUsuario, gblcEntidad, gblSiglaEntidad, gbltDetalleEntidad, Me)
 
                                     objfrmMenu.ShowDialog()
+                                    If IsDisposed Then End
                                 End If
                             End If
                         Else
@@ -294,6 +296,7 @@ Public Class frmLogin
                             Me.Hide()
                             Dim ofrmMenu As New frmMenu(Usuario, Contrasenia, "Operador", gblcEntidad, gblSiglaEntidad, gbltDetalleEntidad, Me)
                             ofrmMenu.ShowDialog()
+                            If IsDisposed Then End
                         Else
                             MsgBox("El usuario o contraseña del usuario no es válido." & vbCrLf & vbCrLf & "Revise el usuario (Login) o contraseña e intente nuevamente.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
                             txtContrasenia.Text = String.Empty

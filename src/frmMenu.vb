@@ -152,6 +152,7 @@ Public Class frmMenu
         ' A changed password sends the user back to the stored form with the password box cleared.
         ' frmForms must be the login form for this to work.
         If frmCambiaContrasenia.bEsCambiado Then
+            RemoveHandler Me.FormClosing, AddressOf frmMenu_FormClosing
             Me.Dispose()
             Me.Close()
             gblfrmLogin = frmForms

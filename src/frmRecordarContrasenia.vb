@@ -60,8 +60,8 @@ Public Class frmRecordarContrasenia
             If objUsuario.VerificaRepuestaPregunta(dsAdministracionUsuario, strUsuario, Me.txtRespuesta.Text.Trim.ToLower) Then
                 objUsuario.ReescribeLeeDataSet(Me.dsAdministracionUsuario)
                 MsgBox("Contraseña restablecida. Su nueva contraseña es: " & gblContrasenia & vbCrLf & vbCrLf & "NOTA: Recuerde que deberá cambiarla la próxima vez que ingresa al sistema.", MsgBoxStyle.Information, My.Settings.TituloSistema)
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
             Else
                 MsgBox("No puede cambiar la contraseña.!!!" & vbCrLf & vbCrLf & "NOTA: La respuesta dada no coincide con la almacenada en la Base de Datos.", MsgBoxStyle.Exclamation, My.Settings.TituloSistema)
             End If

@@ -537,8 +537,8 @@ Public Class frmValidacion
                                                          gblSiglaEntidad, strcTipoEntidad, dFechaCorte, intcGrupo, gbltDetalleEntidad)
         myFormReporte.LocalizaArchivoCorrecto(dtArchivos, dtArchivoHash, dtEntidadGrupo)
         myFormReporte.ShowDialog()
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
 
     End Sub
     Private Sub btnDescomprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDescomprimir.Click

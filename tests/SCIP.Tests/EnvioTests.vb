@@ -62,6 +62,7 @@ Public Class EnvioTests
                          v.Close()
                      End If
                  End Sub)
+        Assert.True(f.Enabled)
         Return detalle
     End Function
 

@@ -47,21 +47,29 @@ Public Class ServicioTests
         login.txtContrasenia.Text = "Supervisor2026"
         Responde(Sub() login.btAceptar.PerformClick(), alVentana:=Sub(f)
                                                                     menu = TryCast(f, frmMenu)
-                                                                    f.Hide()
+                                                                    CierraMenu(f)
                                                                 End Sub)
         Assert.NotNull(menu)
         Assert.Equal("Operador", menu.tsslRolUsuario.Text)
         Assert.Equal("2026.1", menu.tsslBaseDatos.Text)
     End Sub
 
+    ''' <summary>The administrator changes the key from the menu; the menu takes input again afterwards.</summary>
     Private Shared Function CambiaClave(ByVal anterior As String, ByVal nueva As String) As List(Of String)
-        Dim f As New frmCambiarSeguridad("operador", "BCO", 1001, "Banco de Prueba S.A.")
-        Abre(f)
-        f.txtNombreUsuarioAutorizador.Text = "autorizador.bco"
-        f.txtClaveAnterior.Text = anterior
-        f.txtClaveNueva.Text = nueva
-        f.txtConfirmarClaveNueva.Text = nueva
-        Return Responde(Sub() f.btnAceptar.PerformClick())
+        UsuariosConEntidad()
+        Dim menu As New frmMenu("administrador", gblContrasenia, "Administrador", 1001, "BCO", "Banco de Prueba S.A.")
+        Abre(menu)
+        CambiaClave = Responde(Sub() menu.tsmiSeguridad.PerformClick(), alVentana:=Sub(v)
+                                                                                       Dim f As frmCambiarSeguridad = v
+                                                                                       f.txtNombreUsuarioAutorizador.Text = "autorizador.bco"
+                                                                                       f.txtClaveAnterior.Text = anterior
+                                                                                       f.txtClaveNueva.Text = nueva
+                                                                                       f.txtConfirmarClaveNueva.Text = nueva
+                                                                                       f.btnAceptar.PerformClick()
+                                                                                       If f.Visible Then f.btnCancelar.PerformClick()
+                                                                                   End Sub)
+        Assert.True(menu.Enabled)
+        menu.Hide()
     End Function
 
     <Fact>

@@ -54,7 +54,7 @@ Public Class UsuarioTests
         login.txtContrasenia.Text = clave
         Return Responde(Sub() login.btAceptar.PerformClick(), alVentana:=Sub(f)
                                                                            vistas.Add(f)
-                                                                           If TypeOf f Is frmMenu Then f.Hide() Else f.Close()
+                                                                           If TypeOf f Is frmMenu Then CierraMenu(f) Else f.Close()
                                                                        End Sub)
     End Function
 
@@ -82,24 +82,32 @@ Public Class UsuarioTests
     <Fact>
     Public Sub CambiaSuContraseniaYVuelveAlIngreso()
         UsuariosConEntidad()
+        CambiaContrasenia("ana.firma", "Firma#2027", "Color", "rojo")
         Dim login As New frmLogin()
         Abre(login)
-        login.Hide()
-        Dim menu As New frmMenu("ana.firma", gblContrasenia, "Firmante", 1001, "BCO", "Banco de Prueba S.A.", login)
-        Abre(menu)
-        Dim textos = Responde(Sub() menu.tsmiCambiarContrasenia.PerformClick(), alVentana:=Sub(f)
-                                                                                              Dim c As frmCambiaContrasenia = f
-                                                                                              c.txtPregunta.Text = "¿Cuál es su color preferido?"
-                                                                                              c.txtRespuesta.Text = "Azul cielo"
-                                                                                              c.txtContraseniaAnterior.Text = gblContrasenia
-                                                                                              c.txtContraseniaNueva.Text = "Firma#2026"
-                                                                                              c.txtConfirmarContraseniaNueva.Text = "Firma#2026"
-                                                                                              c.btnAceptar.PerformClick()
-                                                                                              If c.Visible Then c.Close()
-                                                                                          End Sub)
+        login.txtUsuario.Text = "ana.firma"
+        login.txtContrasenia.Text = "Firma#2027"
+        Dim menu As frmMenu = Nothing
+        Dim textos = Responde(Sub() login.btAceptar.PerformClick(), alVentana:=Sub(f)
+                                                                                  If TypeOf f Is frmMenu Then
+                                                                                      menu = f
+                                                                                      menu.tsmiCambiarContrasenia.PerformClick()
+                                                                                      Return
+                                                                                  End If
+                                                                                  Dim c As frmCambiaContrasenia = f
+                                                                                  c.txtPregunta.Text = "¿Cuál es su color preferido?"
+                                                                                  c.txtRespuesta.Text = "Azul cielo"
+                                                                                  c.txtContraseniaAnterior.Text = "Firma#2027"
+                                                                                  c.txtContraseniaNueva.Text = "Firma#2026"
+                                                                                  c.txtConfirmarContraseniaNueva.Text = "Firma#2026"
+                                                                                  c.btnAceptar.PerformClick()
+                                                                                  If c.Visible Then c.Close()
+                                                                              End Sub)
         Assert.StartsWith("La contraseña del usuario: ana.firma fue cambiada satisfactoriamente.", textos.Single())
         Assert.True(menu.IsDisposed)
         Assert.True(login.Visible)
+        Assert.True(login.Enabled)
+        Assert.Equal("", login.txtContrasenia.Text)
         Dim u As New clsUsuario()
         Assert.True(u.VerificaUsuario(u.LeeDataSet(), "ana.firma", "Firma#2026"))
         Assert.False(u.EsPrimerAcceso(u.LeeDataSet(), "ana.firma"))
@@ -126,6 +134,7 @@ Public Class UsuarioTests
         Assert.Equal("Mascota", pregunta)
         Assert.StartsWith("No puede cambiar la contraseña.", textos(0))
         Assert.StartsWith("Contraseña restablecida.", textos(1))
+        Assert.True(login.Enabled)
         Assert.True(u.VerificaUsuario(u.LeeDataSet(), "beto.firma", gblContrasenia))
     End Sub
 

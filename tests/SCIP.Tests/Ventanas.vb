@@ -58,6 +58,15 @@ Friend Module Ventanas
         IO.File.Delete(IO.Path.Combine(modCliente.strRutaProyectoGlobal, "basedatos", "SCIP.mdb"))
     End Sub
 
+    ''' <summary>
+    ''' Ends the menu's dialog without ending the program: the menu disposes the window it returns
+    ''' to when it closes, and a sign-in left disposed ends the process, so it gets another one.
+    ''' </summary>
+    Public Sub CierraMenu(ByVal menu As Form)
+        GetType(frmMenu).GetField("frmForms", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(menu, New Form())
+        menu.Hide()
+    End Sub
+
     Public Function Consulta(ByVal sql As String) As DataTable
         Return New clsGlobal().GetDataTable(sql)
     End Function
