@@ -379,6 +379,7 @@ Public Class frmUsuario
             ' The index is taken before rebinding. The previous row is then selected, or the first
             ' row if the deleted one was first. Example: deleting row 3 selects row 2.
             lvIndex = dgvUsuarios.CurrentRow.Index
+            bsUsuario.MoveFirst()
 
             dgvUsuarios.DataSource = objUsuario.ObtieneConsulta(dsAdministracionUsuario, bsUsuario)
             dsAdministracionUsuario = objUsuario.ReescribeLeeDataSet(dsAdministracionUsuario)

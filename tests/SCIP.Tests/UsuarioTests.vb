@@ -149,13 +149,14 @@ Public Class UsuarioTests
         f.txtNombres.Text = "Ciro Andrés"
         Assert.Equal({"El usuario (login): ciro.opera" & vbNewLine & vbNewLine & "Se ha modificado satisfactoriamente."}, Responde(Sub() f.btnGuardar.PerformClick()))
         Responde(Sub() f.btnAniadir.PerformClick())
-        f.txtNombres.Text = "Alba" : f.txtApellidos.Text = "Opera" : f.cmbCargo.SelectedValue = 3S : f.txtUsuario.Text = "alba.opera"
+        f.txtNombres.Text = "Zoe" : f.txtApellidos.Text = "Opera" : f.cmbCargo.SelectedValue = 3S : f.txtUsuario.Text = "zoe.opera"
         Responde(Sub() f.btnGuardar.PerformClick())
-        f.dgvUsuarios.CurrentCell = f.dgvUsuarios.Rows(1).Cells(1)
+        f.dgvUsuarios.CurrentCell = f.dgvUsuarios.Rows(4).Cells(1)
         Responde(Sub() f.btnEliminar.PerformClick(), {"Yes"})
+        Assert.Equal("ciro.opera", f.txtUsuario.Text)
         Dim ds As DataSet = u.LeeDataSet()
         Assert.Equal("Ciro Andrés", ds.Tables("Usuario").Select("NombreUsuario = 'ciro.opera'")(0)("NombresPersona"))
-        Assert.Empty(ds.Tables("Usuario").Select("NombreUsuario = 'alba.opera'"))
+        Assert.Empty(ds.Tables("Usuario").Select("NombreUsuario = 'zoe.opera'"))
         Responde(Sub() f.Close())
         Dim r As New frmReseteaContrasenia("administrador", "Administrador")
         Abre(r)
