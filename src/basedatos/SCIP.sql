@@ -273,7 +273,7 @@ CREATE TABLE BalanceDiario (
 
 INSERT INTO mctrVersion (cVersion, tVersion, dFechaVersion) VALUES (1, '2026.1', '2026-01-01 00:00:00');
 INSERT INTO mctrPeriodicidad (cPeriodicidad, tPeriodicidad) VALUES (1, 'Diaria'), (2, 'Semanal'), (3, 'Mensual');
-INSERT INTO mctrGrupo (cGrupo, cPeriodicidad, tGrupoNombre, tGrupoSigla) VALUES (1, 1, 'Diario', 'D'), (2, 3, 'Mensual', 'M');
+INSERT INTO mctrGrupo (cGrupo, cPeriodicidad, tGrupoNombre, tGrupoSigla) VALUES (1, 1, 'Diario', 'D'), (2, 3, 'Mensual', 'M'), (3, 1, 'Encaje legal', 'E');
 INSERT INTO mctrMercado (cMercado, tMercado) VALUES (1, 'Bancario');
 INSERT INTO mctrPlazo (cPlazoId, tPlazoDetalle) VALUES (1, 'Hasta el día hábil siguiente');
 INSERT INTO mctrTipoArchivo (cTipoArchivo, tTipoArchivo) VALUES (1, 'ASCII'), (2, 'EXCEL');
@@ -293,6 +293,10 @@ INSERT INTO mctrArchivoGrupo (cVersion, cArchivo, cGrupo) VALUES (1, 1, 1);
 INSERT INTO mctrArchivoEntidad (cVersion, cArchivo, cEntidad, cTipoEntidad, cCodigoEntidad, tSiglaEntidad, tUsuario, dUltimaModificacion)
   VALUES (1, 1, 1001, 'BCO', '1001', 'BCO', 'administrador', '2026-01-01 00:00:00');
 INSERT INTO MedioDeEnvio (cVersion, cArchivo, CodTipoEntidad, MedioEnvio) VALUES (1, 1, 'BCO', 'Windows');
+-- The supervisor (entity 1) receives the portfolio file too, so it can be chosen as the active entity.
+INSERT INTO mctrArchivoEntidad (cVersion, cArchivo, cEntidad, cTipoEntidad, cCodigoEntidad, tSiglaEntidad, tUsuario, dUltimaModificacion)
+  VALUES (1, 1, 1, 'REG', '001', 'ASF', 'administrador', '2026-01-01 00:00:00');
+INSERT INTO MedioDeEnvio (cVersion, cArchivo, CodTipoEntidad, MedioEnvio) VALUES (1, 1, 'REG', 'Windows');
 INSERT INTO mctrTablasDeReferencia (cVersion, cTablaDeReferencia, tTablaDeReferencia, tTablaDeReferenciaDetalle) VALUES (1, 1, 'Moneda', 'Monedas');
 INSERT INTO mctrTablasCamposDeReferencia (cVersion, cTablaDeReferencia, tCampoDeReferencia, cTipoDato, nLongitudMin, nLongitudMax) VALUES (1, 1, 'CodMoneda', 2, 1, 2);
 INSERT INTO mctrFormatoArchivo (cVersion, cArchivo, nOrden, tNombreCampo, tDescripcionCampo, cTipoDato, nLongitudMin, nLongitudMax, nCantidadDecimales, tFormatoFecha, bPermiteVacio, bUnico, tCampoEncerradoEntre, cValidaContraPeriodoEnvio, bFechaDelPeriodoDeEnvio, tValidaCampo, cTablaReferencia, tCampoReferencia)
@@ -319,10 +323,16 @@ INSERT INTO ArchivoReporte (IdReporte, cVersion, cArchivo, TipoInformacion, Peri
           'SELECT M.Descripcion AS Moneda, COUNT(*) AS Creditos, SUM(C.MontoCredito) AS Monto, SUM(C.MontoCredito) / @TipoCambio AS MontoDolares FROM Cartera AS C, Moneda AS M WHERE C.Moneda = M.CodMoneda AND C.@Entidad AND C.FechaCorte = @Fecha GROUP BY M.Descripcion ORDER BY M.Descripcion',
           'rptCarteraMoneda', 'dsCarteraMoneda', 1, '', 0, 'A');
 
--- The daily balance (file 2) and the two-week reserve penalties report, which computes the reserve
--- from the balance and the service's reserve data.
+-- The daily balance (file 2, BBCOyyyyMMdd.BAL, in the group 'Encaje legal') and the two-week reserve
+-- penalties report, which computes the reserve from the balance and the service's reserve data.
 INSERT INTO mctrArchivo (cVersion, cArchivo, tArchivo, tTablaDeDatos, tArchivoIdentificador, tArchivoIdentificadorParaEnvio, tSeparadorDeCampos, cTipoArchivo, cPeriodicidad, cMercado, cOrigenDatos, bActivo, bPermiteVacio, Accion, dFechaCrea, tUsuarioCrea)
   VALUES (1, 2, 'Balance diario', 'BalanceDiario', 'B', 'B', '|', 1, 1, 1, 1, 1, 0, 1, '2026-01-01 00:00:00', 'administrador');
+INSERT INTO mctrArchivoGrupo (cVersion, cArchivo, cGrupo) VALUES (1, 2, 3);
+INSERT INTO MedioDeEnvio (cVersion, cArchivo, CodTipoEntidad, MedioEnvio) VALUES (1, 2, 'BCO', 'Windows');
+INSERT INTO mctrArchivoNombreGrupo (cArchivoNombreGrupo, tArchivoNombreGrupo, tArchivoNombreGrupoTipo, tArchivoNombreGrupoTipoDetalle)
+  VALUES (5, 'Prefijo', 'VALOR FIJO', 'B'), (6, 'Extensión', 'VALOR FIJO', '.BAL');
+INSERT INTO mctrArchivoNombre (cVersion, cArchivo, nOrden, cArchivoNombreGrupo, nArchivoNombreGrupoLetrasMin, nArchivoNombreGrupoLetrasMax)
+  VALUES (1, 2, 1, 5, 1, 1), (1, 2, 2, 2, 3, 5), (1, 2, 3, 3, 8, 8), (1, 2, 4, 6, 4, 4);
 INSERT INTO mctrArchivoEntidad (cVersion, cArchivo, cEntidad, cTipoEntidad, cCodigoEntidad, tSiglaEntidad, tUsuario, dUltimaModificacion)
   VALUES (1, 2, 1001, 'BCO', '1001', 'BCO', 'administrador', '2026-01-01 00:00:00');
 INSERT INTO mctrFormatoArchivo (cVersion, cArchivo, nOrden, tNombreCampo, tDescripcionCampo, cTipoDato, nLongitudMin, nLongitudMax, nCantidadDecimales, tFormatoFecha, bPermiteVacio, bUnico, tCampoEncerradoEntre, cValidaContraPeriodoEnvio, bFechaDelPeriodoDeEnvio, tValidaCampo, cTablaReferencia, tCampoReferencia)
@@ -335,7 +345,7 @@ INSERT INTO mctrFormatoArchivo (cVersion, cArchivo, nOrden, tNombreCampo, tDescr
          (1, 2, 7, 'Moneda', 'Código de moneda', 1, 1, 1, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
          (1, 2, 8, 'CodigoDiferenciacion', 'Código de diferenciación', 1, 1, 1, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
          (1, 2, 9, 'Analitica', 'Analítica', 1, 2, 2, 0, '', 0, 0, '', 0, 0, '', NULL, NULL),
-         (1, 2, 10, 'SaldoActual', 'Saldo actual', 2, 0, 999999999999, 2, '', 0, 0, '', 0, 0, '', NULL, NULL);
+         (1, 2, 10, 'SaldoActual', 'Saldo actual', 2, 0, 999999999, 2, '', 0, 0, '', 0, 0, '', NULL, NULL);
 INSERT INTO ArchivoReporte (IdReporte, cVersion, cArchivo, TipoInformacion, Periodicidad, Nombre, Consulta, Plantilla, Formulario, TieneTipoCambio, Metodos, NecesitaFecha, EstadoRegistro)
   VALUES (2, 1, 2, 'SIF', 2, 'Multas de encaje legal',
           'SELECT Moneda, TipoMoneda, TipoEncaje, Requerido, Constituido, Tasa, ExcedenteDeficiencia, Multa, LiteralMulta FROM EncajeMultas ORDER BY Moneda, TipoEncaje',

@@ -50,15 +50,15 @@ Public Class CapturaTests
         controles.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
     End Sub
 
-    ''' <summary>Writes the day's file in a folder of its own, examines it and processes it, until the worker ends.</summary>
-    Friend Shared Function Procesa(ByVal contenido As String) As frmPrincipal
+    ''' <summary>Writes the day's file of a group (the portfolio by default) in a folder of its own, examines it and processes it, until the worker ends.</summary>
+    Friend Shared Function Procesa(ByVal contenido As String, Optional ByVal nombre As String = "CBCO20261214.CAR", Optional ByVal grupo As String = "1;1") As frmPrincipal
         Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "scip-examinar")
         If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
         IO.Directory.CreateDirectory(carpeta)
-        Dim archivo As String = IO.Path.Combine(carpeta, "CBCO20261214.CAR")
+        Dim archivo As String = IO.Path.Combine(carpeta, nombre)
         IO.File.WriteAllText(archivo, contenido)
         Dim f As frmPrincipal = Principal()
-        EligeFechaYGrupo(f, #12/14/2026#, "1;1")
+        EligeFechaYGrupo(f, #12/14/2026#, grupo)
         Assert.Empty(Responde(Sub() f.btnAdicionarArchivo.PerformClick(), alVentana:=Sub(v) EligeArchivo(v, archivo)))
         Assert.Equal({archivo}, f.lstRutaArchivo.Items.Cast(Of String)())
         Assert.Equal(1, f.dgvArchivo.Rows.Count)

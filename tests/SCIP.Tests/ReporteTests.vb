@@ -49,21 +49,23 @@ Public Class ReporteTests
     <Fact>
     Public Sub ReporteDeEncajeCalculaRequeridoYMultas()
         ' Deposits (211.01), cash (111.01), reserve in the central bank (112.05) and in securities (127.11), in MN and ME.
-        For Each cuenta In {"'2','1','1','01','1','0','00',10000", "'1','1','1','01','1','0','00',300", "'1','1','2','05','1','9','00',800", "'1','2','7','11','1','9','00',450",
-                            "'2','1','1','01','2','0','00',5000", "'1','1','1','01','2','0','00',100", "'1','1','2','05','2','9','00',350", "'1','2','7','11','2','9','00',600"}
-            Call New clsGlobal().AddDelUpdRegistro("INSERT INTO BalanceDiario VALUES ('BCO', #2026-12-14#, " & cuenta & ")")
-        Next
-        gblCodigoEnvio = "BCO"
+        Dim filas As String() = {"2|1|1|01|1|0|00|10000", "1|1|1|01|1|0|00|300", "1|1|2|05|1|9|00|800", "1|2|7|11|1|9|00|450",
+                                 "2|1|1|01|2|0|00|5000", "1|1|1|01|2|0|00|100", "1|1|2|05|2|9|00|350", "1|2|7|11|2|9|00|600"}
+        Dim f As frmPrincipal = CapturaTests.Procesa(String.Concat(filas.Select(Function(c) "BCO|14/12/2026|" & c & vbCrLf)), "BBCO20261214.BAL", "1;3")
+        Assert.Equal(0, f.gvListaError.Rows.Count)
+        Assert.Equal(1, f.dgvCorrectos.Rows.Count)
+        f.Close()
+        Abre(New frmLogin())
         Dim reporte As frmReporteGeneral = AbreReporte("SIF", "2|2", Sub(v)
                                                                        Dim fecha As frmReporteFecha = DirectCast(v, frmReporteFecha)
                                                                        fecha.mcFechaReporte.SetDate(#12/7/2026#)
                                                                        fecha.btnVerificaConsulta.PerformClick()
                                                                    End Sub)
-        Dim filas As DataTable = DirectCast(reporte.rpvReporteGeneral.grdDatos.DataSource, DataTable)
+        Dim multas As DataTable = DirectCast(reporte.rpvReporteGeneral.grdDatos.DataSource, DataTable)
         Assert.Equal({"1 ENCAJE EFECTIVO 200 100 -100 2", "1 ENCAJE TITULO 50 75 25 0", "2 ENCAJE EFECTIVO (40%) 30 30 0 0",
                       "2 ENCAJE EFECTIVO (60%) 50 100 30 0", "2 ENCAJE TITULO 100 80 0 0"},
-                     filas.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {2} {3:0.##} {4:0.##} {6:0.##} {7:0.##}", r.ItemArray)))
-        Assert.Equal("DOS 00/100", filas.Rows(0)("LiteralMulta"))
+                     multas.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {2} {3:0.##} {4:0.##} {6:0.##} {7:0.##}", r.ItemArray)))
+        Assert.Equal("DOS 00/100", multas.Rows(0)("LiteralMulta"))
         reporte.Close()
     End Sub
 

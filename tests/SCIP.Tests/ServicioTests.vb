@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports SCIP
 
 ''' <summary>
@@ -33,11 +34,12 @@ Public Class ServicioTests
 
     <Fact>
     Public Sub IngresaUnUsuarioDeLaEntidadUnoPorElServicio()
-        Dim ds As DataSet = UsuariosConEntidad()
-        Dim u As New clsUsuario()
-        u.EliminaEntidad(ds)
-        u.AdicionaEntidad(ds, 1, "001", "ASF", "Autoridad de Supervisión", "REG")
-        u.ReescribeLeeDataSet(ds)
+        UsuariosConEntidad()
+        Dim entidad As New frmEntidad With {.Tag = "Seleccionar"}
+        Abre(entidad)
+        entidad.cboEntidad.SelectedValue = 1
+        Responde(Sub() GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(entidad.cboEntidad, {EventArgs.Empty}))
+        Assert.Equal("ASF", New clsUsuario().VerificaEntidadActiva(New clsUsuario().LeeDataSet()).Single().tSiglaEntidad)
         Dim login As New frmLogin()
         Abre(login)
         login.txtUsuario.Text = "supervisor"
