@@ -22,8 +22,7 @@ Public Class CapturaTests
         Return Responde(Sub()
                             f.mcCalendario.SetDate(fecha)
                             GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.mcCalendario, {New DateRangeEventArgs(fecha, fecha)})
-                            f.cboPeriodo.SelectedValue = grupo
-                            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.cboPeriodo, {EventArgs.Empty})
+                            Elige(f.cboPeriodo, grupo)
                         End Sub)
     End Function
 

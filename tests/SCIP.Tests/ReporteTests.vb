@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports SCIP
 
@@ -15,8 +14,7 @@ Public Class ReporteTests
     Private Shared Function AbreReporte(ByVal tipo As String, ByVal valor As String, Optional ByVal alVentana As Action(Of Form) = Nothing) As frmReporteGeneral
         Dim menu As New frmReporteMenu("ciro.opera", "Operador", 1, "1001", "1001", "BCO", "BCO", "Banco de Prueba S.A.")
         Abre(menu)
-        menu.ddlTipoInformacion.SelectedValue = tipo
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu.ddlTipoInformacion, {EventArgs.Empty})
+        Elige(menu.ddlTipoInformacion, tipo)
         Dim reporte As frmReporteGeneral = Nothing
         Assert.Empty(Responde(Sub()
                                   menu.ddlReporte.SelectedValue = valor

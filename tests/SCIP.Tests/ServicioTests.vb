@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports SCIP
 
 ''' <summary>
@@ -37,8 +36,7 @@ Public Class ServicioTests
         UsuariosConEntidad()
         Dim entidad As New frmEntidad With {.Tag = "Seleccionar"}
         Abre(entidad)
-        entidad.cboEntidad.SelectedValue = 1
-        Responde(Sub() GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(entidad.cboEntidad, {EventArgs.Empty}))
+        Responde(Sub() Elige(entidad.cboEntidad, 1))
         Assert.Equal("ASF", New clsUsuario().VerificaEntidadActiva(New clsUsuario().LeeDataSet()).Single().tSiglaEntidad)
         Dim login As New frmLogin()
         Abre(login)
@@ -58,7 +56,6 @@ Public Class ServicioTests
 
     ''' <summary>The administrator changes the key from the menu; the menu takes input again afterwards.</summary>
     Private Shared Function CambiaClave(ByVal anterior As String, ByVal nueva As String) As List(Of String)
-        UsuariosConEntidad()
         Dim menu As New frmMenu("administrador", gblContrasenia, "Administrador", 1001, "BCO", "Banco de Prueba S.A.")
         Abre(menu)
         CambiaClave = Responde(Sub() menu.tsmiSeguridad.PerformClick(), alVentana:=Sub(v)
@@ -76,6 +73,7 @@ Public Class ServicioTests
 
     <Fact>
     Public Sub CambiaLaClaveDelAutorizadorEnElServicio()
+        UsuariosConEntidad()
         Assert.Equal({"El cambio de Clave ha sido satisfactorio."}, CambiaClave("Autoriza2026", "Autoriza2027"))
         Assert.StartsWith("El usuario que esta intentando cambiar su Clave, no es válido.", CambiaClave("Autoriza2026", "Autoriza2028").Single())
         Assert.Equal({"El cambio de Clave ha sido satisfactorio."}, CambiaClave("Autoriza2027", "Autoriza2026"))

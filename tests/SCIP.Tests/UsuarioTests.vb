@@ -35,9 +35,7 @@ Public Class UsuarioTests
                         AgregaUsuario(u, "Ciro", 3, "ciro.opera")
                         u.Close()
                     Case "frmEntidad"
-                        Dim e As frmEntidad = f
-                        e.cboEntidad.SelectedValue = 1001
-                        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(e.cboEntidad, {EventArgs.Empty})
+                        Elige(DirectCast(f, frmEntidad).cboEntidad, 1001)
                     Case Else
                         f.Hide()
                 End Select

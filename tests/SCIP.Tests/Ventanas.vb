@@ -53,6 +53,12 @@ Friend Module Ventanas
                         End Sub, respuestas, propia:=f)
     End Function
 
+    ''' <summary>Picks a value in a list as the user does, so that its SelectionChangeCommitted runs.</summary>
+    Public Sub Elige(ByVal lista As ComboBox, ByVal valor As Object)
+        lista.SelectedValue = valor
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Starts from the shipped database, rebuilt from its SQL text.</summary>
     Public Sub BaseDeDatosNueva()
         IO.File.Delete(IO.Path.Combine(modCliente.strRutaProyectoGlobal, "basedatos", "SCIP.mdb"))
