@@ -1527,6 +1527,7 @@ Public Class clsGestionArchivo
         Dim hasherSHA As HashAlgorithm = New SHA1Managed
         Using fsIn As Stream = New FileStream(strRutaArchivo, FileMode.Open, FileAccess.Read)
             Dim arrHashMD5() As Byte = hasherMD5.ComputeHash(fsIn)
+            fsIn.Position = 0
             Dim arrHashSHA() As Byte = hasherSHA.ComputeHash(fsIn)
 
             Dim fiHashArchivo As FileInfo = New FileInfo(strRutaArchivo)
@@ -1572,6 +1573,7 @@ Public Class clsGestionArchivo
             Using fsIn As Stream = New FileStream(strRutaArchivo, FileMode.Open, FileAccess.Read)
 
                 Dim arrHashMD5() As Byte = hasherMD5.ComputeHash(fsIn)
+                fsIn.Position = 0
                 Dim arrHashSHA() As Byte = hasherSHA.ComputeHash(fsIn)
 
                 Dim fiHashArchivo As FileInfo = New FileInfo(strRutaArchivo)
@@ -1611,6 +1613,7 @@ Public Class clsGestionArchivo
         Dim hasherSHA As HashAlgorithm = New SHA1Managed
         Using fsIn As Stream = New FileStream(strRutaArchivo, FileMode.Open, FileAccess.Read)
             Dim arrHashMD5() As Byte = hasherMD5.ComputeHash(fsIn)
+            fsIn.Position = 0
             Dim arrHashSHA() As Byte = hasherSHA.ComputeHash(fsIn)
 
             Dim fiHashArchivo As FileInfo = New FileInfo(strRutaArchivo)

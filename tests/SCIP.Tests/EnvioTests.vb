@@ -76,10 +76,15 @@ Public Class EnvioTests
         Assert.Equal("CBCO20261214.CAR", filas.Single().tArchivo)
         Dim nuevo As String = IO.Directory.GetFiles("/home/scip", "BCO-1-20261214-*.zip").Except(enviados).Single()
         Using zip As New ICSharpCode.SharpZipLib.Zip.ZipFile(nuevo)
-            Dim nombres = zip.Cast(Of ICSharpCode.SharpZipLib.Zip.ZipEntry)().Select(Function(z) IO.Path.GetFileName(z.Name.Replace("\", "/"))).ToList()
+            Dim entradas = zip.Cast(Of ICSharpCode.SharpZipLib.Zip.ZipEntry)().ToDictionary(Function(z) IO.Path.GetFileName(z.Name.Replace("\", "/")))
+            Dim nombres = entradas.Keys.ToList()
             Assert.Contains("CBCO20261214.CAR", nombres)
             Assert.Contains(nombres, Function(n) n.StartsWith("SeguridadQUAVIBEX-BCO-"))
             Assert.Contains(nombres, Function(n) n.StartsWith("FirmanteQUAVIBEX-"))
+            ' The hash list gives the sent file's own SHA-1.
+            Dim sha As String = String.Concat(Security.Cryptography.SHA1.Create().ComputeHash(zip.GetInputStream(entradas("CBCO20261214.CAR"))).Select(Function(b) b.ToString("x2")))
+            Dim hashes As String = New IO.StreamReader(zip.GetInputStream(entradas(nombres.First(Function(n) n.StartsWith("SeguridadQUAVIBEX-BCO-"))))).ReadToEnd()
+            Assert.EndsWith("|" & sha, hashes.Split({vbCrLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("CBCO20261214.CAR|")))
         End Using
         Assert.Equal(antes + 1, New ServicioRecepcion.ServicioClient("EP_ServicioLlegadas").MaxProceso(1001, 1, #12/14/2026#))
     End Sub
