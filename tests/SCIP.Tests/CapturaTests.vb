@@ -11,14 +11,17 @@ Public Class CapturaTests
         UsuariosConEntidad()
     End Sub
 
-    Private Shared Function Principal() As frmPrincipal
-        Dim f As New frmPrincipal("ciro.opera", "Operador", "1001", "1001", "BCO", "BCO", "Banco de Prueba S.A.")
-        Abre(f)
-        Return f
+    ''' <summary>The operator opens the capture window from the menu.</summary>
+    Friend Shared Function Principal() As frmPrincipal
+        Dim menu As New frmMenu("ciro.opera", gblContrasenia, "Operador", 1001, "BCO", "Banco de Prueba S.A.")
+        Abre(menu)
+        menu.tsmiCargarInformacion.PerformClick()
+        Application.DoEvents()
+        Return menu.MdiChildren.Single()
     End Function
 
     ''' <summary>The user picks a day in the calendar and then a group in the list.</summary>
-    Private Shared Function EligeFechaYGrupo(ByVal f As frmPrincipal, ByVal fecha As Date, ByVal grupo As String) As List(Of String)
+    Friend Shared Function EligeFechaYGrupo(ByVal f As frmPrincipal, ByVal fecha As Date, ByVal grupo As String) As List(Of String)
         Return Responde(Sub()
                             f.mcCalendario.SetDate(fecha)
                             GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.mcCalendario, {New DateRangeEventArgs(fecha, fecha)})
@@ -49,15 +52,15 @@ Public Class CapturaTests
         controles.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
     End Sub
 
-    ''' <summary>Writes the day's file of a group (the portfolio by default) in a folder of its own, examines it and processes it, until the worker ends.</summary>
-    Friend Shared Function Procesa(ByVal contenido As String, Optional ByVal nombre As String = "CBCO20261214.CAR", Optional ByVal grupo As String = "1;1") As frmPrincipal
+    ''' <summary>Writes a day's file of a group (the portfolio of 14/12 by default) in a folder of its own, examines it and processes it, until the worker ends.</summary>
+    Friend Shared Function Procesa(ByVal contenido As String, Optional ByVal nombre As String = "CBCO20261214.CAR", Optional ByVal grupo As String = "1;1", Optional ByVal fecha As Date = #12/14/2026#) As frmPrincipal
         Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "scip-examinar")
         If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
         IO.Directory.CreateDirectory(carpeta)
         Dim archivo As String = IO.Path.Combine(carpeta, nombre)
         IO.File.WriteAllText(archivo, contenido)
         Dim f As frmPrincipal = Principal()
-        EligeFechaYGrupo(f, #12/14/2026#, grupo)
+        EligeFechaYGrupo(f, fecha, grupo)
         Assert.Empty(Responde(Sub() f.btnAdicionarArchivo.PerformClick(), alVentana:=Sub(v) EligeArchivo(v, archivo)))
         Assert.Equal({archivo}, f.lstRutaArchivo.Items.Cast(Of String)())
         Assert.Equal(1, f.dgvArchivo.Rows.Count)

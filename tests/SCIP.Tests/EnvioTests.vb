@@ -14,11 +14,11 @@ Public Class EnvioTests
     End Sub
 
     ''' <summary>
-    ''' Processes and validates the day's file and sends it; signers answer with these passwords
-    ''' (Nothing: the signer cancels). What frmDetalleProceso showed, or Nothing.
+    ''' Processes and validates a day's portfolio file, chosen under a group, and sends it; signers
+    ''' answer with these passwords (Nothing: the signer cancels). What frmDetalleProceso showed, or Nothing.
     ''' </summary>
-    Private Shared Function Envia(ByVal claves As Dictionary(Of String, String), ByRef mensajes As List(Of String)) As List(Of EntidadDetalleProceso)
-        Dim f As frmPrincipal = CapturaTests.Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf)
+    Private Shared Function Envia(ByVal claves As Dictionary(Of String, String), ByRef mensajes As List(Of String), Optional ByVal fecha As Date = #12/14/2026#, Optional ByVal grupo As String = "1;1") As List(Of EntidadDetalleProceso)
+        Dim f As frmPrincipal = CapturaTests.Procesa("BCO|" & fecha.ToString("dd/MM/yyyy") & "|1|CON|1500.50" & vbCrLf, "CBCO" & fecha.ToString("yyyyMMdd") & ".CAR", grupo, fecha)
         Dim detalle As List(Of EntidadDetalleProceso) = Nothing
         Dim reporte As frmReporte = Nothing
         mensajes = Responde(Sub() f.btnValidar.PerformClick(), {"Yes"},
@@ -87,6 +87,26 @@ Public Class EnvioTests
             Assert.EndsWith("|" & sha, hashes.Split({vbCrLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("CBCO20261214.CAR|")))
         End Using
         Assert.Equal(antes + 1, New ServicioRecepcion.ServicioClient("EP_ServicioLlegadas").MaxProceso(1001, 1, #12/14/2026#))
+    End Sub
+
+    ''' <summary>
+    ''' The regulator has opened again the channel of 11/12, whose portfolio it received as reception 1
+    ''' (the stand-in's Datos.xml): the file is listed under "Solicitud de Reproceso" and sent again.
+    ''' </summary>
+    <Fact>
+    Public Sub UnReprocesoSeEnviaConLaRecepcionAnterior()
+        Dim mensajes As List(Of String) = Nothing
+        Dim filas As List(Of EntidadDetalleProceso) = Envia(New Dictionary(Of String, String) From {{"ana.firma", "Firma#2027"}, {"beto.firma", "Firma#2028"}}, mensajes, #12/11/2026#, "-1")
+        Assert.Empty(mensajes)
+        Assert.Equal("CBCO20261211.CAR", filas.Single().tArchivo)
+        Dim datos As New DataSet()
+        datos.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "ServicioRecepcion", "bin", "Debug", "net48", "Datos.xml"))
+        Dim nueva As DataRow = datos.Tables("Recepcion").Select("cEntidad = '1001' AND cArchivo <> '1' AND dFechaCorte LIKE '2026-12-11*'").Single()
+        Assert.Equal("1", nueva("nReproceso"))
+        Assert.Equal("1", nueva("cIdRecepcionAnterior"))
+        Dim f As frmPrincipal = CapturaTests.Principal()
+        Assert.Empty(CapturaTests.EligeFechaYGrupo(f, #12/11/2026#, "-1"))
+        Assert.DoesNotContain("C -> BCO", f.rtxtArchivos.Text)
     End Sub
 
     <Fact>
