@@ -241,7 +241,7 @@ Public Class clsComparacion
 
         Try
             Dim fs As New System.IO.FileStream(fileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            ReDim bytesRead(CInt(fs.Length))
+            ReDim bytesRead(CInt(fs.Length) - 1)
             fs.Read(bytesRead, 0, CInt(fs.Length))
             fs.Close()
             Return bytesRead
