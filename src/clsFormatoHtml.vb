@@ -188,7 +188,13 @@ Public Class clsFormatoHtml
 
         tFormatoInicio = tFormatoInicio & t3Tab & "<td " & tFondo & " valign = ""middle"" colspan=""" & TotalColumnas & """><b>"
 
-        tTablaFila = tTablaFila & t2Tab & "<tr>" & ControlChars.Lf & tFormatoInicio & Valor & "</b></td>" & ControlChars.Lf & t2Tab & "</tr>"
+        If tTablaFila <> "" Then
+            tTablaFila &= t2Tab & "</tr>"
+        End If
+
+        ' The group row stays open like any other row; the next TablaFila or TablaFIN closes it.
+        tTablaFila = tTablaFila & t2Tab & "<tr>" & ControlChars.Lf & tFormatoInicio & Valor & "</b></td>" & ControlChars.Lf
+        Fila = -1
 
     End Sub
 
@@ -228,7 +234,13 @@ Public Class clsFormatoHtml
 
         Next
 
-        tTablaFila = tTablaFila & t2Tab & "<tr>" & ControlChars.Lf & tSumatoria & ControlChars.Lf & t2Tab & "</tr>"
+        If tTablaFila <> "" Then
+            tTablaFila &= t2Tab & "</tr>"
+        End If
+
+        ' The sum row stays open like any other row; the next TablaFila or TablaFIN closes it.
+        tTablaFila = tTablaFila & t2Tab & "<tr>" & ControlChars.Lf & tSumatoria & ControlChars.Lf
+        Fila = -1
 
     End Sub
 
