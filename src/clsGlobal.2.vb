@@ -29,6 +29,8 @@ Partial Public Class clsGlobal
         grupo.nd = 0
         grupo.nc = 0
         Dim b As Integer
+        Dim tLocaleDecimal As String = Nothing
+        Dim tLocaleMiles As String = Nothing
 
         Try
             Dim dtTabla As DataTable
@@ -48,7 +50,7 @@ Partial Public Class clsGlobal
             ' The enclosing string is placed on both sides of the separator. For example, a double
             ' quote and ";" give a three-character string: quote, semicolon, quote. Both parts are
             ' trimmed first, so surrounding spaces in the stored values are ignored.
-            strSeparadorEscapado = strCampoEscapado.Trim() + tSeparador.Trim() + strCampoEscapado.Trim()
+            strSeparadorEscapado = If(strCampoEscapado, String.Empty).Trim() + tSeparador.Trim() + If(strCampoEscapado, String.Empty).Trim()
 
             Dim dtDetalle As DataTable
 
@@ -57,9 +59,6 @@ Partial Public Class clsGlobal
             ' bSW starts True and is set to False by every error row written below. Its final
             ' value goes to the Bandera column of each error row and to bBandera at the end.
             bSW = True
-
-            Dim tLocaleDecimal As String
-            Dim tLocaleMiles As String
 
             ' The buffer holds 100 spaces, but only 99 are offered to the call. The returned text
             ' ends at the first null character the call writes.
@@ -289,10 +288,10 @@ Partial Public Class clsGlobal
 
                                     nContador += 1
                                     ' The summary row is added right after the 50th detailed row,
-                                    ' whether or not more failures follow. Exit For then stops
+                                    ' only when more failures follow. Exit For then stops
                                     ' this check. With 50 failures the table holds 50 detailed
-                                    ' rows plus the summary; with 200 it holds the same 51 rows.
-                                    If nContador > 50 Then
+                                    ' rows; with 200 it holds 50 detailed rows plus the summary.
+                                    If nContador > 50 And queryColumnasDiferentes.Count > 50 Then
 
                                         r = dtTablaError.NewRow()
 
@@ -389,7 +388,7 @@ Partial Public Class clsGlobal
                                         dtTablaError.AcceptChanges()
 
                                         nContador += 1
-                                        If nContador > 50 Then
+                                        If nContador > 50 And queryEntreComillas.Count > 50 Then
 
                                             r0 = dtTablaError.NewRow()
 
@@ -502,7 +501,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And queryEstaVacio1.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -610,7 +609,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And q8.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -710,7 +709,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And q13.Count > 50 Then
 
 
                                                 r = dtTablaError.NewRow()
@@ -802,7 +801,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And q10.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -894,7 +893,7 @@ Partial Public Class clsGlobal
                                                 dtTablaError.AcceptChanges()
 
                                                 nContador += 1
-                                                If nContador > 50 Then
+                                                If nContador > 50 And q15.Count > 50 Then
 
                                                     r = dtTablaError.NewRow()
 
@@ -944,17 +943,18 @@ Partial Public Class clsGlobal
                                         Dim q17 = (From rEnt In q16 Where dh(rEnt) Select di(rEnt)).ToList()
 
                                         If q17.Any = True Then
-                                            nContador = 1
+                                            nContador = 0
                                             For Each d1 In q17
 
                                                 gblErrorFormato = False
                                                 bSW = False
 
                                                 ' Here the counter is raised before the limit test,
-                                                ' not after the row is added. The 50th failing value
-                                                ' therefore produces the summary row instead of its
-                                                ' own row. This check records at most 49 detailed
-                                                ' rows plus the summary.
+                                                ' not after the row is added. It starts at 0, so
+                                                ' failing values 1 to 50 each get their own row and
+                                                ' the 51st produces the summary row instead. This
+                                                ' check records at most 50 detailed rows plus the
+                                                ' summary.
                                                 nContador += 1
                                                 Dim r As DataRow = dtTablaError.NewRow()
 
@@ -1099,7 +1099,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And q19.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -1223,7 +1223,7 @@ Partial Public Class clsGlobal
                                     dtTablaError.AcceptChanges()
 
                                     nContador += 1
-                                    If nContador > 50 Then
+                                    If nContador > 50 And query3.Count > 50 Then
 
                                         r = dtTablaError.NewRow()
 
@@ -1308,7 +1308,7 @@ Partial Public Class clsGlobal
                                         dtTablaError.AcceptChanges()
 
                                         nContador += 1
-                                        If nContador > 50 Then
+                                        If nContador > 50 And query5.Count > 50 Then
 
                                             r0 = dtTablaError.NewRow()
 
@@ -1407,7 +1407,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And query17.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -1498,7 +1498,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And query6.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -1589,7 +1589,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And query6.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -1673,7 +1673,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And query8.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -1759,7 +1759,7 @@ Partial Public Class clsGlobal
                                                 dtTablaError.AcceptChanges()
 
                                                 nContador += 1
-                                                If nContador > 50 Then
+                                                If nContador > 50 And query17.Count > 50 Then
 
                                                     r = dtTablaError.NewRow()
 
@@ -1854,7 +1854,7 @@ Partial Public Class clsGlobal
 
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And query19.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -2085,7 +2085,7 @@ Partial Public Class clsGlobal
                                 dtTablaError.AcceptChanges()
 
                                 nContador += 1
-                                If nContador > 50 Then
+                                If nContador > 50 And query3.Count > 50 Then
 
                                     r = dtTablaError.NewRow()
 
@@ -2170,7 +2170,7 @@ Partial Public Class clsGlobal
                                     dtTablaError.AcceptChanges()
 
                                     nContador += 1
-                                    If nContador > 50 Then
+                                    If nContador > 50 And query5.Count > 50 Then
 
                                         r0 = dtTablaError.NewRow()
 
@@ -2266,7 +2266,7 @@ Partial Public Class clsGlobal
                                         dtTablaError.AcceptChanges()
 
                                         nContador += 1
-                                        If nContador > 50 Then
+                                        If nContador > 50 And query17.Count > 50 Then
 
                                             r = dtTablaError.NewRow()
 
@@ -2357,7 +2357,7 @@ Partial Public Class clsGlobal
                                         dtTablaError.AcceptChanges()
 
                                         nContador += 1
-                                        If nContador > 50 Then
+                                        If nContador > 50 And query6.Count > 50 Then
 
                                             r = dtTablaError.NewRow()
 
@@ -2448,7 +2448,7 @@ Partial Public Class clsGlobal
                                         dtTablaError.AcceptChanges()
 
                                         nContador += 1
-                                        If nContador > 50 Then
+                                        If nContador > 50 And query6.Count > 50 Then
 
                                             r = dtTablaError.NewRow()
 
@@ -2531,7 +2531,7 @@ Partial Public Class clsGlobal
                                         dtTablaError.AcceptChanges()
 
                                         nContador += 1
-                                        If nContador > 50 Then
+                                        If nContador > 50 And query8.Count > 50 Then
 
                                             r = dtTablaError.NewRow()
 
@@ -2617,7 +2617,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And query17.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -2706,7 +2706,7 @@ Partial Public Class clsGlobal
                                             dtTablaError.AcceptChanges()
 
                                             nContador += 1
-                                            If nContador > 50 Then
+                                            If nContador > 50 And query17.Count > 50 Then
 
                                                 r = dtTablaError.NewRow()
 
@@ -2800,7 +2800,7 @@ Partial Public Class clsGlobal
                                         dtTablaError.AcceptChanges()
 
                                         nContador += 1
-                                        If nContador > 50 Then
+                                        If nContador > 50 And query19.Count > 50 Then
 
                                             r = dtTablaError.NewRow()
 
@@ -2857,6 +2857,8 @@ Partial Public Class clsGlobal
             End If
 
         Catch ex As Exception
+            If tLocaleDecimal IsNot Nothing Then SetLocaleInfo(1024, 14, tLocaleDecimal)
+            If tLocaleMiles IsNot Nothing Then SetLocaleInfo(1024, 22, tLocaleMiles)
             ' Any exception ends the whole check. Its message is kept in pDescripcionError, and
             ' the caller receives Nothing instead of a table. Error rows already added to
             ' dtTablaError are not removed.

@@ -103,6 +103,14 @@ Public Class CapturaTests
     End Sub
 
     <Fact>
+    Public Sub ProcesarResumeLosErroresSoloPasadosLosCincuenta()
+        Dim f As frmPrincipal = Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf & String.Concat(Enumerable.Repeat("BCO|14/12/2026|1|CON" & vbCrLf, 50)))
+        Dim errores As List(Of String) = f.gvListaError.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("DescripcionError").Value)).ToList()
+        Assert.Equal(50, errores.Where(Function(e) e.Contains("EL NUMERO DE COLUMNAS")).Count())
+        Assert.DoesNotContain(errores, Function(e) e.Contains("MAS DE '50'"))
+    End Sub
+
+    <Fact>
     Public Sub ProcesarRechazaUnValorAjenoALaTablaDeReferencia()
         Dim f As frmPrincipal = Procesa("BCO|14/12/2026|9|CON|1500.50" & vbCrLf)
         Assert.Equal(1, f.gvListaError.Rows.Count)
