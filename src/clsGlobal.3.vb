@@ -85,7 +85,7 @@ Partial Public Class clsGlobal
         dtCampos = GetDataTable(strSQL)
         ' Only the first distinct value is used, so the layout is expected to use one enclosing
         ' character for all its fields.
-        Dim v1 As String = dtCampos(0)("tCampoEncerradoEntre").ToString.Trim
+        Dim v1 As String = dtCampos.Rows(0)("tCampoEncerradoEntre").ToString.Trim
         Return v1
     End Function
 
@@ -121,6 +121,8 @@ Partial Public Class clsGlobal
         Catch ex As Exception
             pDescripcionError = ex.Message
         End Try
+        SetLocaleInfo(1024, 14, tDecimalSepara)
+        SetLocaleInfo(1024, 22, tMilesSepara)
         ' An empty string means the insert succeeded. Otherwise this is the exception message.
         Return pDescripcionError
     End Function
@@ -147,6 +149,8 @@ Partial Public Class clsGlobal
         Catch ex As Exception
             pDescripcionError = ex.Message
         End Try
+        SetLocaleInfo(1024, 14, tDecimalSepara)
+        SetLocaleInfo(1024, 22, tMilesSepara)
         Return dt
     End Function
 
@@ -279,9 +283,9 @@ Partial Public Class clsGlobal
     End Function
 
     Public Function GetASCII(ByVal strNombreCampo As String, ByVal strRutaArchivoCargar As String, ByVal strNombreArchivoOrigen As String, ByVal strNombreArchivo As String) As DataTable
+        Dim tDecimalSepara As String = ""
+        Dim tMilesSepara As String = ""
         Try
-            Dim tDecimalSepara As String = ""
-            Dim tMilesSepara As String = ""
             Dim bSWASCII As Boolean = False
             bSWASCII = True
             Dim cadenalocal As String = New String(" "c, 100)
@@ -298,6 +302,8 @@ Partial Public Class clsGlobal
                 ' The table is named after the target file, not the source file that was read.
                 GetASCII.TableName = strNombreArchivo
                 GetASCII.Dispose()
+                SetLocaleInfo(1024, 14, tDecimalSepara)
+                SetLocaleInfo(1024, 22, tMilesSepara)
             Else
                 SetLocaleInfo(1024, 14, tDecimalSepara)
                 SetLocaleInfo(1024, 22, tMilesSepara)
@@ -305,6 +311,8 @@ Partial Public Class clsGlobal
             End If
         Catch ex As Exception
             pDescripcionError = ex.Message
+            SetLocaleInfo(1024, 14, tDecimalSepara)
+            SetLocaleInfo(1024, 22, tMilesSepara)
             Return Nothing
         End Try
     End Function
