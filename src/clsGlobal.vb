@@ -65,11 +65,12 @@ Partial Public Class clsGlobal
         col = New DataColumn("Mensaje", GetType(String))
         Tabla.Columns.Add(col)
 
+        Dim oledbcn As OleDbConnection = Nothing
         Try
             ' The validation query must return exactly one column, which goes into Error.Error,
             ' and must be a bare SELECT that can be nested as a subquery.
             sqlConsulta = "INSERT INTO Error (Error) SELECT * FROM (" & sqlConsulta & ")"
-            Dim oledbcn As OleDbConnection = New OleDbConnection(strCadenaConexion)
+            oledbcn = New OleDbConnection(strCadenaConexion)
             oledbcn.Open()
 
             Dim objCommand As OleDbCommand = New OleDbCommand(sqlConsulta, oledbcn)
@@ -81,7 +82,7 @@ Partial Public Class clsGlobal
 
             ' Load reads on through the reader itself, so the loop body runs at most once; if no
             ' rows come back, Tabla stays empty.
-            While odr.Read() 'Recorre los datos
+            While odr.HasRows 'Recorre los datos
                 Tabla.Load(odr)
                 Exit While
             End While
@@ -99,6 +100,7 @@ Partial Public Class clsGlobal
             oledbcn.Close()
             Return Tabla
         Catch ex As Exception
+            If oledbcn IsNot Nothing Then oledbcn.Dispose()
             pDescripcionError = ex.Message
             ' By now sqlConsulta holds the wrapping INSERT, so the message shows that full
             ' statement.
