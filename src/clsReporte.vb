@@ -463,6 +463,8 @@ Public Class clsReporte
                                                 End If
                                                 objFormatoHtml.TablaFila(intValor, strValor, "", False, False, strAlinear, False, 0)
                                             Catch ex As Exception
+                                                MsgBox("Error en el Formato de la Celda. " & ex.Message)
+                                                Return False
                                             End Try
                                         End If
                                     Next
@@ -610,7 +612,7 @@ Public Class clsReporte
     Private Function ReemplazaCampoFecha(ByVal sqlConsulta As String, ByVal dFechaReporte As Date) As String
         Dim strFechaCorte As String : Dim strFecha As String
 
-        strFechaCorte = dFechaReporte.ToString("yyyyMMdd")
+        strFechaCorte = dFechaReporte.ToString("yyyy-MM-dd")
         strFecha = sqlConsulta.Replace("@Fecha", "#" & strFechaCorte & "#")
         Return strFecha
 
@@ -810,7 +812,7 @@ Public Class clsReporte
             If rwCentral Is Nothing Then
                 SaldoBalance = 0
             Else
-                If rwBalance.Monto < 0 Then
+                If rwBalance IsNot Nothing AndAlso rwBalance.Monto < 0 Then
                     SaldoBalance = rwCentral.Monto * -1
                 Else
                     SaldoBalance = rwCentral.Monto
@@ -836,9 +838,9 @@ Public Class clsReporte
 
 
                 If rwCentral Is Nothing Then
-                    SaldoBalance = 0
+                    ' Sin cuenta relacionada, el saldo de referencia queda sin reducir.
                 Else
-                    If rwBalance.Monto < 0 Then
+                    If rwBalance IsNot Nothing AndAlso rwBalance.Monto < 0 Then
                         SaldoBalance = SaldoBalance - rwCentral.Monto * -1
                     Else
                         SaldoBalance = SaldoBalance - rwCentral.Monto
@@ -857,9 +859,9 @@ Public Class clsReporte
 
 
                 If rwCentral Is Nothing Then
-                    SaldoBalance = 0
+                    ' Sin cuenta relacionada, el saldo de referencia queda sin reducir.
                 Else
-                    If rwBalance.Monto < 0 Then
+                    If rwBalance IsNot Nothing AndAlso rwBalance.Monto < 0 Then
                         SaldoBalance = SaldoBalance - rwCentral.Monto * -1
                     Else
                         SaldoBalance = SaldoBalance - rwCentral.Monto
@@ -868,7 +870,7 @@ Public Class clsReporte
             End If
 
             'Verificar las Cuentas Pasivo Exigible y Sustraer los Nombres CentPCMd y CentPCM
-            If Cuenta.Substring(1, 1) = "2" And Cuenta.Substring(2, 1) = "5" And Cuenta.Substring(3, 1) = "1" And Cuenta.Substring(5, 2) = "00" And Cuenta.Substring(8, 1) = "0" Then
+            If Cuenta.Substring(1, 1) = "2" AndAlso Cuenta.Substring(2, 1) = "5" AndAlso Cuenta.Substring(3, 1) = "1" AndAlso Cuenta.Substring(5, 2) = "00" AndAlso Cuenta.Substring(8, 1) = "0" Then
                 Cuenta = rwParametroCuadre("Cuenta").ToString.Substring(1, 2) & "102" & rwParametroCuadre("Cuenta").ToString.Substring(7, 2)
                 rwCentral = (From Datos In lListBalance _
                              Where Datos.Cuenta.Substring(1, 8) = Cuenta _
@@ -881,9 +883,9 @@ Public Class clsReporte
 
 
                 If rwCentral Is Nothing Then
-                    SaldoBalance = 0
+                    ' Sin cuenta relacionada, el saldo de referencia queda sin reducir.
                 Else
-                    If rwBalance.Monto < 0 Then
+                    If rwBalance IsNot Nothing AndAlso rwBalance.Monto < 0 Then
                         SaldoBalance = SaldoBalance - rwCentral.Monto * -1
                     Else
                         SaldoBalance = SaldoBalance - rwCentral.Monto
@@ -892,7 +894,7 @@ Public Class clsReporte
             End If
 
             'Verificar las Cuentas de control CCN y Sustraer el Nombre CentPCC 
-            If Cuenta.Substring(1, 1) = "8" And Cuenta.Substring(2, 1) = "6" And Cuenta.Substring(3, 1) = "5" And Cuenta.Substring(5, 2) = "00" And Cuenta.Substring(8, 1) = "0" Then
+            If Cuenta.Substring(1, 1) = "8" AndAlso Cuenta.Substring(2, 1) = "6" AndAlso Cuenta.Substring(3, 1) = "5" AndAlso Cuenta.Substring(5, 2) = "00" AndAlso Cuenta.Substring(8, 1) = "0" Then
                 Cuenta = rwParametroCuadre("Cuenta").ToString.Substring(1, 2) & "507" & rwParametroCuadre("Cuenta").ToString.Substring(7, 2)
                 rwCentral = (From Datos In lListBalance _
                              Where Datos.Cuenta.Substring(1, 8) = Cuenta _
@@ -905,9 +907,9 @@ Public Class clsReporte
 
 
                 If rwCentral Is Nothing Then
-                    SaldoBalance = 0
+                    ' Sin cuenta relacionada, el saldo de referencia queda sin reducir.
                 Else
-                    If rwBalance.Monto < 0 Then
+                    If rwBalance IsNot Nothing AndAlso rwBalance.Monto < 0 Then
                         SaldoBalance = SaldoBalance - rwCentral.Monto * -1
                     Else
                         SaldoBalance = SaldoBalance - rwCentral.Monto
@@ -925,9 +927,9 @@ Public Class clsReporte
             ' Cuenta is restored to the parameter account after the adjustments above changed it.
             Cuenta = rwParametroCuadre("Cuenta").ToString.Trim
 
-            ' For accounts whose characters 1 to 3 are 822, a zero ledger balance gives a zero
+            ' For accounts whose characters 1 to 3 are 822 or 873, a zero ledger balance gives a zero
             ' difference whatever the reference balance is.
-            If Cuenta.Substring(1, 3) = "822" Or Cuenta.Substring(1, 1) = "873" Then
+            If Cuenta.Substring(1, 3) = "822" Or Cuenta.Substring(1, 3) = "873" Then
                 If Math.Abs(SaldoCentral) <> 0 Then
                     rwResultado.MDiferencia = SaldoCentral - SaldoBalance
                 Else
@@ -940,6 +942,21 @@ Public Class clsReporte
             lParametrosCuentasCuadre.Add(rwResultado)
         Next
 
+        Return ConvierteCuadreDataTable(lParametrosCuentasCuadre)
+    End Function
+
+    Private Function ConvierteCuadreDataTable(ByVal lCuadre As List(Of CuadreCuentaContableEntidad)) As DataTable
+        Dim dtCuadre As New DataTable("Cuadre")
+        dtCuadre.Columns.Add("CodEnvio", GetType(String))
+        dtCuadre.Columns.Add("FechaCorte", GetType(Date))
+        dtCuadre.Columns.Add("Cuenta", GetType(String))
+        dtCuadre.Columns.Add("MCentral", GetType(Decimal))
+        dtCuadre.Columns.Add("MBalance", GetType(Decimal))
+        dtCuadre.Columns.Add("MDiferencia", GetType(Decimal))
+        For Each rwCuadre As CuadreCuentaContableEntidad In lCuadre
+            dtCuadre.Rows.Add(rwCuadre.CodEnvio, rwCuadre.FechaCorte, rwCuadre.Cuenta, rwCuadre.MCentral, rwCuadre.MBalance, rwCuadre.MDiferencia)
+        Next
+        Return dtCuadre
     End Function
 
     Public Function CuadrePorDepartamento(ByVal CodigoEnvio As String, ByVal dFechaCorte As Date, ByVal TipoCambioCompra As Double) As DataTable
