@@ -43,23 +43,27 @@ Public Class clsSeguridad
                 strNombreArchivoEntrada = strCarpetaDirectorio & "\" & strNombreArchivoEntrada
                 ' Se lee el archivo que se va a comprimir
                 fsEntrada = File.OpenRead(strNombreArchivoEntrada)
+                Dim entradaZip As ZipEntry
+                Try
 
-                'Creamos un array de bytes con el tamaño del archivo
-                buffer = New Byte(Convert.ToInt32(fsEntrada.Length - 1)) {}
+                    'Creamos un array de bytes con el tamaño del archivo
+                    buffer = New Byte(Convert.ToInt32(fsEntrada.Length - 1)) {}
 
-                ' The buffer holds the whole file: New Byte(n - 1) has n elements, an empty file
-                ' gives an empty array, and files of 2 GiB or more throw in Convert.ToInt32.
-                fsEntrada.Read(buffer, 0, buffer.Length)
-                'Creamos una nueva entrada o elemento sobre el archivo comprimido
-                Dim entradaZip As ZipEntry = New ZipEntry(strNombreArchivoEntrada)
-                fiNombreArchivo = New FileInfo(strNombreArchivoEntrada)
-                longitud = fsEntrada.Length
+                    ' The buffer holds the whole file: New Byte(n - 1) has n elements, an empty file
+                    ' gives an empty array, and files of 2 GiB or more throw in Convert.ToInt32.
+                    fsEntrada.Read(buffer, 0, buffer.Length)
+                    'Creamos una nueva entrada o elemento sobre el archivo comprimido
+                    entradaZip = New ZipEntry(Path.GetFileName(strNombreArchivoEntrada))
+                    fiNombreArchivo = New FileInfo(strNombreArchivoEntrada)
+                    longitud = fsEntrada.Length
 
-                ' Date, Size and Crc are set before PutNextEntry so the entry header can carry
-                ' them.
-                entradaZip.DateTime = fiNombreArchivo.LastWriteTime
-                entradaZip.Size = fsEntrada.Length
-                fsEntrada.Close()
+                    ' Date, Size and Crc are set before PutNextEntry so the entry header can carry
+                    ' them.
+                    entradaZip.DateTime = fiNombreArchivo.LastWriteTime
+                    entradaZip.Size = fsEntrada.Length
+                Finally
+                    fsEntrada.Close()
+                End Try
 
                 ' One Crc32 instance is shared by all entries, so it must be reset for each file
                 ' or the checksums would accumulate.
@@ -162,6 +166,7 @@ Public Class clsSeguridad
                     If entrada Is Nothing Then
                         Exit While
                     End If
+                    If entrada.IsDirectory Then Continue While
                     ' GetFileName drops folders inside the archive, so every entry lands directly
                     ' in strNombreDirectorio. An entry with a repeated name overwrites the earlier
                     ' one.
@@ -178,15 +183,18 @@ Public Class clsSeguridad
 
                     ' New Byte(2048) yields 2049 bytes.
                     datBuffer = New Byte(2048) {}
-                    While (True)
-                        intTamanio = strmInputStream.Read(datBuffer, 0, datBuffer.Length)
-                        If intTamanio > 0 Then
-                            streams.Write(datBuffer, 0, intTamanio)
-                        Else
-                            Exit While
-                        End If
-                    End While
-                    streams.Close()
+                    Try
+                        While (True)
+                            intTamanio = strmInputStream.Read(datBuffer, 0, datBuffer.Length)
+                            If intTamanio > 0 Then
+                                streams.Write(datBuffer, 0, intTamanio)
+                            Else
+                                Exit While
+                            End If
+                        End While
+                    Finally
+                        streams.Close()
+                    End Try
                 End While
                 File.Delete(strNombreArchivo)
             End Using

@@ -76,7 +76,7 @@ Public Class EnvioTests
         Assert.Equal("CBCO20261214.CAR", filas.Single().tArchivo)
         Dim nuevo As String = IO.Directory.GetFiles("/home/scip", "BCO-1-20261214-*.zip").Except(enviados).Single()
         Using zip As New ICSharpCode.SharpZipLib.Zip.ZipFile(nuevo)
-            Dim entradas = zip.Cast(Of ICSharpCode.SharpZipLib.Zip.ZipEntry)().ToDictionary(Function(z) IO.Path.GetFileName(z.Name.Replace("\", "/")))
+            Dim entradas = zip.Cast(Of ICSharpCode.SharpZipLib.Zip.ZipEntry)().ToDictionary(Function(z) z.Name)
             Dim nombres = entradas.Keys.ToList()
             Assert.Contains("CBCO20261214.CAR", nombres)
             Assert.Contains(nombres, Function(n) n.StartsWith("SeguridadQUAVIBEX-BCO-"))
