@@ -322,7 +322,7 @@ Public Class clsUsuario
 
         Next
 
-        dsAdministracionUsuario.Tables("Usuario").Rows(intIndice).Delete()
+        If Not bBandera Then dsAdministracionUsuario.Tables("Usuario").Rows(intIndice).Delete()
         dsAdministracionUsuario.Tables("Usuario").AcceptChanges()
 
     End Sub
@@ -842,7 +842,7 @@ Public Class clsUsuario
 
         Dim intContador As Integer
         Dim intDiferencia As Integer = dsAdministracionUsuario.Tables("Firmante").Rows.Count - 1
-        If intDiferencia > 0 Then
+        If intDiferencia >= 0 Then
             For intContador = dsAdministracionUsuario.Tables("Firmante").Rows.Count - 1 To 0 Step -1
                 dsAdministracionUsuario.Tables("Firmante").Rows(intContador).Delete()
                 dsAdministracionUsuario.Tables("Firmante").AcceptChanges()
