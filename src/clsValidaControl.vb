@@ -13,7 +13,7 @@ Public Class clsValidaControl
                 epErrorControl.SetError(TipoControl, strErrorMensaje)
                 isValido = False
             Else
-                epErrorControl.Clear()
+                epErrorControl.SetError(TipoControl, "")
             End If
 
         ElseIf TypeOf TipoControl Is ComboBox Then
@@ -24,7 +24,7 @@ Public Class clsValidaControl
                     epErrorControl.SetError(TipoControl, strErrorMensaje)
                     isValido = False
                 Else
-                    epErrorControl.Clear()
+                    epErrorControl.SetError(TipoControl, "")
 
                 End If
             End If
