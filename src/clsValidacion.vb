@@ -123,14 +123,14 @@ Public Class clsValidacion
         ' such as "(1,2)". The inner query keeps, per file and version, only the highest
         ' periodicity among those asked for. The outer query then returns the groups holding that
         ' file under that periodicity. The match joins periodicity, file and version into one
-        ' string, e.g. 2, 15 and 3 give "2153". File type 5 is left out, only the
+        ' string, e.g. 2, 15 and 3 give "2;15;3". File type 5 is left out, only the
         ' 'dbRecepcionArchivo' origin counts, and cEntidad matches either the entity code or its
         ' cSAFI.
         strSQL = "SELECT DISTINCT TGRP.cGrupo " & _
                      "FROM mctrArchivo AS TARC, mctrArchivoEntidad AS TAEN, mctrArchivoGrupo AS TAGP, mctrGrupo AS TGRP, mctrEntidad AS TENT, mctrMultasOrigenDatos AS TMOD " & _
                      "WHERE  TARC.cVersion = TAEN.cVersion AND TARC.cArchivo = TAEN.cArchivo AND TARC.cVersion = TAGP.cVersion AND TAEN.cEntidad = TENT.cEntidad AND (TENT.cEntidad = " & cEntidad & " OR TENT.cSAFI = " & cEntidad & ") AND TARC.cTipoArchivo <> 5 AND TARC.cVersion = TAGP.cVersion AND TARC.cArchivo = TAGP.cArchivo AND TAGP.cGrupo = TGRP.cGrupo " & _
-                     "AND TARC.cOrigenDatos = TMOD.cOrigenDatos  AND TMOD.tBaseOrigen = 'dbRecepcionArchivo' AND TGRP.cPeriodicidad & TARC.cArchivo & TAEN.cVersion IN " & _
-                          "(SELECT TT.cPeriodicidad & TT.cArchivo & TT.cVersion FROM ( " & _
+                     "AND TARC.cOrigenDatos = TMOD.cOrigenDatos  AND TMOD.tBaseOrigen = 'dbRecepcionArchivo' AND TGRP.cPeriodicidad & ';' & TARC.cArchivo & ';' & TAEN.cVersion IN " & _
+                          "(SELECT TT.cPeriodicidad & ';' & TT.cArchivo & ';' & TT.cVersion FROM ( " & _
                           " Select DISTINCT MAX(TGRP.cPeriodicidad) AS  cPeriodicidad, TARC.cArchivo, TARC.cVersion" & _
                           " FROM mctrArchivo AS TARC, mctrArchivoEntidad AS TAEN, mctrArchivoGrupo AS TAGP , mctrGrupo AS TGRP, mctrEntidad AS TENT, mctrMultasOrigenDatos AS TMOD" & _
                           " WHERE TARC.cVersion = TAEN.cVersion AND TARC.cArchivo = TAEN.cArchivo AND TARC.cVersion = TAGP.cVersion  AND TAEN.cEntidad = TENT.cEntidad AND (TENT.cEntidad = " & cEntidad & " OR TENT.cSAFI = " & cEntidad & ") AND TARC.cTipoArchivo <> 5 AND TGRP.cPeriodicidad IN " & strcPeriodicidad & " AND TARC.cVersion = TAGP.cVersion AND TARC.cArchivo = TAGP.cArchivo AND TAGP.cGrupo = TGRP.cGrupo AND TARC.cOrigenDatos = TMOD.cOrigenDatos AND TMOD.tBaseOrigen = 'dbRecepcionArchivo'  GROUP BY TARC.cArchivo, TARC.cVersion) AS TT)" & _
