@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports System.Globalization
 #Region "dbGlobal 2"
 Public Class dbGlobal
     Private objGlobal As New clsGlobal()
@@ -40,7 +41,7 @@ Public Class dbGlobal
     Public Sub EliminarFecha(ByVal dFHabil As Date)
 
         Dim sSql As String
-        sSql = "DELETE FROM mcvrFechaHabil WHERE fhabil = #" & dFHabil & "#"
+        sSql = "DELETE FROM mcvrFechaHabil WHERE fhabil = #" & dFHabil.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
         Call Me.objGlobal.AddDelUpdRegistro(sSql)
 
     End Sub
@@ -111,7 +112,7 @@ Public Class dbGlobal
 
     Public Sub InsertaTipoCambio(ByVal Fecha As String, ByVal Tipo As Char, ByVal Monto As Double)
         Dim strSql As String = "INSERT INTO TipoCambioDolar(Fecha, Tipo, Monto) " & _
-                               "VALUES(" & Fecha & ", '" & Tipo.ToString.ToUpper & "', " & Monto & ")"
+                               "VALUES(" & Fecha & ", '" & Tipo.ToString.ToUpper & "', " & Monto.ToString(CultureInfo.InvariantCulture) & ")"
 
         Call Me.objGlobal.AddDelUpdRegistro(strSql)
 
@@ -233,7 +234,7 @@ Public Class dbGlobal
         strSql = "SELECT DISTINCT ENT." & tCampoValidaEntidad & " " & _
                  "FROM mctrEntidad AS ENT WHERE ENT.cEntidad = " & cEntidad
         dt = objGlobal.GetDataTable(strSql)
-        Dim strCampoEntidad As String = dt(0).Item(tCampoValidaEntidad).ToString.Trim()
+        Dim strCampoEntidad As String = dt.Rows(0).Item(tCampoValidaEntidad).ToString.Trim()
         ObtieneValorValidaEntidad = strCampoEntidad
         Return ObtieneValorValidaEntidad
 
@@ -262,7 +263,7 @@ Public Class dbGlobal
                 For Each item As DataRow In dtValidaCampo.Rows
                     strCampoValidaEntidad = item("tValidaCampo").ToString().Trim
                     strValorValidaEntidad = String.Empty
-                    strValorValidaEntidad = dtStatic(0).Item(strCampoValidaEntidad).ToString()
+                    strValorValidaEntidad = dtStatic.Rows(0).Item(strCampoValidaEntidad).ToString()
                     strCampoValidaEntidad = item("tNombreCampo").ToString().Trim
                     If strReturn = String.Empty Then
                         If CInt(item("cTipoDato").ToString()) = 2 Then 'si es numerico
@@ -321,7 +322,7 @@ Public Class dbGlobal
         Dim strDescripcionEntidad As String
         strSql = "SELECT DISTINCT tDetalleEntidad FROM mctrEntidad WHERE cEntidad = " & cEntidad
         dt = objGlobal.GetDataTable(strSql)
-        strDescripcionEntidad = dt(0).Item("tDetalleEntidad").ToString.Trim.ToUpper
+        strDescripcionEntidad = dt.Rows(0).Item("tDetalleEntidad").ToString.Trim.ToUpper
         ObtieneDescripcionEntidad = strDescripcionEntidad
         Return ObtieneDescripcionEntidad
     End Function
@@ -477,7 +478,7 @@ Public Class dbGlobal
                                  "cTipoValidacion, tFila, tColumna, tCampoValor, tTipoDato, " & _
                                  "tNombreCampo, tDescripcionError, cIdValidacion, bEsCampo)" & _
                                  "VALUES (" & cVersion & "," & cArchivo & ",'" & EscapaTexto(Entidad) & "',#" & _
-                                 dFechaCorte & "#," & cTipoError & "," & cTipoValidacion & ",'" & _
+                                 dFechaCorte.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#," & cTipoError & "," & cTipoValidacion & ",'" & _
                                  EscapaTexto(tFila) & "','" & EscapaTexto(tColumna) & "','" & EscapaTexto(tCampoValor) & "','" & EscapaTexto(tTipoDato) & "','" & _
                                  EscapaTexto(tDescripcionCampo) & "','" & EscapaTexto(tDescripcionError) & "'," & cIdValidacion & "," & bEsCampo & ")"
 
@@ -488,16 +489,16 @@ Public Class dbGlobal
             Dim sSql As String = "UPDATE mctrError " & _
                                  "SET cTipoError =" & cTipoError & _
                                  ",cTipoValidacion =" & cTipoValidacion & _
-                                 ",tFila =" & tFila & _
-                                 ",tColumna =" & tColumna & _
-                                 ",tCampoValor =" & tCampoValor & _
-                                 ",tTipoDato =" & tTipoDato & _
-                                 ",tDescripcionCampo =" & tDescripcionCampo & _
-                                 ",tDescripcionError =" & tDescripcionError & _
+                                 ",tFila ='" & EscapaTexto(tFila) & "'" & _
+                                 ",tColumna ='" & EscapaTexto(tColumna) & "'" & _
+                                 ",tCampoValor ='" & EscapaTexto(tCampoValor) & "'" & _
+                                 ",tTipoDato ='" & EscapaTexto(tTipoDato) & "'" & _
+                                 ",tDescripcionCampo ='" & EscapaTexto(tDescripcionCampo) & "'" & _
+                                 ",tDescripcionError ='" & EscapaTexto(tDescripcionError) & "'" & _
                                   " WHERE cVersion = " & cVersion & _
                                   " AND cArchivo = " & cArchivo & _
-                                  " AND Entidad =" & Entidad & _
-                                  " AND dFechaCorte =" & dFechaCorte
+                                  " AND Entidad ='" & EscapaTexto(Entidad) & "'" & _
+                                  " AND dFechaCorte =#" & dFechaCorte.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
             Call Me.objGlobal.AddDelUpdRegistro(sSql)
 
         End Sub
@@ -506,8 +507,8 @@ Public Class dbGlobal
             Dim sSql As String = "DELETE FROM mctrError" & _
                                  " WHERE cVersion =" & cVersion & _
                                  " AND cArchivo =" & cArchivo & _
-                                 " AND Entidad =" & Entidad & _
-                                 " AND dFechaCorte =" & dFechaCorte
+                                 " AND Entidad ='" & EscapaTexto(Entidad) & "'" & _
+                                 " AND dFechaCorte =#" & dFechaCorte.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
 
             Call Me.objGlobal.AddDelUpdRegistro(sSql)
 

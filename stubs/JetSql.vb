@@ -1,5 +1,5 @@
 ' Part of the Jet stand-in (see OleDb.vb): turns the Jet SQL that the program writes into SQLite's:
-' DELETE *, #date# literals and dates written as text, & joining (Null as empty), IIF, SWITCH,
+' DELETE *, #date# literals (MM/dd/yyyy HH:mm:ss month first, as Jet reads them) and dates written as text, & joining (Null as empty), IIF, SWITCH,
 ' ISNULL, NZ, MID, LEFT, RIGHT, LCASE, UCASE, LEN, CDBL/CINT/CLNG/CSTR/VAL, YEAR/MONTH/DAY, NOW,
 ' DATE, TOP n, LIKE's * and ?, numbers glued to keywords, and / that divides as floating point.
 Imports System.Globalization
@@ -176,7 +176,7 @@ Namespace Global.System.Data.OleDb
                     Continue While
                 ElseIf k.StartsWith("#") Then
                     Dim d As Date
-                    unidad = If(LeeFecha(k.Trim("#"c), d), FechaSql(d), "'" & k.Trim("#"c) & "'")
+                    unidad = If(Date.TryParseExact(k.Trim("#"c), "MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture, DateTimeStyles.None, d) OrElse LeeFecha(k.Trim("#"c), d), FechaSql(d), "'" & k.Trim("#"c) & "'")
                 ElseIf k.StartsWith("'") Then
                     Dim d As Date
                     Dim texto As String = k.Substring(1, k.Length - 2)
