@@ -140,10 +140,16 @@ Public Class frmCambiarSeguridad
             Else
                 MsgBox("La Nueva Clave y Confirmar Nueva Clave deben ser iguales.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
             End If
-        Catch ex As Exception
-            ' Every exception raised inside the Try, including those from the two service calls,
-            ' ends up here with this connection message.
+        Catch ex As WebException
+            ' The reachability request to the password server failed; it ends up here with this
+            ' connection message.
+            System.Diagnostics.Trace.TraceError(ex.ToString())
             MsgBox("No se puede establecer conexión con el Servidor de Cambio de Contraseñas." & vbCrLf & vbCrLf & "Verifique que su equipo tenga conexión a Internet.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
+        Catch ex As Exception
+            ' Any other exception, including those from the two service calls, is logged and
+            ' shown with its own message.
+            System.Diagnostics.Trace.TraceError(ex.ToString())
+            MsgBox("No se pudo completar el cambio de Clave." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, My.Settings.TituloSistema)
         End Try
 
     End Sub
