@@ -35,6 +35,7 @@ Public Class frmCorreo
         System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidarCertificado
         ' A null or blank address from the service leaves the box empty so the user must type one.
         Dim correo As String = cliente.GetCorreo(gblSiglaEntidad)
+        cliente.Close()
 
         If Not IsNothing(correo) AndAlso correo.Trim <> "" Then
             txtEmail.Text = correo.Trim
