@@ -43,7 +43,9 @@ Public Class frmFecha
             strConsultaEntidad = "SELECT MAX(VFHA.fhabil) AS dFecha FROM mcvrFechaHabil AS VFHA"
             dtDatos = objGlobal.GetDataTable(strConsultaEntidad)
             ' The newest local date is the cutoff. The grid shows only the service dates after it.
-            dFechaMax = dtDatos(0)("dFecha").ToString.Trim
+            If Not IsDBNull(dtDatos(0)("dFecha")) Then
+                dFechaMax = dtDatos(0)("dFecha").ToString.Trim
+            End If
 
             grvFecha.DataSource = cliente.ListaFechaHabil(dFechaMax)
 
@@ -158,6 +160,14 @@ Public Class frmFecha
             ' This runs on success too, so the form always closes after an attempt.
             oConexionOle.Close()
             Me.Close()
+        End Try
+    End Sub
+
+    Private Sub frmFecha_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Try
+            cliente.Close()
+        Catch ex As Exception
+            cliente.Abort()
         End Try
     End Sub
 
