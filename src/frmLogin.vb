@@ -126,6 +126,7 @@ Public Class frmLogin
             objfrmUsuario.Dispose()
             Me.Dispose()
             Me.Close()
+            Exit Sub
         End If
 
         ' Read again because frmUsuario may have rewritten the file.
@@ -145,8 +146,10 @@ Public Class frmLogin
             objfrmEntidad.Tag = "Seleccionar"
             objfrmEntidad.ShowDialog()
             oListaEntidad.Clear()
+            dsAdministracionUsuario = objUsuario.LeeDataSet
             oListaEntidad = objUsuario.VerificaEntidadActiva(dsAdministracionUsuario)
-        Else
+        End If
+        If oListaEntidad.Count > 0 Then
             ' With several active entities, each pass overwrites the globals, so the last entity
             ' in the list wins.
             For Each oEntidad As EntidadEntity In oListaEntidad
@@ -278,12 +281,12 @@ Public Class frmLogin
                         Try
                             Retorno = clienteSeguridad.Autenticacion(txtUsuario.Text.ToString().Trim(), txtContrasenia.Text.ToString().Trim(),
                                                                      CInt(ConfigurationManager.AppSettings("CodSistema").Trim()))
+
+                            gblMail = clienteSeguridad.GetCorreoUsuario(txtUsuario.Text.ToString().Trim(), txtContrasenia.Text.ToString().Trim(),
+                                                                        CInt(ConfigurationManager.AppSettings("CodSistema").Trim()))
                         Catch ex As Exception
 
                         End Try
-
-                        gblMail = clienteSeguridad.GetCorreoUsuario(txtUsuario.Text.ToString().Trim(), txtContrasenia.Text.ToString().Trim(),
-                                                                    CInt(ConfigurationManager.AppSettings("CodSistema").Trim()))
 
                         gblUsuarioAutorizadorEntidad = txtUsuario.Text.Trim()
 
@@ -293,10 +296,18 @@ Public Class frmLogin
                             Usuario = txtUsuario.Text.ToString().Trim().ToLower()
                             Contrasenia = txtContrasenia.Text.ToString().Trim()
 
-                            Me.Hide()
-                            Dim ofrmMenu As New frmMenu(Usuario, Contrasenia, "Operador", gblcEntidad, gblSiglaEntidad, gbltDetalleEntidad, Me)
-                            ofrmMenu.ShowDialog()
-                            If IsDisposed Then End
+                            If bSW Then
+                                UserName = txtUsuario.Text.Trim()
+                                Password = Contrasenia
+
+                                Me.Close()
+                                Me.Dispose()
+                            Else
+                                Me.Hide()
+                                Dim ofrmMenu As New frmMenu(Usuario, Contrasenia, "Operador", gblcEntidad, gblSiglaEntidad, gbltDetalleEntidad, Me)
+                                ofrmMenu.ShowDialog()
+                                If IsDisposed Then End
+                            End If
                         Else
                             MsgBox("El usuario o contraseña del usuario no es válido." & vbCrLf & vbCrLf & "Revise el usuario (Login) o contraseña e intente nuevamente.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
                             txtContrasenia.Text = String.Empty
@@ -420,6 +431,18 @@ Public Class frmLogin
 
         Return bEsValido
     End Function
+
+    Private Sub frmLogin_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Try
+            If clienteSeguridad.State = System.ServiceModel.CommunicationState.Faulted Then
+                clienteSeguridad.Abort()
+            Else
+                clienteSeguridad.Close()
+            End If
+        Catch ex As Exception
+            clienteSeguridad.Abort()
+        End Try
+    End Sub
 
     Private Sub QuitaValidacion()
         lblUsuarioE.Visible = False

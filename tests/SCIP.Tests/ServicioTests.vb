@@ -33,13 +33,17 @@ Public Class ServicioTests
 
     <Fact>
     Public Sub IngresaUnUsuarioDeLaEntidadUnoPorElServicio()
-        UsuariosConEntidad()
-        Dim entidad As New frmEntidad With {.Tag = "Seleccionar"}
-        Abre(entidad)
-        Responde(Sub() Elige(entidad.cboEntidad, 1))
-        Assert.Equal("ASF", New clsUsuario().VerificaEntidadActiva(New clsUsuario().LeeDataSet()).Single().tSiglaEntidad)
+        Dim usuarios As DataSet = UsuariosConEntidad()
+        Dim u As New clsUsuario()
+        u.EliminaEntidad(usuarios)
+        u.ReescribeLeeDataSet(usuarios)
+        ' With no entity chosen, the sign-in asks for one as it loads, and signs in for it.
         Dim login As New frmLogin()
-        Abre(login)
+        Responde(Sub()
+                     login.Show()
+                     Windows.Forms.Application.DoEvents()
+                 End Sub, alVentana:=Sub(f) Elige(CType(f, frmEntidad).cboEntidad, 1), propia:=login)
+        Assert.Equal("ASF", New clsUsuario().VerificaEntidadActiva(New clsUsuario().LeeDataSet()).Single().tSiglaEntidad)
         login.txtUsuario.Text = "supervisor"
         login.txtContrasenia.Text = "Clave#Errada1"
         Assert.StartsWith("El usuario o contraseña del usuario no es válido.", Responde(Sub() login.btAceptar.PerformClick())(0))
