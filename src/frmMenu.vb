@@ -155,13 +155,15 @@ Public Class frmMenu
             RemoveHandler Me.FormClosing, AddressOf frmMenu_FormClosing
             Me.Dispose()
             Me.Close()
-            gblfrmLogin = frmForms
-            gblfrmLogin.Focus()
-            gblfrmLogin.Visible = True
-            gblfrmLogin.Enabled = True
-            gblfrmLogin.txtContrasenia.Select()
-            gblfrmLogin.txtContrasenia.Focus()
-            gblfrmLogin.txtContrasenia.Text = String.Empty
+            If Not IsNothing(frmForms) Then
+                gblfrmLogin = frmForms
+                gblfrmLogin.Focus()
+                gblfrmLogin.Visible = True
+                gblfrmLogin.Enabled = True
+                gblfrmLogin.txtContrasenia.Select()
+                gblfrmLogin.txtContrasenia.Focus()
+                gblfrmLogin.txtContrasenia.Text = String.Empty
+            End If
         End If
     End Sub
 
@@ -201,8 +203,10 @@ Public Class frmMenu
         Me.Dispose()
         Me.Close()
 
-        frmForms.Dispose()
-        frmForms.Close()
+        If Not IsNothing(frmForms) Then
+            frmForms.Dispose()
+            frmForms.Close()
+        End If
     End Sub
 
     Private Sub tsmiSeleccionar_Click(sender As Object, e As EventArgs) Handles tsmiSeleccionar.Click
@@ -249,8 +253,10 @@ Public Class frmMenu
         Me.Dispose()
         Me.Close()
 
-        frmForms.Dispose()
-        frmForms.Close()
+        If Not IsNothing(frmForms) Then
+            frmForms.Dispose()
+            frmForms.Close()
+        End If
     End Sub
 
 End Class
