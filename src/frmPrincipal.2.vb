@@ -155,6 +155,8 @@ Partial Public Class frmPrincipal
                     'Si no selecciono ubicación, no entra al ciclo, por lo tanto sumira 0 regitros.
                     If strRutaDirectorio = String.Empty Then
                         MsgBox("No seleccionó ningún archivo para procesar.", MsgBoxStyle.Exclamation, My.Settings.TituloSistema)
+                        tcSeleccionar.Stop()
+                        lblSeleccionar.Visible = False
                         Exit Sub
                     End If
 
@@ -228,6 +230,8 @@ Partial Public Class frmPrincipal
 
                     ' A Nothing result ends the handler before the grid is bound.
                     If IsNothing(dtListaArchivos) Then
+                        tcSeleccionar.Stop()
+                        lblSeleccionar.Visible = False
                         Exit Sub
                     End If
 
@@ -344,6 +348,8 @@ Partial Public Class frmPrincipal
                             btnAdicionar.Enabled = False
                             btnAdicionar.Visible = False
                             MsgBox("En el directorio seleccionado, no existen archivos para procesar o el grupo de Archivos no esta completo.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
+                            tcSeleccionar.Stop()
+                            lblSeleccionar.Visible = False
                             Exit Sub
                         End If
 
@@ -558,6 +564,8 @@ Partial Public Class frmPrincipal
                     bgpProgreso.RunWorkerAsync(1)
                 Else
 
+                    tcProcesar.Stop()
+                    lblProcesoArchivo.Visible = False
                     Exit Sub
 
                 End If
@@ -573,6 +581,8 @@ Partial Public Class frmPrincipal
         Else
             btnAdicionar.Enabled = False
             btnAdicionar.Visible = False
+            tcProcesar.Stop()
+            lblProcesoArchivo.Visible = False
             MsgBox("En el directorio seleccionado, no existen archivos para procesar.", MsgBoxStyle.Critical, My.Settings.TituloSistema)
             Exit Sub
         End If
