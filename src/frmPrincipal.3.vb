@@ -34,7 +34,7 @@ Partial Public Class frmPrincipal
             strNombreArchivoCopia = fiRutaDirectorioOrigen.Name.ToString()
             ' Only rows of complete groups are copied. A selected file with no matching row in
             ' dtListaArchivos is skipped without any message.
-            rwComienzo = dtListaArchivos.Select("bGrupoCompleto = " & True & " And NombreArchivo = '" & strNombreArchivoCopia & "'")
+            rwComienzo = dtListaArchivos.Select("bGrupoCompleto = " & True & " And NombreArchivo = '" & strNombreArchivoCopia.Replace("'", "''") & "'")
 
             For intIndice = 0 To rwComienzo.Count - 1
                 ' cArchivo and cVersion must hold numeric text. Empty or DBNull values make the
@@ -455,7 +455,7 @@ Partial Public Class frmPrincipal
             ContadorDatoVarios = ContadorDatoVarios & vbNewLine & vbNewLine & "Los archivos de la(s) siguiente(s) entidad(es) no cumple(n) con los requerimientos de formato:"
             ContadorDatoVarios = ContadorDatoVarios & vbNewLine
             intContador = 0
-            For Each item In dbTResultado
+            For Each item In rwCorrecto.Select(Function(r) r("TipoEntidad").ToString().Trim()).Distinct()
                 intContador = intContador + 1
                 ' This uses the same ten-per-line layout as the first list.
                 If intContador = 1 Then
