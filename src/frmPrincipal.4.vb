@@ -87,6 +87,7 @@ Partial Public Class frmPrincipal
             If gblcMercado = 4 Then
                 Dim Vale As New frmMensaje
                 Vale.ShowDialog()
+                Vale.Dispose()
             End If
         End If
 
@@ -192,7 +193,7 @@ Partial Public Class frmPrincipal
                 rtxtArchivos.ForeColor = Color.Red
                 btnAdicionarArchivo.Enabled = False
                 btnAdicionarArchivo.Visible = False
-            ElseIf rtxtArchivos.Text.Trim IsNot String.Empty Then
+            ElseIf rtxtArchivos.Text.Trim <> String.Empty Then
                 rtxtArchivos.Enabled = True
                 rtxtArchivos.Visible = True
                 rtxtArchivos.ForeColor = Color.RoyalBlue
@@ -229,10 +230,10 @@ Partial Public Class frmPrincipal
                 arrPeriodicidad.Add(arrPendientes(Archivo))
             Next
             arrcArchivoUltimo = cliente.ListaArchivoPendienteReproceso(cEntidad, arrPeriodicidad.ToArray, FechaActual, cVersion)
+            dtPeriodicidadArchivoEntidad = CreaDataTableReproceso()
 
             If Not IsNothing(arrcArchivoUltimo) Then
 
-                dtPeriodicidadArchivoEntidad = CreaDataTableReproceso()
                 For Each dato As ServicioRecepcion.mr_spArchivoPendienteReproceso_Result In arrcArchivoUltimo
 
                     Dim nuevoArchivo As DataRow = dtPeriodicidadArchivoEntidad.NewRow
@@ -262,6 +263,7 @@ Partial Public Class frmPrincipal
             Return dtPeriodicidadArchivoEntidad
 
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
             Return Nothing
         End Try
     End Function
@@ -286,10 +288,9 @@ Partial Public Class frmPrincipal
             Next
 
             arrcArchivoUltimo = cliente.ListaArchivoPendienteEnvio(gblcEntidad, arrPeriodicidad.ToArray, dFechaActual, gblcVersion)
+            dtPeriodicidadArchivoEntidad = CreaDataTableReproceso()
 
             If Not IsNothing(arrcArchivoUltimo) Then
-
-                dtPeriodicidadArchivoEntidad = CreaDataTableReproceso()
 
                 For Each dato As ServicioRecepcion.mr_spArchivoPendienteEnvio_Result In arrcArchivoUltimo
 
@@ -322,6 +323,7 @@ Partial Public Class frmPrincipal
             Return dtPeriodicidadArchivoEntidad
 
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
             Return Nothing
         End Try
     End Function
@@ -490,6 +492,10 @@ Partial Public Class frmPrincipal
         Me.pbxFormato.Visible = False
         Me.lblSeleccionar.Visible = True
         Me.lblProcesoArchivo.Visible = True
+
+        If e.Error IsNot Nothing Then
+            System.Windows.Forms.MessageBox.Show(e.Error.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+        End If
     End Sub
 
 #End Region
