@@ -132,8 +132,10 @@ Public Class frmReporteGeneral
                     Dim frmFecha As New frmReporteFecha(False)
                     Call frmFecha.ShowDialog()
                     'fecha cierre encaje
-                    ObtenerValoresEncaje(gblCodigoEnvio, gblFechaReporte, False)
-                    ObtenerMultasEncaje(gblCodigoEnvio, gblFechaReporte)
+                    If gblFechaReporte <> "" Then
+                        ObtenerValoresEncaje(gblCodigoEnvio, gblFechaReporte, False)
+                        ObtenerMultasEncaje(gblCodigoEnvio, gblFechaReporte)
+                    End If
                 End If
 
                 If strMetodos = "ObtenerEncajeDesglose" Then
@@ -141,7 +143,9 @@ Public Class frmReporteGeneral
                     Dim frmFecha As New frmReporteFecha(False)
                     Call frmFecha.ShowDialog()
                     'fecha cierre encaje
-                    ObtenerValoresEncaje(gblCodigoEnvio, gblFechaReporte, False)
+                    If gblFechaReporte <> "" Then
+                        ObtenerValoresEncaje(gblCodigoEnvio, gblFechaReporte, False)
+                    End If
                 End If
 
                 If strMetodos = "ObtenerEncajeLegal" Then
@@ -157,17 +161,19 @@ Public Class frmReporteGeneral
                     gblFechaReporte = ""
                     Dim frmFecha As New frmReporteFecha(True)
                     Call frmFecha.ShowDialog()
-                    ObtenerValoresEncaje(gblCodigoEnvio, gblFechaReporte, True)
+                    If gblFechaReporte <> "" Then
+                        ObtenerValoresEncaje(gblCodigoEnvio, gblFechaReporte, True)
+                    End If
                 End If
             End If
         End If
         If strMetodos = "ObtienePrevisionCiclica" Then
-            dblRatioRpr = ObtenerRpr(gblCodigoEnvio, dFechaCorte)
-            dblRatioRpr2 = ObtenerRpr2(gblCodigoEnvio, dFechaCorte)
-            dblConstituida = ObtieneConsituida(gblCodigoEnvio, dFechaCorte)
-            dblCuentas = ObtieneCuentas(gblCodigoEnvio, dFechaCorte)
-            ObtenerRequeridoTotal(dFechaCorte)
-            ObtienePolitica(gblCodigoEnvio, dFechaCorte)
+            dblRatioRpr = ObtenerRpr(gblCodigoEnvio, dFechaCorte.ToString("yyyy-MM-dd"))
+            dblRatioRpr2 = ObtenerRpr2(gblCodigoEnvio, dFechaCorte.ToString("yyyy-MM-dd"))
+            dblConstituida = ObtieneConsituida(gblCodigoEnvio, dFechaCorte.ToString("yyyy-MM-dd"))
+            dblCuentas = ObtieneCuentas(gblCodigoEnvio, dFechaCorte.ToString("yyyy-MM-dd"))
+            ObtenerRequeridoTotal(dFechaCorte.ToString("yyyy-MM-dd"))
+            ObtienePolitica(gblCodigoEnvio, dFechaCorte.ToString("yyyy-MM-dd"))
             bitPrevisionCiclica = True
             strSQLReporte = strSQLReporte.Replace("@NroMes", dblNroMeses)
         End If
@@ -296,6 +302,9 @@ Public Class frmReporteGeneral
     End Sub
     Private Sub bgwReporteGeneral_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwReporteGeneral.RunWorkerCompleted
         pbxReporteGeneral.Visible = False
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, My.Settings.TituloSistema, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
     End Sub
 
     Private Shared Function TextoSql(ByVal valor As String) As String
@@ -482,25 +491,25 @@ Public Class frmReporteGeneral
                 valoresEncaje(17) = valoresEncaje(15) - reqEncaje60
             End If
             'update
-            consulta = "UPDATE EncajeLegal SET OSE100 = " + CStr(valoresEncaje(0)) + _
-                                            ",OSETitulos = " + CStr(valoresEncaje(1)) + _
-                                            ",OSE = " + CStr(valoresEncaje(2)) + _
-                                            ",RequeridoEfectivo = " + CStr(valoresEncaje(3)) + _
-                                            ",AdicionaDeduceEfectivo = " + CStr(valoresEncaje(4)) + _
-                                            ",RequeridoTotalEfectivo = " + CStr(valoresEncaje(5)) + _
-                                            ",ConstituidoEfectivo = " + CStr(valoresEncaje(11)) + _
-                                            ",RequeridoTitulos = " + CStr(valoresEncaje(6)) + _
-                                            ",AdicionaDeduceTitulos = " + CStr(valoresEncaje(7)) + _
-                                            ",RequeridoTotalTitulos = " + CStr(valoresEncaje(8)) + _
-                                            ",ConstituidoTitulos = " + CStr(valoresEncaje(10)) + _
-                                            ",MontoRequerido = " + CStr(valoresEncaje(5)) + _
-                                            ",MontoConstituido = " + CStr(valoresEncaje(11)) + _
-                                            ",Requerido40 = " + CStr(valoresEncaje(13)) + _
-                                            ",Constituido40 = " + CStr(valoresEncaje(12)) + _
-                                            ",Requerido60 = " + CStr(valoresEncaje(14)) + _
-                                            ",Constituido60 = " + CStr(valoresEncaje(15)) + _
-                                            ",DeficienciaExcedente40 = " + CStr(valoresEncaje(16)) + _
-                                            ",DeficienciaExcedente60 = " + CStr(valoresEncaje(17)) + _
+            consulta = "UPDATE EncajeLegal SET OSE100 = " + valoresEncaje(0).ToString(CultureInfo.InvariantCulture) + _
+                                            ",OSETitulos = " + valoresEncaje(1).ToString(CultureInfo.InvariantCulture) + _
+                                            ",OSE = " + valoresEncaje(2).ToString(CultureInfo.InvariantCulture) + _
+                                            ",RequeridoEfectivo = " + valoresEncaje(3).ToString(CultureInfo.InvariantCulture) + _
+                                            ",AdicionaDeduceEfectivo = " + valoresEncaje(4).ToString(CultureInfo.InvariantCulture) + _
+                                            ",RequeridoTotalEfectivo = " + valoresEncaje(5).ToString(CultureInfo.InvariantCulture) + _
+                                            ",ConstituidoEfectivo = " + valoresEncaje(11).ToString(CultureInfo.InvariantCulture) + _
+                                            ",RequeridoTitulos = " + valoresEncaje(6).ToString(CultureInfo.InvariantCulture) + _
+                                            ",AdicionaDeduceTitulos = " + valoresEncaje(7).ToString(CultureInfo.InvariantCulture) + _
+                                            ",RequeridoTotalTitulos = " + valoresEncaje(8).ToString(CultureInfo.InvariantCulture) + _
+                                            ",ConstituidoTitulos = " + valoresEncaje(10).ToString(CultureInfo.InvariantCulture) + _
+                                            ",MontoRequerido = " + valoresEncaje(5).ToString(CultureInfo.InvariantCulture) + _
+                                            ",MontoConstituido = " + valoresEncaje(11).ToString(CultureInfo.InvariantCulture) + _
+                                            ",Requerido40 = " + valoresEncaje(13).ToString(CultureInfo.InvariantCulture) + _
+                                            ",Constituido40 = " + valoresEncaje(12).ToString(CultureInfo.InvariantCulture) + _
+                                            ",Requerido60 = " + valoresEncaje(14).ToString(CultureInfo.InvariantCulture) + _
+                                            ",Constituido60 = " + valoresEncaje(15).ToString(CultureInfo.InvariantCulture) + _
+                                            ",DeficienciaExcedente40 = " + valoresEncaje(16).ToString(CultureInfo.InvariantCulture) + _
+                                            ",DeficienciaExcedente60 = " + valoresEncaje(17).ToString(CultureInfo.InvariantCulture) + _
                                         " WHERE Moneda=" & j & " AND Fecha= #" & dFechaCorte2.ToString("yyyy-MM-dd") + "#"
 
             objdbGlobal.ActualizaRegistroEncaje(consulta)
@@ -643,7 +652,7 @@ Public Class frmReporteGeneral
 
             arreglo(9) = requeridoTotalTitulos + arreglo(7)
             'updates incremento en UFV y lo adicionado al ME del requerido en titulos
-            consulta = "UPDATE EncajeLegal SET AdicionaDeduceTitulos = " + CStr(arreglo(8)) + ", RequeridoTotalTitulos = " + CStr(arreglo(9)) + " WHERE Moneda=2 AND Fecha= #" & fecha.ToString("yyyy-MM-dd") & "#"
+            consulta = "UPDATE EncajeLegal SET AdicionaDeduceTitulos = " + arreglo(8).ToString(CultureInfo.InvariantCulture) + ", RequeridoTotalTitulos = " + arreglo(9).ToString(CultureInfo.InvariantCulture) + " WHERE Moneda=2 AND Fecha= #" & fecha.ToString("yyyy-MM-dd") & "#"
             objdbGlobal.ActualizaRegistroEncaje(consulta)
         Else
             MessageBox.Show("No existen registros para el periodo bisemanal.", My.Settings.TituloSistema, MessageBoxButtons.OK, MessageBoxIcon.Stop)
