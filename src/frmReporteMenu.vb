@@ -178,6 +178,11 @@ Public Class frmReporteMenu
                 TRuleID = New DataTable("Archivo")
                 TRuleID = objGlobal.GetDataTable(strSQL)
 
+                If IsNothing(TRuleID) OrElse TRuleID.Rows.Count = 0 Then
+                    MessageBox.Show("No existen registros para el reporte.", My.Settings.TituloSistema, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
+
                 ' The table and field names come from the metadata row and go into the SQL as they
                 ' are. MAX gives the latest cut-off date.
                 strSQL = "SELECT MAX(" & TRuleID(0).Item("tNombreCampo").ToString & ") AS FechaCorte " & _
