@@ -46,13 +46,15 @@ End Sub
     End Sub
 
     ''' <summary>
-    ''' Returns False when the report type fails validation; the message is shown through
-    ''' epReporteTabla.
+    ''' Returns False when the report type fails validation (the message is shown through
+    ''' epReporteTabla) or when no table is selected.
     ''' </summary>
     Private Function ValidaControl() As Boolean
         Dim bandera As Boolean = True
 
         If Not objValidaControl.ValidaControl(cboTipoReporte, epReporteTabla, "Debe seleccionar una opción.") Then
+            bandera = False
+        ElseIf cboTablaReporte.SelectedValue Is Nothing Then
             bandera = False
         End If
 
