@@ -465,7 +465,7 @@ Public Class frmValidacion
             strDia = dFechaCorte.ToString("dd") - d
 
             SqlCondicion = String.Empty
-            SqlCondicion = SqlCondicion + dtFormatoFecha.Rows(0).Item("tFormatoFecha").ToString + " = '" + strAno + "/" + strMaes + "/" + strDia + "'"
+            SqlCondicion = SqlCondicion + dtFormatoFecha.Rows(0).Item("tNombreCampo").ToString + " = '" + strAno + "/" + strMaes + "/" + strDia + "'"
         End If
 
         ' The replaced span runs from the first "¿" through the first "?" inclusive, so that "?"
@@ -624,6 +624,9 @@ Public Class frmValidacion
     ''' </summary>
     Private Sub bgwValidacion_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwValidacion.RunWorkerCompleted
         pbxValidacion.Visible = False
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
     End Sub
 
     ''' <summary>
