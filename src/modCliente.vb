@@ -94,7 +94,7 @@ Module modCliente
         ' Both a missing file and any read failure return Nothing, so callers must check for it.
         If Not System.IO.File.Exists(fileName) Then Return Nothing
 
-        Dim fs As System.IO.FileStream
+        Dim fs As System.IO.FileStream = Nothing
         Dim buffer() As Byte
 
         Try
@@ -113,6 +113,7 @@ Module modCliente
             Return buffer
         Catch ex As System.Exception
             'manejamos los errores o excepciones aquí
+            If fs IsNot Nothing Then fs.Close()
             Return Nothing
         End Try
 
