@@ -226,4 +226,12 @@ Public Class frmCambiarSeguridad
 
     End Sub
 
+    Private Sub frmCambiarSeguridad_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        Try
+            clienteSeguridad.Close()
+        Catch ex As Exception
+            clienteSeguridad.Abort()
+        End Try
+    End Sub
+
 End Class

@@ -225,4 +225,13 @@ Public Class frmEntidad
         Return errors = SslPolicyErrors.None
 
     End Function
+
+    Private Sub frmEntidad_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        Try
+            cliente.Close()
+        Catch ex As Exception
+            cliente.Abort()
+        End Try
+    End Sub
+
 End Class

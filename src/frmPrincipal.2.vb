@@ -624,4 +624,12 @@ Partial Public Class frmPrincipal
     End Function
 
 
+    Private Sub frmPrincipal_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        Try
+            cliente.Close()
+        Catch ex As Exception
+            cliente.Abort()
+        End Try
+    End Sub
+
 End Class

@@ -552,4 +552,12 @@ Public Class frmReporte
         frmDetalleProceso.ShowDialog()
     End Sub
 
+    Private Sub frmReporte_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        Try
+            cliente.Close()
+        Catch ex As Exception
+            cliente.Abort()
+        End Try
+    End Sub
+
 End Class

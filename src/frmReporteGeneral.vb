@@ -963,4 +963,13 @@ Public Class frmReporteGeneral
         End Try
 
     End Sub
+
+    Private Sub frmReporteGeneral_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        Try
+            servicio.Close()
+        Catch ex As Exception
+            servicio.Abort()
+        End Try
+    End Sub
+
 End Class

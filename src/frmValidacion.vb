@@ -638,4 +638,13 @@ Public Class frmValidacion
                                                          gblSiglaEntidad, strcTipoEntidad, dFechaCorte, intcGrupo, dtListaValidacionReporte, gbltDetalleEntidad)
         reporteValidacion.ShowDialog()
     End Sub
+
+    Private Sub frmValidacion_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        Try
+            cliente.Close()
+        Catch ex As Exception
+            cliente.Abort()
+        End Try
+    End Sub
+
 End Class
