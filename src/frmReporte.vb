@@ -531,8 +531,9 @@ Public Class frmReporte
     End Sub
 
     Private Sub bgwEnvio_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwEnvio.RunWorkerCompleted
-        ' Runs whether DoWork finished or threw. e.Error is not examined.
+        ' Runs whether DoWork finished or threw; an exception is shown to the user.
         pbxEnvio.Visible = False
+        If e.Error IsNot Nothing Then MsgBox(e.Error.Message, MsgBoxStyle.Critical, My.Settings.TituloSistema)
     End Sub
 
     Public Delegate Sub InvocaDelegado(ByVal ListaDetalleEnvio As List(Of EntidadDetalleProceso))
