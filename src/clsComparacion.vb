@@ -239,14 +239,16 @@ Public Class clsComparacion
         Dim bytesRead() As Byte
         If Not System.IO.File.Exists(fileName) Then Return Nothing
 
+        Dim fs As System.IO.FileStream = Nothing
         Try
-            Dim fs As New System.IO.FileStream(fileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            fs = New System.IO.FileStream(fileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             ReDim bytesRead(CInt(fs.Length) - 1)
             fs.Read(bytesRead, 0, CInt(fs.Length))
             fs.Close()
             Return bytesRead
 
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
             Return Nothing
         End Try
 

@@ -2165,14 +2165,16 @@ Public Class clsGestionArchivo
         If Not IO.File.Exists(fileName) Then
             Return Nothing
         End If
+        Dim fs As FileStream = Nothing
         Try
             Dim fileBytes() As Byte
-            Dim fs As New FileStream(fileName, FileMode.Open, FileAccess.Read)
-            ReDim fileBytes(Convert.ToInt32(fs.Length))
+            fs = New FileStream(fileName, FileMode.Open, FileAccess.Read)
+            ReDim fileBytes(Convert.ToInt32(fs.Length) - 1)
             fs.Read(fileBytes, 0, Convert.ToInt32(fs.Length))
             fs.Close()
             Return fileBytes
         Catch ex As System.Exception
+            If fs IsNot Nothing Then fs.Close()
             Return Nothing
         End Try
     End Function

@@ -493,14 +493,16 @@ Public Class frmReporte
         If System.IO.File.Exists(fileName) = False Then
             Return Nothing
         End If
+        Dim br As System.IO.FileStream = Nothing
         Try
-            Dim br As New System.IO.FileStream(fileName, IO.FileMode.Open, IO.FileAccess.Read)
+            br = New System.IO.FileStream(fileName, IO.FileMode.Open, IO.FileAccess.Read)
 
             Dim bytes As Byte() = New Byte(Convert.ToInt32(br.Length) - 1) {}
             br.Read(bytes, 0, Convert.ToInt32(br.Length))
             br.Close()
             Return bytes
         Catch ex As Exception
+            If br IsNot Nothing Then br.Close()
             Return Nothing
         End Try
     End Function

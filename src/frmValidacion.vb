@@ -517,13 +517,15 @@ Public Class frmValidacion
         '******************************************************************************
         If Not System.IO.File.Exists(fileName) Then Return Nothing
         Dim result As Byte()
+        Dim f As IO.FileStream = Nothing
         Try
-            Dim f As IO.FileStream = New IO.FileStream(fileName, IO.FileMode.Open, IO.FileAccess.Read)
+            f = New IO.FileStream(fileName, IO.FileMode.Open, IO.FileAccess.Read)
             result = New Byte(Convert.ToInt32(f.Length) - 1) {}
             f.Read(result, 0, Convert.ToInt32(f.Length))
             f.Close()
             Return result
         Catch exc As Exception
+            If f IsNot Nothing Then f.Close()
             Return Nothing
         End Try
     End Function
