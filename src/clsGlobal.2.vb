@@ -15,19 +15,19 @@ Partial Public Class clsGlobal
     ''' unknown column name raises an error.
     ''' </summary>
     Public Function GetMiTabla(ByVal dtTablaError As DataTable, ByVal strNombreCampo As String, ByVal strRutaArchivoCargar As String, ByVal strNombreArchivoOrigen As String, ByVal cVersion As Integer, ByVal cArchivo As Integer, ByVal tSeparador As String, ByVal dFecha As String, ByVal tSiglaEntidad As String, ByVal strNombreArchivo As String, ByVal cCodigoEntidad As String, ByVal cEntidad As Integer, ByVal cTipoEntidad As String, ByVal CodigoEnvio As String, ByVal nCampos As Integer, ByVal tNombreCampoGeneral As String, ByVal dtFormatoArchivo As DataTable, ByVal bBandera As Boolean, ByVal IncrementaFila As Integer) As DataTable
-        Dim grupo As New n
-        ' grupo.ne is quoted in the column-count messages as the number of columns each row must
-        ' have. It comes straight from nCampos, so a wrong nCampos makes every row fail that
-        ' check.
-        grupo.ne = nCampos
+        Dim grupo As New RangoDeFilas
+        ' grupo.NumeroColumnas is quoted in the column-count messages as the number of columns
+        ' each row must have. It comes straight from nCampos, so a wrong nCampos makes every row
+        ' fail that check.
+        grupo.NumeroColumnas = nCampos
         Dim m As DataTable
         Dim NumTotal As Integer = 0
         Dim v As Integer = 0
         Dim ar As Integer = 0
-        ' nd and nc start at 0. The batch loop sets them to 1 and 50000 for the first batch and
-        ' moves both up by 50000 for each later batch.
-        grupo.nd = 0
-        grupo.nc = 0
+        ' FilaDesde and FilaHasta start at 0. The batch loop sets them to 1 and 50000 for the
+        ' first batch and moves both up by 50000 for each later batch.
+        grupo.FilaDesde = 0
+        grupo.FilaHasta = 0
         Dim b As Integer
         Dim tLocaleDecimal As String = Nothing
         Dim tLocaleMiles As String = Nothing
@@ -150,19 +150,19 @@ Partial Public Class clsGlobal
 
                     ' The first batch receives Nothing here. Each later batch is built from the
                     ' object of the batch before it.
-                    Dim bf As n.p = Nothing
+                    Dim lote As RangoDeFilas.Lote = Nothing
 
                     For b = 1 To v
 
-                        bf = New n.p(bf)
-                        bf.nh = grupo
+                        lote = New RangoDeFilas.Lote(lote)
+                        lote.Rango = grupo
 
                         ' The first batch always runs, whatever gblErrorFormato holds on entry.
                         If bInicio = True Then
                             bInicio = False
                             ' First batch: the values 1 and 50000.
-                            grupo.nd = 1
-                            grupo.nc = 50000
+                            grupo.FilaDesde = 1
+                            grupo.FilaHasta = 50000
                         Else
                             ' Batches after the first go on only while gblErrorFormato is True.
                             ' Every error row written below sets it to False, and nothing in this
@@ -175,8 +175,8 @@ Partial Public Class clsGlobal
                                 ' Each later batch starts one past the previous end and spans
                                 ' 50000 more. The second batch gets 50001 and 100000, the third
                                 ' 100001 and 150000.
-                                grupo.nd = grupo.nc + 1
-                                grupo.nc += 50000
+                                grupo.FilaDesde = grupo.FilaHasta + 1
+                                grupo.FilaHasta += 50000
                             Else
                                 Return m
                             End If
@@ -185,14 +185,14 @@ Partial Public Class clsGlobal
 
                         ' ToList runs the query once. Every check of this batch then works on the
                         ' resulting list instead of reading dtTabla again.
-                        Dim query As List(Of DatosASCII) = (From d In dtTabla Where bf.ni(d) Select cr(d)).ToList()
+                        Dim query As List(Of DatosASCII) = (From d In dtTabla Where lote.EstaEnRango(d) Select DatosDeFila(d)).ToList()
 
                         ' The separator global is set before query11 and the checks below are
                         ' built. In this path it holds the separator alone, without the quote
                         ' characters.
                         gbltSeparador = tSeparador
 
-                        bf.ng = 0
+                        lote.PiezasConComillas = 0
                         ' In Visual Basic a Nothing string compares equal to String.Empty. So
                         ' either test alone rejects both Nothing and "". Because And evaluates
                         ' both operands, no error is raised when strCampoEscapado is Nothing.
@@ -202,28 +202,28 @@ Partial Public Class clsGlobal
 
                             ' With nCampos = 5 this gives 5 * 2 + 1 = 11. Without an enclosing
                             ' string it stays 0.
-                            bf.ng = grupo.ne * 2 + 1
+                            lote.PiezasConComillas = grupo.NumeroColumnas * 2 + 1
                         Else
                             gblbEstaEntreComillas = False
                             gbltEstaEntreComillas = String.Empty
-                            bf.ng = 0
+                            lote.PiezasConComillas = 0
                         End If
 
 
                         If dtTabla.Rows.Count > 0 Then
 
-                            Dim dfGroup As New n.p.q
-                            dfGroup.nl = bf
-                            dfGroup.nk = grupo
+                            Dim chequeo As New RangoDeFilas.Lote.ChequeoDeColumna
+                            chequeo.LoteActual = lote
+                            chequeo.Rango = grupo
 
                             ' query11 is built once per batch, and every later query of this batch
                             ' reads from it. Changing its element type affects all the checks
                             ' below.
-                            Dim query11 As List(Of resultadoColumnas) = (From cp In query Select cs(cp)).ToList()
+                            Dim query11 As List(Of resultadoColumnas) = (From cp In query Select ColumnasDeLinea(cp)).ToList()
 
                             ' Every result here becomes one column-count error row. Its Fila comes
                             ' from q0.fila and its column count from q0.separadores.
-                            Dim queryColumnasDiferentes As List(Of resultadoColumnas) = (From p In query11 Where dfGroup.nm(p) Select ct(p)).ToList()
+                            Dim queryColumnasDiferentes As List(Of resultadoColumnas) = (From p In query11 Where chequeo.ColumnasDistintas(p) Select p).ToList()
 
                             If queryColumnasDiferentes.Any = True Then
 
@@ -263,7 +263,7 @@ Partial Public Class clsGlobal
                                     r("Fila") = (q0.fila).ToString()
                                     r("Columna") = String.Empty
                                     r("DescripcionCampo") = ""
-                                    r("DescripcionError") = "EN LA FILA: " + (q0.fila).ToString() + ", EL NUMERO DE COLUMNAS DEBE SER IGUAL A : " + grupo.ne.ToString() + ".  EXISTE(N) " + (q0.separadores).ToString + " COLUMNA(S)."
+                                    r("DescripcionError") = "EN LA FILA: " + (q0.fila).ToString() + ", EL NUMERO DE COLUMNAS DEBE SER IGUAL A : " + grupo.NumeroColumnas.ToString() + ".  EXISTE(N) " + (q0.separadores).ToString + " COLUMNA(S)."
                                     r("Bandera") = bSW
                                     r("Advertencia") = "CORRIJA EL ERROR EN EL ARCHIVO."
                                     r("Tipo") = 1
@@ -344,7 +344,7 @@ Partial Public Class clsGlobal
                             If gblbEstaEntreComillas = True Then
                                 ' Every result here is reported as a row with a missing or extra
                                 ' quote, using the fixed message below.
-                                Dim queryEntreComillas As List(Of resultadoColumnas) = (From p In query11 Where dfGroup.nn(p) Select cu(p)).ToList()
+                                Dim queryEntreComillas As List(Of resultadoColumnas) = (From p In query11 Where chequeo.ComillasDistintas(p) Select p).ToList()
 
                                 If queryEntreComillas.Any = True Then
                                     ' The counter restarts, so quote errors get their own 50-row
@@ -434,7 +434,7 @@ Partial Public Class clsGlobal
 
 
                             ' se verifica si cumple el formato
-                            dfGroup.nj = 0
+                            chequeo.Columna = 0
                             ' The layout rows are processed in the order dtFormatoArchivo holds
                             ' them. For each column, the empty check runs first, then the checks
                             ' for its declared type.
@@ -443,7 +443,7 @@ Partial Public Class clsGlobal
                                 ' nOrden is 1-based, as shown in the Columna field of the error
                                 ' rows. The value passed on is one less: column 1 gives 0 and
                                 ' column 3 gives 2. CShort means nOrden must stay below 32769.
-                                dfGroup.nj = CShort(CInt(d("nOrden")) - 1)
+                                chequeo.Columna = CShort(CInt(d("nOrden")) - 1)
 
                                 ' Columns that allow empty values skip this check entirely. Their
                                 ' empty fields can still fail the type checks below.
@@ -451,8 +451,8 @@ Partial Public Class clsGlobal
 
                                     ' Two steps: the first query builds one result per row for
                                     ' this column, and the second keeps only those that fail.
-                                    Dim queryEstaVacio As List(Of resultadoCampoVacio) = (From q3 In query11 Where dfGroup.no(q3) Select dfGroup.np(q3)).ToList()
-                                    Dim queryEstaVacio1 As List(Of resultadoCampoVacio) = (From p In queryEstaVacio Where cv(p) Select cw(p)).ToList()
+                                    Dim queryEstaVacio As List(Of resultadoCampoVacio) = (From q3 In query11 Where chequeo.TieneColumna(q3) Select chequeo.CampoVacio(q3)).ToList()
+                                    Dim queryEstaVacio1 As List(Of resultadoCampoVacio) = (From p In queryEstaVacio Where Not p.EsValida Select p).ToList()
 
                                     If queryEstaVacio1.Any = True Then
                                         ' A fresh count for this column's empty check. Another
@@ -562,9 +562,9 @@ Partial Public Class clsGlobal
                                     ' As with the empty check, the first query builds results for
                                     ' this column and the second keeps those outside the length
                                     ' rules.
-                                    Dim q7 = (From q6 In query11 Where dfGroup.nq(q6) Select dfGroup.nr(q6)).ToList()
+                                    Dim q7 = (From q6 In query11 Where chequeo.TieneColumna(q6) Select chequeo.MinMax(q6)).ToList()
 
-                                    Dim q8 = (From rMinMax In q7 Where cx(rMinMax) Select cy(rMinMax)).ToList()
+                                    Dim q8 = (From rMinMax In q7 Where Not rMinMax.EsValida Select rMinMax).ToList()
                                     If q8.Any = True Then
                                         nContador = 1
                                         For Each d1 In q8
@@ -664,9 +664,9 @@ Partial Public Class clsGlobal
 
                                     ' The numeric check runs first. Its failures are reported with
                                     ' the fixed message below.
-                                    Dim q12 = (From q11 In query11 Where dfGroup.nt(q11) Select dfGroup.nu(q11)).ToList()
+                                    Dim q12 = (From q11 In query11 Where chequeo.TieneColumna(q11) Select chequeo.Numero(q11)).ToList()
 
-                                    Dim q13 = (From rNum In q12 Where cz(rNum) Select da(rNum)).ToList()
+                                    Dim q13 = (From rNum In q12 Where Not rNum.EsValida Select rNum).ToList()
                                     If q13.Any = True Then
                                         nContador = 1
                                         For Each d1 In q13
@@ -756,8 +756,8 @@ Partial Public Class clsGlobal
                                     ' The range check uses the same nLongitudMin and nLongitudMax
                                     ' fields as the Text length check. Its messages come from each
                                     ' result.
-                                    Dim q9 As List(Of resultadoMinMax) = (From q6 In query11 Where dfGroup.nv(q6) Select dfGroup.nw(q6)).ToList()
-                                    Dim q10 = (From rMinMax In q9 Where db(rMinMax) Select dc(rMinMax)).ToList()
+                                    Dim q9 As List(Of resultadoMinMax) = (From q6 In query11 Where chequeo.TieneColumna(q6) Select chequeo.MinMax(q6)).ToList()
+                                    Dim q10 = (From rMinMax In q9 Where Not rMinMax.EsValida Select rMinMax).ToList()
 
                                     If q10.Any = True Then
                                         nContador = 1
@@ -848,8 +848,8 @@ Partial Public Class clsGlobal
                                     If gblCantidadDecimal > 0 Then
                                         ' Builds the decimal-places results for this column, then
                                         ' keeps only the failing ones.
-                                        Dim q14 = (From q6 In query11 Where dfGroup.nx(q6) Select dfGroup.ny(q6)).ToList()
-                                        Dim q15 = (From rDec In q14 Where dd(rDec) Select df(rDec)).ToList()
+                                        Dim q14 = (From q6 In query11 Where chequeo.TieneColumna(q6) Select chequeo.PuntoDecimal(q6)).ToList()
+                                        Dim q15 = (From rDec In q14 Where Not rDec.EsValida Select rDec).ToList()
 
                                         If q15.Any = True Then
                                             nContador = 1
@@ -939,8 +939,8 @@ Partial Public Class clsGlobal
                                     Else
                                         ' Reached only when nCantidadDecimales is 0 or less, so
                                         ' values in this column must be whole numbers.
-                                        Dim q16 = (From q6 In query11 Where dfGroup.nz(q6) Select dfGroup.oa(q6)).ToList()
-                                        Dim q17 = (From rEnt In q16 Where dh(rEnt) Select di(rEnt)).ToList()
+                                        Dim q16 = (From q6 In query11 Where chequeo.TieneColumna(q6) Select chequeo.NumeroEntero(q6)).ToList()
+                                        Dim q17 = (From rEnt In q16 Where Not rEnt.EsValida Select rEnt).ToList()
 
                                         If q17.Any = True Then
                                             nContador = 0
@@ -1050,8 +1050,8 @@ Partial Public Class clsGlobal
                                     ' As in the other checks, the first query builds results for
                                     ' this column and the second keeps those that do not match the
                                     ' date format.
-                                    Dim q18 As List(Of resultadoFechas) = (From q6 In query11 Where dfGroup.ob(q6) Select dfGroup.oc(q6)).ToList()
-                                    Dim q19 = (From rFec In q18 Where dj(rFec) Select dk(rFec)).ToList()
+                                    Dim q18 As List(Of resultadoFechas) = (From q6 In query11 Where chequeo.TieneColumna(q6) Select chequeo.Fecha(q6)).ToList()
+                                    Dim q19 = (From rFec In q18 Where Not rFec.EsValida Select rFec).ToList()
 
                                     ' Count > 0 has the same effect as Any used in the other
                                     ' checks.
@@ -1152,11 +1152,11 @@ Partial Public Class clsGlobal
                     ' Covers the rows after the last full batch. For 120000 rows, the values
                     ' become 100001 and 120000.
                     If (ar > 0) Then
-                        grupo.nd = grupo.nc + 1
-                        grupo.nc = NumTotal
+                        grupo.FilaDesde = grupo.FilaHasta + 1
+                        grupo.FilaHasta = NumTotal
 
                         ' The final pass filters with grupo directly rather than a batch object.
-                        Dim query4 As List(Of DatosASCII) = (From d In dtTabla Where grupo.nf(d) Select dl(d)).ToList()
+                        Dim query4 As List(Of DatosASCII) = (From d In dtTabla Where grupo.EstaEnRango(d) Select DatosDeFila(d)).ToList()
 
                         gbltSeparador = tSeparador
                         ' The quote flags are set again for this pass, with the same
@@ -1173,14 +1173,14 @@ Partial Public Class clsGlobal
                         ' This pass runs only when the final rows exist. Its checks mirror those
                         ' of each batch, with its own counters.
                         If dtTabla.Rows.Count > 0 Then
-                            Dim lGroup0 As New n.r
-                            lGroup0.oe = grupo
+                            Dim chequeo As New RangoDeFilas.ChequeoDeColumnaSinLote
+                            chequeo.Rango = grupo
                             ' Built once for the final pass. Every check below reads from this
                             ' list.
-                            Dim query2 As List(Of resultadoColumnas) = (From p3 In query4 Select dm(p3)).ToList()
+                            Dim query2 As List(Of resultadoColumnas) = (From p3 In query4 Select ColumnasDeLinea(p3)).ToList()
                             ' Rows listed here get the column-count message, with the expected
-                            ' count from grupo.ne.
-                            Dim query3 As List(Of resultadoColumnas) = (From p In query2 Where lGroup0.[of](p) Select dn(p)).ToList()
+                            ' count from grupo.NumeroColumnas.
+                            Dim query3 As List(Of resultadoColumnas) = (From p In query2 Where chequeo.ColumnasDistintas(p) Select p).ToList()
 
                             If query3.Any = True Then
                                 nContador = 1
@@ -1207,7 +1207,7 @@ Partial Public Class clsGlobal
                                     r("Fila") = (q0.fila).ToString()
                                     r("Columna") = String.Empty
                                     r("DescripcionCampo") = ""
-                                    r("DescripcionError") = "EN LA FILA: " + (q0.fila).ToString() + ", EL NUMERO DE COLUMNAS DEBE SER IGUAL A : " + grupo.ne.ToString() + ".  EXISTE(N) " + (q0.separadores).ToString + " COLUMNA(S)."
+                                    r("DescripcionError") = "EN LA FILA: " + (q0.fila).ToString() + ", EL NUMERO DE COLUMNAS DEBE SER IGUAL A : " + grupo.NumeroColumnas.ToString() + ".  EXISTE(N) " + (q0.separadores).ToString + " COLUMNA(S)."
                                     r("Bandera") = bSW
                                     r("Advertencia") = "CORRIJA EL ERROR EN EL ARCHIVO."
                                     r("Tipo") = 1
@@ -1267,7 +1267,7 @@ Partial Public Class clsGlobal
                             ' Quote errors are checked only when an enclosing string is set for
                             ' this file type.
                             If gblbEstaEntreComillas = True Then
-                                Dim query5 As List(Of resultadoColumnas) = (From p In query2 Where lGroup0.og(p) Select dp(p)).ToList()
+                                Dim query5 As List(Of resultadoColumnas) = (From p In query2 Where chequeo.ComillasDistintas(p) Select p).ToList()
                                 If query5.Any = True Then
                                     nContador = 1
                                     For Each q1 In query5
@@ -1352,11 +1352,11 @@ Partial Public Class clsGlobal
 
                             ' The loop sets this value per column before building that column's
                             ' queries.
-                            lGroup0.od = 0
+                            chequeo.Columna = 0
                             For Each d As DataRow In dtFormatoArchivo.Rows()
 
                                 ' Same conversion as in the batches: nOrden 1 gives 0.
-                                lGroup0.od = CShort(CInt(d("nOrden")) - 1)
+                                chequeo.Columna = CShort(CInt(d("nOrden")) - 1)
                                 ' gblPermiteVacio is set before any of this column's queries are
                                 ' built.
                                 gblPermiteVacio = d("bPermiteVacio")
@@ -1365,8 +1365,8 @@ Partial Public Class clsGlobal
                                 ' empty fields.
                                 If (d("bPermiteVacio") = False) Then
 
-                                    Dim query16 As List(Of resultadoCampoVacio) = (From q3 In query2 Where lGroup0.oh(q3) Select lGroup0.oi(q3)).ToList()
-                                    Dim query17 As List(Of resultadoCampoVacio) = (From p In query16 Where dq(p) Select dr(p)).ToList()
+                                    Dim query16 As List(Of resultadoCampoVacio) = (From q3 In query2 Where chequeo.TieneColumna(q3) Select chequeo.CampoVacio(q3)).ToList()
+                                    Dim query17 As List(Of resultadoCampoVacio) = (From p In query16 Where Not p.EsValida Select p).ToList()
 
                                     If query17.Any = True Then
                                         nContador = 1
@@ -1456,8 +1456,8 @@ Partial Public Class clsGlobal
                                     gblValorMinimo = d("nLongitudMin")
                                     gblValorMaximo = d("nLongitudMax")
 
-                                    Dim query5 As List(Of resultadoMinMax) = (From q6 In query2 Where lGroup0.oj(q6) Select lGroup0.ok(q6)).ToList()
-                                    Dim query6 As List(Of resultadoMinMax) = (From rMinMax In query5 Where ds(rMinMax) Select dt(rMinMax)).ToList()
+                                    Dim query5 As List(Of resultadoMinMax) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.MinMax(q6)).ToList()
+                                    Dim query6 As List(Of resultadoMinMax) = (From rMinMax In query5 Where Not rMinMax.EsValida Select rMinMax).ToList()
 
                                     If query6.Any = True Then
                                         nContador = 1
@@ -1547,9 +1547,9 @@ Partial Public Class clsGlobal
                                     gblValorMaximo = d("nLongitudMax")
                                     gblCantidadDecimal = d("nCantidadDecimales").ToString()
 
-                                    Dim query5 As List(Of resultadoNumeros) = (From q6 In query2 Where lGroup0.ol(q6) Select lGroup0.om(q6)).ToList()
+                                    Dim query5 As List(Of resultadoNumeros) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.Numero(q6)).ToList()
 
-                                    Dim query6 As List(Of resultadoNumeros) = (From rNum In query5 Where du(rNum) Select dv(rNum)).ToList()
+                                    Dim query6 As List(Of resultadoNumeros) = (From rNum In query5 Where Not rNum.EsValida Select rNum).ToList()
                                     If query6.Any = True Then
                                         nContador = 1
                                         For Each d1 In query6
@@ -1631,8 +1631,8 @@ Partial Public Class clsGlobal
                                     End If
 
                                     ' Range failures are reported with each result's own message.
-                                    Dim query7 As List(Of resultadoMinMax) = (From q6 In query2 Where lGroup0.oo(q6) Select lGroup0.op(q6)).ToList()
-                                    Dim query8 As List(Of resultadoMinMax) = (From rMinMax In query7 Where dw(rMinMax) Select dx(rMinMax)).ToList()
+                                    Dim query7 As List(Of resultadoMinMax) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.MinMax(q6)).ToList()
+                                    Dim query8 As List(Of resultadoMinMax) = (From rMinMax In query7 Where Not rMinMax.EsValida Select rMinMax).ToList()
 
                                     If query8.Any = True Then
                                         nContador = 1
@@ -1717,8 +1717,8 @@ Partial Public Class clsGlobal
                                     ' Decimal places are checked only when the layout allows more
                                     ' than 0 decimals.
                                     If gblCantidadDecimal > 0 Then
-                                        Dim query16 As List(Of resultadoPuntoDecimal) = (From q6 In query2 Where lGroup0.oq(q6) Select lGroup0.os(q6)).ToList()
-                                        Dim query17 As List(Of resultadoPuntoDecimal) = (From rDec In query16 Where dy(rDec) Select dz(rDec)).ToList()
+                                        Dim query16 As List(Of resultadoPuntoDecimal) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.PuntoDecimal(q6)).ToList()
+                                        Dim query17 As List(Of resultadoPuntoDecimal) = (From rDec In query16 Where Not rDec.EsValida Select rDec).ToList()
 
                                         If query17.Any = True Then
                                             nContador = 1
@@ -1809,9 +1809,9 @@ Partial Public Class clsGlobal
 
                                     ' Builds one result per row for this column, then keeps only
                                     ' those failing the date format.
-                                    Dim query18 As List(Of resultadoFechas) = (From q6 In query2 Where lGroup0.ot(q6) Select lGroup0.ou(q6)).ToList()
+                                    Dim query18 As List(Of resultadoFechas) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.Fecha(q6)).ToList()
 
-                                    Dim query19 As List(Of resultadoFechas) = (From rFec In query18 Where ea(rFec) Select eb(rFec)).ToList()
+                                    Dim query19 As List(Of resultadoFechas) = (From rFec In query18 Where Not rFec.EsValida Select rFec).ToList()
 
                                     If query19.Any = True Then
                                         nContador = 1
@@ -1908,7 +1908,7 @@ Partial Public Class clsGlobal
                 Else
                     ' Files of 50000 rows or fewer are read in one query over all rows. The batch
                     ' values in grupo stay at 0.
-                    Dim query4 As List(Of DatosASCII) = (From d In dtTabla Select ec(d)).ToList()
+                    Dim query4 As List(Of DatosASCII) = (From d In dtTabla Select DatosDeFila(d)).ToList()
 
                     ' The separator global starts as the plain separator. It gains the quote
                     ' characters only when an enclosing string is set.
@@ -1932,8 +1932,8 @@ Partial Public Class clsGlobal
                     If (gblbEstaEntreComillas = True) Then
                         ' The first query builds one result per row; the second keeps rows missing
                         ' the quote at the start or end.
-                        Dim query5 As List(Of resultadoEmpiezaTerminaCon) = (From rEtc In query4 Select ed(rEtc)).ToList()
-                        Dim query6 As List(Of resultadoEmpiezaTerminaCon) = (From rEtc In query5 Where ef(rEtc) Select eh(rEtc)).ToList()
+                        Dim query5 As List(Of resultadoEmpiezaTerminaCon) = (From rEtc In query4 Select InicioYFinDeLinea(rEtc)).ToList()
+                        Dim query6 As List(Of resultadoEmpiezaTerminaCon) = (From rEtc In query5 Where Not (rEtc.EmpiezaCon AndAlso rEtc.TerminaCon) Select rEtc).ToList()
 
                         ' d0 counts detailed rows for this check only. It replaces nContador here.
                         Dim d0 As Integer = 1
@@ -2035,14 +2035,14 @@ Partial Public Class clsGlobal
                     If dtTabla.Rows.Count > 0 Then
                         ' The single-pass branch uses its own object and query set, fed from
                         ' grupo.
-                        Dim lGroup0 As New n.s
-                        lGroup0.ow = grupo
+                        Dim chequeo As New RangoDeFilas.ChequeoDeColumnaSinLote
+                        chequeo.Rango = grupo
                         ' Built once. Every check below reads from this list rather than from
                         ' dtTabla.
-                        Dim query2 As List(Of resultadoColumnas) = (From p3 In query4 Select ei(p3)).ToList()
+                        Dim query2 As List(Of resultadoColumnas) = (From p3 In query4 Select ColumnasDeLinea(p3)).ToList()
                         ' Rows listed here get the column-count message, with the expected count
-                        ' from grupo.ne.
-                        Dim query3 As List(Of resultadoColumnas) = (From p In query2 Where lGroup0.ox(p) Select ej(p)).ToList()
+                        ' from grupo.NumeroColumnas.
+                        Dim query3 As List(Of resultadoColumnas) = (From p In query2 Where chequeo.ColumnasDistintas(p) Select p).ToList()
 
                         If query3.Any = True Then
                             nContador = 1
@@ -2069,7 +2069,7 @@ Partial Public Class clsGlobal
                                 r("Fila") = (q0.fila).ToString()
                                 r("Columna") = String.Empty
                                 r("DescripcionCampo") = ""
-                                r("DescripcionError") = "EN LA FILA: " + (q0.fila).ToString() + ", EL NUMERO DE COLUMNAS DEBE SER IGUAL A : " + grupo.ne.ToString() + ".  EXISTE(N) " + (q0.separadores).ToString + " COLUMNA(S)."
+                                r("DescripcionError") = "EN LA FILA: " + (q0.fila).ToString() + ", EL NUMERO DE COLUMNAS DEBE SER IGUAL A : " + grupo.NumeroColumnas.ToString() + ".  EXISTE(N) " + (q0.separadores).ToString + " COLUMNA(S)."
                                 r("Bandera") = bSW
                                 r("Advertencia") = "CORRIJA EL ERROR EN EL ARCHIVO."
                                 r("Tipo") = 1
@@ -2129,7 +2129,7 @@ Partial Public Class clsGlobal
                         ' Quote errors are checked only when an enclosing string is set for this
                         ' file type.
                         If gblbEstaEntreComillas = True Then
-                            Dim query5 As List(Of resultadoColumnas) = (From p In query2 Where lGroup0.oy(p) Select ek(p)).ToList()
+                            Dim query5 As List(Of resultadoColumnas) = (From p In query2 Where chequeo.ComillasDistintas(p) Select p).ToList()
                             If query5.Any = True Then
                                 nContador = 1
                                 For Each q1 In query5
@@ -2214,18 +2214,18 @@ Partial Public Class clsGlobal
 
                         ' Each layout row sets this value to its own column before its queries are
                         ' built.
-                        lGroup0.ov = 0
+                        chequeo.Columna = 0
                         For Each d As DataRow In dtFormatoArchivo.Rows()
 
                             ' nOrden 1 gives 0, nOrden 4 gives 3.
-                            lGroup0.ov = CShort(CInt(d("nOrden")) - 1)
+                            chequeo.Columna = CShort(CInt(d("nOrden")) - 1)
                             gblPermiteVacio = d("bPermiteVacio")
 
                             ' Columns that allow empty values skip straight to their type checks.
                             If (d("bPermiteVacio") = False) Then
 
-                                Dim query16 As List(Of resultadoCampoVacio) = (From q3 In query2 Where lGroup0.oz(q3) Select lGroup0.pa(q3)).ToList()
-                                Dim query17 As List(Of resultadoCampoVacio) = (From p In query16 Where el(p) Select em(p)).ToList()
+                                Dim query16 As List(Of resultadoCampoVacio) = (From q3 In query2 Where chequeo.TieneColumna(q3) Select chequeo.CampoVacio(q3)).ToList()
+                                Dim query17 As List(Of resultadoCampoVacio) = (From p In query16 Where Not p.EsValida Select p).ToList()
 
                                 If query17.Any = True Then
                                     nContador = 1
@@ -2315,8 +2315,8 @@ Partial Public Class clsGlobal
                                 gblValorMinimo = d("nLongitudMin").ToString().Trim()
                                 gblValorMaximo = d("nLongitudMax").ToString().Trim()
 
-                                Dim query5 As List(Of resultadoMinMax) = (From q6 In query2 Where lGroup0.pb(q6) Select lGroup0.pc(q6)).ToList()
-                                Dim query6 As List(Of resultadoMinMax) = (From rMinMax In query5 Where en(rMinMax) Select eo(rMinMax)).ToList()
+                                Dim query5 As List(Of resultadoMinMax) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.MinMax(q6)).ToList()
+                                Dim query6 As List(Of resultadoMinMax) = (From rMinMax In query5 Where Not rMinMax.EsValida Select rMinMax).ToList()
 
                                 If query6.Any = True Then
                                     nContador = 1
@@ -2406,9 +2406,9 @@ Partial Public Class clsGlobal
                                 gblValorMaximo = d("nLongitudMax").ToString().Trim()
                                 gblCantidadDecimal = d("nCantidadDecimales").ToString().Trim()
 
-                                Dim query5 As List(Of resultadoNumeros) = (From q6 In query2 Where lGroup0.pd(q6) Select lGroup0.pe(q6)).ToList()
+                                Dim query5 As List(Of resultadoNumeros) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.Numero(q6)).ToList()
 
-                                Dim query6 As List(Of resultadoNumeros) = (From rNum In query5 Where ep(rNum) Select eq(rNum)).ToList()
+                                Dim query6 As List(Of resultadoNumeros) = (From rNum In query5 Where Not rNum.EsValida Select rNum).ToList()
                                 If query6.Any = True Then
                                     nContador = 1
                                     For Each d1 In query6
@@ -2489,8 +2489,8 @@ Partial Public Class clsGlobal
                                     Next
                                 End If
 
-                                Dim query7 As List(Of resultadoMinMax) = (From q6 In query2 Where lGroup0.pf(q6) Select lGroup0.pg(q6)).ToList()
-                                Dim query8 As List(Of resultadoMinMax) = (From rMinMax In query7 Where er(rMinMax) Select es(rMinMax)).ToList()
+                                Dim query7 As List(Of resultadoMinMax) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.MinMax(q6)).ToList()
+                                Dim query8 As List(Of resultadoMinMax) = (From rMinMax In query7 Where Not rMinMax.EsValida Select rMinMax).ToList()
 
                                 If query8.Any = True Then
                                     nContador = 1
@@ -2575,8 +2575,8 @@ Partial Public Class clsGlobal
                                 ' Above 0 decimals, the decimal-places check runs. Otherwise the
                                 ' whole-number check in the Else part runs.
                                 If gblCantidadDecimal > 0 Then
-                                    Dim query16 As List(Of resultadoPuntoDecimal) = (From q6 In query2 Where lGroup0.ph(q6) Select lGroup0.pi(q6)).ToList()
-                                    Dim query17 As List(Of resultadoPuntoDecimal) = (From rDec In query16 Where et(rDec) Select eu(rDec)).ToList()
+                                    Dim query16 As List(Of resultadoPuntoDecimal) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.PuntoDecimal(q6)).ToList()
+                                    Dim query17 As List(Of resultadoPuntoDecimal) = (From rDec In query16 Where Not rDec.EsValida Select rDec).ToList()
 
                                     If query17.Any = True Then
                                         nContador = 1
@@ -2662,8 +2662,8 @@ Partial Public Class clsGlobal
                                 Else
                                     ' Reached when nCantidadDecimales is 0 or less. Every value in
                                     ' the column must be a whole number.
-                                    Dim query16 As List(Of resultadoNumeroEntero) = (From q6 In query2 Where lGroup0.pj(q6) Select lGroup0.pk(q6)).ToList()
-                                    Dim query17 As List(Of resultadoNumeroEntero) = (From rEnt In query16 Where ev(rEnt) Select ew(rEnt)).ToList()
+                                    Dim query16 As List(Of resultadoNumeroEntero) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.NumeroEntero(q6)).ToList()
+                                    Dim query17 As List(Of resultadoNumeroEntero) = (From rEnt In query16 Where Not rEnt.EsValida Select rEnt).ToList()
 
                                     If query17.Any = True Then
                                         nContador = 1
@@ -2756,9 +2756,9 @@ Partial Public Class clsGlobal
                                 ' built.
                                 gblFormatoFecha = d("tFormatoFecha").ToString().Trim()
 
-                                Dim query18 As List(Of resultadoFechas) = (From q6 In query2 Where lGroup0.pl(q6) Select lGroup0.pm(q6)).ToList()
+                                Dim query18 As List(Of resultadoFechas) = (From q6 In query2 Where chequeo.TieneColumna(q6) Select chequeo.Fecha(q6)).ToList()
 
-                                Dim query19 As List(Of resultadoFechas) = (From rFec In query18 Where ey(rFec) Select ez(rFec)).ToList()
+                                Dim query19 As List(Of resultadoFechas) = (From rFec In query18 Where Not rFec.EsValida Select rFec).ToList()
 
                                 If query19.Any = True Then
                                     nContador = 1
