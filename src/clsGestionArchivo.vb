@@ -1449,7 +1449,6 @@ Public Class clsGestionArchivo
                         "AND TCDR.cTipoDato = TTDA.cTipoDato ORDER BY TFAR.nOrden"
 
         dtConsulta = objGlobal.GetDataTable(strConsulta)
-        dtConsulta = dtConsulta
         Return dtConsulta
     End Function
 
@@ -1944,7 +1943,6 @@ Public Class clsGestionArchivo
         cboPeriodicidad.ValueMember = "cPeriodicidad"
         cboPeriodicidad.DisplayMember = "tPeriodicidad"
 
-        AveriguaPeriodicidad = AveriguaPeriodicidad
     End Function
 
     Public Function ListaGrupo(ByVal gblPeriodicidad As String, ByVal cEntidad As Integer) As List(Of String)
@@ -2127,7 +2125,6 @@ Public Class clsGestionArchivo
             "AND TAGP.cGrupo IN (" & cGrupo & ") AND TPER.cPeriodicidad IN (" & cPeriodicidad & ")  AND TARC.cArchivo = " & cArchivo
 
         dtGrupoPeriodicidad = objGlobal.GetDataTable(strConsultaGrupoPeriodo)
-        dtGrupoPeriodicidad = dtGrupoPeriodicidad
         Return dtGrupoPeriodicidad
     End Function
 
@@ -2140,7 +2137,6 @@ Public Class clsGestionArchivo
              "AND TARC.cArchivo = " & cArchivo
 
         dtGrupoPeriodicidad = objGlobal.GetDataTable(strConsultaGrupoPeriodo)
-        dtGrupoPeriodicidad = dtGrupoPeriodicidad
         Return dtGrupoPeriodicidad
     End Function
 
@@ -2156,7 +2152,6 @@ Public Class clsGestionArchivo
 
         Dim drNombreGrupo As DataRow = InombreGrupo(0)
         strNombreGrupo = drNombreGrupo("tGrupoNombre").ToString().Trim()
-        strNombreGrupo = strNombreGrupo
         Return strNombreGrupo
     End Function
 

@@ -259,7 +259,7 @@ Partial Public Class clsGlobal
                                " WHERE ARC.cVersion=FAR.cVersion And ARC.cVersion=AEN.cVersion And ARC.cArchivo=AEN.cArchivo And ARC.cArchivo=FAR.cArchivo And " & _
                                "FAR.cTipoDato=TDA.cTipoDato And FAR.cValidaContraPeriodoEnvio = VPE.cValidaContraPeriodoEnvio " & _
                                " And ARC.cVersion = " & cVersion & " And ARC.cArchivo = " & cArchivo & " ORDER BY FAR.nOrden"
-        dtTabla = GetDataTable(strSQL) : dtTabla = dtTabla
+        dtTabla = GetDataTable(strSQL)
         Return dtTabla
     End Function
 
@@ -278,7 +278,7 @@ Partial Public Class clsGlobal
         Dim strSQL As String = "SELECT DISTINCT TENT.cEntidad, TENT.cCodigoEntidad, TENT.tSiglaEntidad, TENT.cTipoEntidad, TENT.CodigoEnvio " & _
                                "FROM mctrEntidad AS TENT " & _
                                "WHERE TENT.CodigoEnvio = '" & Replace(strtSiglaEntidad, "'", "''") & "'"
-        dtEntidad = GetDataTable(strSQL) : dtEntidad = dtEntidad
+        dtEntidad = GetDataTable(strSQL)
         Return dtEntidad
     End Function
 

@@ -88,7 +88,7 @@ Public Class frmCambiarSeguridad
 
                         ' All values go to the service trimmed, so leading and trailing spaces are
                         ' never part of the stored password.
-                        Dim Validador As String = clienteSeguridad.Autenticacion(txtNombreUsuarioAutorizador.Text.ToString.Trim, txtClaveAnterior.Text.ToString.Trim, ConfigurationManager.AppSettings("CodSistema").Trim)
+                        Dim Validador As String = clienteSeguridad.Autenticacion(txtNombreUsuarioAutorizador.Text.Trim, txtClaveAnterior.Text.Trim, ConfigurationManager.AppSettings("CodSistema").Trim)
 
                         ' An empty result from Autenticacion counts as a rejected sign-in.
                         If Not Validador.ToString.Trim = "" And Not Validador.ToString.Trim Is Nothing Then
@@ -99,7 +99,7 @@ Public Class frmCambiarSeguridad
                             ' another entity gets the same message as a wrong password.
                             If Validador = cRetVal Then
                                 ' Actualiza el cambio de la Clave
-                                If clienteSeguridad.CambioDeContrasenia(txtNombreUsuarioAutorizador.Text.ToString.Trim, txtClaveAnterior.Text.ToString.Trim, txtClaveNueva.Text.Trim) Then
+                                If clienteSeguridad.CambioDeContrasenia(txtNombreUsuarioAutorizador.Text.Trim, txtClaveAnterior.Text.Trim, txtClaveNueva.Text.Trim) Then
                                     MsgBox("El cambio de Clave ha sido satisfactorio.", MsgBoxStyle.Information, My.Settings.TituloSistema)
                                     Close()
                                     Dispose()

@@ -279,10 +279,10 @@ Public Class frmLogin
                         ' If Autenticacion throws, Retorno stays empty and the sign-in below is
                         ' treated as failed.
                         Try
-                            Retorno = clienteSeguridad.Autenticacion(txtUsuario.Text.ToString().Trim(), txtContrasenia.Text.ToString().Trim(),
+                            Retorno = clienteSeguridad.Autenticacion(txtUsuario.Text.Trim(), txtContrasenia.Text.Trim(),
                                                                      CInt(ConfigurationManager.AppSettings("CodSistema").Trim()))
 
-                            gblMail = clienteSeguridad.GetCorreoUsuario(txtUsuario.Text.ToString().Trim(), txtContrasenia.Text.ToString().Trim(),
+                            gblMail = clienteSeguridad.GetCorreoUsuario(txtUsuario.Text.Trim(), txtContrasenia.Text.Trim(),
                                                                         CInt(ConfigurationManager.AppSettings("CodSistema").Trim()))
                         Catch ex As Exception
 
@@ -293,8 +293,8 @@ Public Class frmLogin
                         ' A non-empty Retorno means the remote service accepted the credentials;
                         ' these users always get the "Operador" role.
                         If Retorno <> String.Empty Then
-                            Usuario = txtUsuario.Text.ToString().Trim().ToLower()
-                            Contrasenia = txtContrasenia.Text.ToString().Trim()
+                            Usuario = txtUsuario.Text.Trim().ToLower()
+                            Contrasenia = txtContrasenia.Text.Trim()
 
                             If bSW Then
                                 UserName = txtUsuario.Text.Trim()
@@ -317,7 +317,7 @@ Public Class frmLogin
                     ElseIf bSW And bSeguridad Then
                         Try
                             Dim Retorno As String = String.Empty
-                            Dim iEntidad As Integer = clienteSeguridad.VerificaAutenticacionQUAVIBEX(txtUsuario.Text.ToString().Trim(), txtContrasenia.Text.ToString().Trim(),
+                            Dim iEntidad As Integer = clienteSeguridad.VerificaAutenticacionQUAVIBEX(txtUsuario.Text.Trim(), txtContrasenia.Text.Trim(),
                                                                     CInt(ConfigurationManager.AppSettings("CodSistema").Trim()), RolSistemaSCIP)
                             ' The authorizer must belong to the entity selected at load. A match
                             ' on 0 means no entity and is reported as not belonging.

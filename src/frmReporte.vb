@@ -280,7 +280,6 @@ Public Class frmReporte
                             frmCorreo.ShowDialog()
                         Else
                             frmCorreo.bSW = True
-                            gblMail = gblMail
                         End If
                         Dim CorreoFirmante = gblMail
 
