@@ -50,7 +50,7 @@ Partial Public Class frmPrincipal
         '********************************************************************************
         gblEsViernes = False 'ESTO LO HACE LA VARIABLE Y UNA VEZ INVOCADA EL MENSAJE, YA NO PASARA MAS EN VIERNES Y PONE FALSE
 
-        Dim cAnio As Integer
+        Dim nTiposCambio As Integer
         Dim dFechaAnterior As Date
 
         dFechaAnterior = mcCalendario.SelectionRange.Start
@@ -65,10 +65,9 @@ Partial Public Class frmPrincipal
         ' keeps the date in a fixed format whatever the machine's regional settings are.
         dataquery = "SELECT COUNT(0) AS Contador FROM TipoCambioDolar WHERE Tipo='C' AND Fecha = " & "#" & dFechaAnterior.ToString("yyyy-MM-dd") & "#"
         cuantos = objGlobal.GetDataTable(dataquery)
-        cAnio = CInt(cuantos.AsEnumerable()(0)("Contador"))
-        ' cAnio holds the row count, not a year. If several rows exist for the date, the first
-        ' Monto is used.
-        If cAnio > 0 Then
+        nTiposCambio = CInt(cuantos.AsEnumerable()(0)("Contador"))
+        ' If several rows exist for the date, the first Monto is used.
+        If nTiposCambio > 0 Then
             dataquery = "SELECT Monto FROM TipoCambioDolar WHERE Tipo='C' AND Fecha = " & "#" & dFechaAnterior.ToString("yyyy-MM-dd") & "#"
             cuantos = objGlobal.GetDataTable(dataquery)
             gblTipoCambio = cuantos.AsEnumerable()(0)("Monto")

@@ -403,10 +403,10 @@ Partial Public Class frmPrincipal
         Dim dbTResultado As IEnumerable(Of String) = dbResultado.Distinct()
         ' An entity type is listed as correct only when its row is a complete group and has no
         ' format error.
-        Dim dbResultadoError = From Todo In dtGrupoEntidad
+        Dim dbResultadoCorrecto = From Todo In dtGrupoEntidad
                          Where Todo.Item("bGrupoCompleto") = True And Todo.Item("bSinErrorFormato") = True
                          Select TodoTipos = Todo("TipoEntidad").ToString().Trim()
-        Dim dbTResultadoError As IEnumerable(Of String) = dbResultadoError.Distinct()
+        Dim dbTResultadoCorrecto As IEnumerable(Of String) = dbResultadoCorrecto.Distinct()
         If (dbTResultado.Count() > 0) Then
 
             Dim ContadorDatoVarios As String = String.Empty
@@ -415,7 +415,7 @@ Partial Public Class frmPrincipal
 
             ContadorDatoVarios = ContadorDatoVarios & "Los archivos de la(s) siguiente(s) entidad(es) cumple(n) con los requerimientos de formato:"
             ContadorDatoVarios = ContadorDatoVarios & vbNewLine
-            For Each item In dbTResultadoError
+            For Each item In dbTResultadoCorrecto
                 intContador = intContador + 1
 
                 ' Names are packed ten per line and separated by "; ". With twelve names, the
@@ -431,7 +431,7 @@ Partial Public Class frmPrincipal
                 End If
             Next
 
-            Dim rwCorrecto As DataRow() = dtGrupoEntidad.Select("bGrupoCompleto = " & False & " Or bSinErrorFormato = " & False)
+            Dim rwIncorrecto As DataRow() = dtGrupoEntidad.Select("bGrupoCompleto = " & False & " Or bSinErrorFormato = " & False)
 
             ' Field(Of Boolean) throws on DBNull, so bGrupoCompleto and bSinErrorFormato must be
             ' filled on every row. Grouping on the Key cGrupo gives one entry per group, and each
@@ -455,7 +455,7 @@ Partial Public Class frmPrincipal
             ContadorDatoVarios = ContadorDatoVarios & vbNewLine & vbNewLine & "Los archivos de la(s) siguiente(s) entidad(es) no cumple(n) con los requerimientos de formato:"
             ContadorDatoVarios = ContadorDatoVarios & vbNewLine
             intContador = 0
-            For Each item In rwCorrecto.Select(Function(r) r("TipoEntidad").ToString().Trim()).Distinct()
+            For Each item In rwIncorrecto.Select(Function(r) r("TipoEntidad").ToString().Trim()).Distinct()
                 intContador = intContador + 1
                 ' This uses the same ten-per-line layout as the first list.
                 If intContador = 1 Then
