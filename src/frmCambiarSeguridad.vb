@@ -227,11 +227,7 @@ Public Class frmCambiarSeguridad
     End Sub
 
     Private Sub frmCambiarSeguridad_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        Try
-            clienteSeguridad.Close()
-        Catch ex As Exception
-            clienteSeguridad.Abort()
-        End Try
+        CierraCliente(clienteSeguridad)
     End Sub
 
 End Class

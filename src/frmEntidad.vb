@@ -227,11 +227,7 @@ Public Class frmEntidad
     End Function
 
     Private Sub frmEntidad_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        Try
-            cliente.Close()
-        Catch ex As Exception
-            cliente.Abort()
-        End Try
+        CierraCliente(cliente)
     End Sub
 
 End Class

@@ -164,11 +164,7 @@ Public Class frmFecha
     End Sub
 
     Private Sub frmFecha_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
-        Try
-            cliente.Close()
-        Catch ex As Exception
-            cliente.Abort()
-        End Try
+        CierraCliente(cliente)
     End Sub
 
 End Class

@@ -433,15 +433,7 @@ Public Class frmLogin
     End Function
 
     Private Sub frmLogin_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Try
-            If clienteSeguridad.State = System.ServiceModel.CommunicationState.Faulted Then
-                clienteSeguridad.Abort()
-            Else
-                clienteSeguridad.Close()
-            End If
-        Catch ex As Exception
-            clienteSeguridad.Abort()
-        End Try
+        CierraCliente(clienteSeguridad)
     End Sub
 
     Private Sub QuitaValidacion()

@@ -625,11 +625,7 @@ Partial Public Class frmPrincipal
 
 
     Private Sub frmPrincipal_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        Try
-            cliente.Close()
-        Catch ex As Exception
-            cliente.Abort()
-        End Try
+        CierraCliente(cliente)
     End Sub
 
 End Class

@@ -555,11 +555,7 @@ Public Class frmReporte
     End Sub
 
     Private Sub frmReporte_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        Try
-            cliente.Close()
-        Catch ex As Exception
-            cliente.Abort()
-        End Try
+        CierraCliente(cliente)
     End Sub
 
 End Class

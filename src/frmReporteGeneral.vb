@@ -965,11 +965,7 @@ Public Class frmReporteGeneral
     End Sub
 
     Private Sub frmReporteGeneral_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        Try
-            servicio.Close()
-        Catch ex As Exception
-            servicio.Abort()
-        End Try
+        CierraCliente(servicio)
     End Sub
 
 End Class

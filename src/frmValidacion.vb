@@ -642,11 +642,7 @@ Public Class frmValidacion
     End Sub
 
     Private Sub frmValidacion_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        Try
-            cliente.Close()
-        Catch ex As Exception
-            cliente.Abort()
-        End Try
+        CierraCliente(cliente)
     End Sub
 
 End Class

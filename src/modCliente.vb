@@ -89,6 +89,15 @@ Module modCliente
         Return _Return
     End Function
 
+    ''' <summary>Closes a service client, or aborts it when it cannot close cleanly.</summary>
+    Public Sub CierraCliente(ByVal cliente As System.ServiceModel.ICommunicationObject)
+        Try
+            cliente.Close()
+        Catch ex As Exception
+            cliente.Abort()
+        End Try
+    End Sub
+
     Public Function ReadBinaryFile(ByVal fileName As String) As Byte()
 
         ' Both a missing file and any read failure return Nothing, so callers must check for it.
