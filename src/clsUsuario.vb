@@ -43,6 +43,7 @@ Public Class clsUsuario
         dsAdministracionUsuario.WriteXml(gblUnidadSistema & strNombreArchivoADMIN & ".xml", XmlWriteMode.WriteSchema)
 
         QuavibexSeguridad.SeguridadQUAVIBEX.EncriptarArchivo(gblUnidadSistema & strNombreArchivoADMIN & ".xml", gblUnidadSistema & strNombreArchivoADMIN & ".quavibex", "12345678")
+        IO.File.Delete(gblUnidadSistema & strNombreArchivoADMIN & ".xml")
 
     End Sub
 
@@ -59,6 +60,7 @@ Public Class clsUsuario
         'Leenos el archivo desencriptado
         dsAdministracionUsuario.ReadXml(gblUnidadSistema & strNombreArchivoADMIN & ".xml", XmlReadMode.ReadSchema)
         QuavibexSeguridad.SeguridadQUAVIBEX.EncriptarArchivo(gblUnidadSistema & strNombreArchivoADMIN & ".xml", gblUnidadSistema & strNombreArchivoADMIN & ".quavibex", "12345678")
+        IO.File.Delete(gblUnidadSistema & strNombreArchivoADMIN & ".xml")
         Return dsAdministracionUsuario
 
     End Function
@@ -68,6 +70,7 @@ Public Class clsUsuario
         Dim strNombreArchivoADMIN As String = "Administracion"
         dsAdministracionUsuario.WriteXml(gblUnidadSistema & strNombreArchivoADMIN & ".xml", XmlWriteMode.WriteSchema)
         QuavibexSeguridad.SeguridadQUAVIBEX.EncriptarArchivo(gblUnidadSistema & strNombreArchivoADMIN & ".xml", gblUnidadSistema & strNombreArchivoADMIN & ".quavibex", "12345678")
+        IO.File.Delete(gblUnidadSistema & strNombreArchivoADMIN & ".xml")
 
         Return dsAdministracionUsuario
     End Function

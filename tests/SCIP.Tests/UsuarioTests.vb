@@ -45,6 +45,8 @@ Public Class UsuarioTests
         Dim ds As DataSet = New clsUsuario().LeeDataSet()
         Assert.Equal({"administrador", "ana.firma", "beto.firma", "ciro.opera"}, ds.Tables("Usuario").AsEnumerable().Select(Function(r) r("NombreUsuario").ToString()))
         Assert.Equal("BCO", ds.Tables("Entidad").Rows(0)("tSiglaEntidad"))
+        ' Only the encrypted file stays on disk.
+        Assert.False(IO.File.Exists(modCliente.gblUnidadSistema & "Administracion.xml"))
     End Sub
 
     Private Shared Function Ingresa(ByVal login As frmLogin, ByVal usuario As String, ByVal clave As String, ByVal vistas As List(Of Form)) As List(Of String)
