@@ -58,6 +58,7 @@ Partial Public Class frmReporte
                 objSeguridad.ComprimirArchivo(dsUsuarios, dtHash, fiRutaDirectorio, strNombreArchivoEnviar, strRutaEnvio, CodigoEnvio, cPeriodicidad, cGrupo)
 
                 Using sftp As New SftpClient(strIpFtp, intPuertoFtp, strUsuarioFtp, strContraseniaFtp)
+                    AddHandler sftp.HostKeyReceived, AddressOf VerificaHuellaFtp
                     sftp.Connect()
                     Using fs As FileStream = File.OpenRead(strRutaEnvio & "\" & strNombreArchivoEnviar)
                         sftp.UploadFile(fs, strNombreArchivoEnviar)

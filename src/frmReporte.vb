@@ -201,6 +201,15 @@ Public Class frmReporte
         dtEntidadGrupo = dtGrupoEntidad
     End Sub
 
+    ''' <summary>
+    ''' The SFTP server is trusted only when its host key has the fingerprint of FtpHuellaServidor,
+    ''' written as "ssh-keygen -l" prints it (SHA256:...); credentials and files go to no other host.
+    ''' </summary>
+    Private Sub VerificaHuellaFtp(ByVal sender As Object, ByVal e As Renci.SshNet.Common.HostKeyEventArgs)
+        Dim strHuella As String = "SHA256:" & Convert.ToBase64String(System.Security.Cryptography.SHA256.Create().ComputeHash(e.HostKey)).TrimEnd("="c)
+        e.CanTrust = strHuella = System.Configuration.ConfigurationManager.AppSettings("FtpHuellaServidor")
+    End Sub
+
     Private Sub frmReporte_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     End Sub
 
@@ -251,20 +260,23 @@ Public Class frmReporte
 
                     'prueba de conexión de FTP principal
                     Using sftp = New SftpClient(strIpFtp, intPuertoFtp, strUsuarioFtp, strContraseniaFtp)
+                        AddHandler sftp.HostKeyReceived, AddressOf VerificaHuellaFtp
                         sftp.ConnectionInfo.Timeout = TimeSpan.FromSeconds(360)
                         sftp.OperationTimeout = TimeSpan.FromSeconds(720)
                         sftp.Connect()
                     End Using
 
                 Catch ex As Exception
-                    ' Any probe failure switches to a fixed alternate host. The field keeps it, so
-                    ' later clicks on this form also use it.
+                    ' Any probe failure switches to a fixed alternate host, trusted only with the same
+                    ' host key (VerificaHuellaFtp). The field keeps it, so later clicks on this form
+                    ' also use it.
                     strIpFtp = "203.0.113.20"
                 End Try
 
                 ' A failure to connect here is reported by the Catch at the end as an FTP
                 ' connection error, and the form closes.
                 Using sftp As SftpClient = New SftpClient(strIpFtp, intPuertoFtp, strUsuarioFtp, strContraseniaFtp)
+                    AddHandler sftp.HostKeyReceived, AddressOf VerificaHuellaFtp
 
                     sftp.ConnectionInfo.Timeout = TimeSpan.FromSeconds(360)
                     sftp.OperationTimeout = TimeSpan.FromSeconds(720)
