@@ -199,7 +199,15 @@ Partial Public Class clsGlobal
     ''' <summary>
     ''' Errors surface only through pDescripcionError. Success leaves it unchanged.
     ''' </summary>
-    Public Sub AddDelUpdRegistro(ByVal strConsulta As String)
+    ''' <summary>
+    ''' With oTrans the statement runs on its connection, inside it, and a failure reaches the caller.
+    ''' </summary>
+    Public Sub AddDelUpdRegistro(ByVal strConsulta As String, Optional ByVal oTrans As OleDb.OleDbTransaction = Nothing)
+        If oTrans IsNot Nothing Then
+            Dim oComando As New OleDb.OleDbCommand(strConsulta, oTrans.Connection, oTrans)
+            oComando.ExecuteNonQuery()
+            Return
+        End If
         Try
             Dim objConexionDB As New DatabaseHelper(strCadenaConexion, Providers.OleDb)
             objConexionDB.ExecuteNonQuery(strConsulta)

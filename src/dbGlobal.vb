@@ -28,21 +28,21 @@ Public Class dbGlobal
 
     End Function
 
-    Public Sub InsertarFecha(ByVal dFHabil As Date)
+    Public Sub InsertarFecha(ByVal dFHabil As Date, Optional ByVal oTrans As OleDbTransaction = Nothing)
 
         Dim sSql As String
         sSql = "INSERT INTO mcvrFechaHabil(fhabil) " & _
                "VALUES('" & dFHabil & "')"
 
-        Call Me.objGlobal.AddDelUpdRegistro(sSql)
+        Call Me.objGlobal.AddDelUpdRegistro(sSql, oTrans)
 
     End Sub
 
-    Public Sub EliminarFecha(ByVal dFHabil As Date)
+    Public Sub EliminarFecha(ByVal dFHabil As Date, Optional ByVal oTrans As OleDbTransaction = Nothing)
 
         Dim sSql As String
         sSql = "DELETE FROM mcvrFechaHabil WHERE fhabil = #" & dFHabil.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
-        Call Me.objGlobal.AddDelUpdRegistro(sSql)
+        Call Me.objGlobal.AddDelUpdRegistro(sSql, oTrans)
 
     End Sub
     Public Sub EjecutaConsultas(ByVal sql As String)
@@ -70,17 +70,17 @@ Public Class dbGlobal
 
     End Function
 
-    Public Sub InsertaEntidad(ByVal cEntidad As Integer, ByVal cCodigoEntidad As String, ByVal tSiglaEntidad As String, ByVal CodigoEnvio As String, ByVal tDetalleEntidad As String, ByVal cTipoEntidad As String, ByVal cTipoPersona As Integer, ByVal bEsEmisor As Integer, ByVal bEsAuditor As Integer, ByVal bFondoInversionAbierto As Integer, ByVal cSAFI As Integer, ByVal tSAFI As String, ByVal bEntidadSeleccionada As Integer, ByVal dFechaCreacion As Date)
+    Public Sub InsertaEntidad(ByVal cEntidad As Integer, ByVal cCodigoEntidad As String, ByVal tSiglaEntidad As String, ByVal CodigoEnvio As String, ByVal tDetalleEntidad As String, ByVal cTipoEntidad As String, ByVal cTipoPersona As Integer, ByVal bEsEmisor As Integer, ByVal bEsAuditor As Integer, ByVal bFondoInversionAbierto As Integer, ByVal cSAFI As Integer, ByVal tSAFI As String, ByVal bEntidadSeleccionada As Integer, ByVal dFechaCreacion As Date, Optional ByVal oTrans As OleDbTransaction = Nothing)
         Dim strSql As String =
             "INSERT INTO mctrEntidad(cEntidad, cCodigoEntidad, tSiglaEntidad, CodigoEnvio, tDetalleEntidad, cTipoEntidad, cTipoPersona, bEsEmisor, bEsAuditor, bFondoInversionAbierto, cSAFI, tSAFI, bEntidadSeleccionada, dFechaCreacion) " & _
             "VALUES(" & cEntidad & ", '" & EscapaTexto(cCodigoEntidad) & "', '" & EscapaTexto(tSiglaEntidad) & "', '" & EscapaTexto(CodigoEnvio) & "', '" & EscapaTexto(tDetalleEntidad) & "', '" & EscapaTexto(cTipoEntidad) & "', " & _
             cTipoPersona & ", " & bEsEmisor & ", " & bEsAuditor & ", " & bFondoInversionAbierto & ", " & cSAFI & ", '" & EscapaTexto(tSAFI) & "', " & bEntidadSeleccionada & ", '" & dFechaCreacion & "')"
 
-        Call Me.objGlobal.AddDelUpdRegistro(strSql)
+        Call Me.objGlobal.AddDelUpdRegistro(strSql, oTrans)
 
     End Sub
 
-    Public Sub ActualizaEntidad(ByVal cEntidad As Integer, ByVal cCodigoEntidad As String, ByVal tSiglaEntidad As String, ByVal CodigoEnvio As String, ByVal tDetalleEntidad As String, ByVal cTipoEntidad As String, ByVal cTipoPersona As Integer, ByVal bEsEmisor As Integer, ByVal bEsAuditor As Integer, ByVal bFondoInversionAbierto As Integer, ByVal cSAFI As Integer, ByVal tSAFI As String, ByVal bEntidadSeleccionada As Integer, ByVal dFechaCreacion As Date)
+    Public Sub ActualizaEntidad(ByVal cEntidad As Integer, ByVal cCodigoEntidad As String, ByVal tSiglaEntidad As String, ByVal CodigoEnvio As String, ByVal tDetalleEntidad As String, ByVal cTipoEntidad As String, ByVal cTipoPersona As Integer, ByVal bEsEmisor As Integer, ByVal bEsAuditor As Integer, ByVal bFondoInversionAbierto As Integer, ByVal cSAFI As Integer, ByVal tSAFI As String, ByVal bEntidadSeleccionada As Integer, ByVal dFechaCreacion As Date, Optional ByVal oTrans As OleDbTransaction = Nothing)
         Dim strSQl As String =
             "UPDATE mctrEntidad " & _
             "SET cCodigoEntidad = '" & EscapaTexto(cCodigoEntidad) & "', " & _
@@ -95,7 +95,7 @@ Public Class dbGlobal
             "bEntidadSeleccionada = " & bEntidadSeleccionada & ", " & _
             "dFechaCreacion = '" & dFechaCreacion & "' WHERE cEntidad = " & cEntidad
 
-        Call Me.objGlobal.AddDelUpdRegistro(strSQl)
+        Call Me.objGlobal.AddDelUpdRegistro(strSQl, oTrans)
 
     End Sub
 

@@ -185,7 +185,7 @@ Public Class frmEntidad
                                          CStr(row.Cells("tSiglaEntidad").Value), CStr(row.Cells("CodigoEnvio").Value), CStr(row.Cells("tDetalleEntidad").Value), CStr(row.Cells("cTipoEntidad").Value), _
                                          CInt(row.Cells("cTipoPersona").Value), CInt(row.Cells("bEsEmisor").Value), CInt(row.Cells("bEsAuditor").Value), _
                                          CInt(row.Cells("bFondoInversionAbierto").Value), CInt(row.Cells("cSAFI").Value), CStr(row.Cells("tSAFI").Value), _
-                                         CInt(row.Cells("bEntidadSeleccionada").Value), CDate(row.Cells("dFechaCreacion").Value))
+                                         CInt(row.Cells("bEntidadSeleccionada").Value), CDate(row.Cells("dFechaCreacion").Value), oleDbTrans)
                     ' After the loop these hold the last inserted row, not the last updated one.
                     gblcEntidad = CInt(row.Cells("cEntidad").Value)
                     gblSiglaEntidad = CStr(row.Cells("tSiglaEntidad").Value)
@@ -195,7 +195,7 @@ Public Class frmEntidad
                                            CStr(row.Cells("tSiglaEntidad").Value), CStr(row.Cells("CodigoEnvio").Value), CStr(row.Cells("tDetalleEntidad").Value), CStr(row.Cells("cTipoEntidad").Value), _
                                            CInt(row.Cells("cTipoPersona").Value), CInt(row.Cells("bEsEmisor").Value), CInt(row.Cells("bEsAuditor").Value), _
                                            CInt(row.Cells("bFondoInversionAbierto").Value), CInt(row.Cells("cSAFI").Value), CStr(row.Cells("tSAFI").Value), _
-                                           CInt(row.Cells("bEntidadSeleccionada").Value), CDate(row.Cells("dFechaCreacion").Value))
+                                           CInt(row.Cells("bEntidadSeleccionada").Value), CDate(row.Cells("dFechaCreacion").Value), oleDbTrans)
                 End If
             Next
             oleDbTrans.Commit()

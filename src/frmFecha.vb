@@ -132,18 +132,18 @@ Public Class frmFecha
             ' The grid has rows only when newer dates were found, and then both auxiliary lists
             ' stay Nothing. So only one path adds work.
             For Each row As DataGridViewRow In grvFecha.Rows
-                objDB.InsertarFecha(row.Cells("fhabil").Value)
+                objDB.InsertarFecha(row.Cells("fhabil").Value, oTrans)
             Next
 
             If lstFechaAuxUno IsNot Nothing Then
                 For Each objFecha In lstFechaAuxUno
-                    objDB.EliminarFecha(objFecha.fhabil)
+                    objDB.EliminarFecha(objFecha.fhabil, oTrans)
                 Next
             End If
 
             If lstFechaAuxDos IsNot Nothing Then
                 For Each objFecha In lstFechaAuxDos
-                    objDB.InsertarFecha(objFecha.fhabil)
+                    objDB.InsertarFecha(objFecha.fhabil, oTrans)
                 Next
             End If
 

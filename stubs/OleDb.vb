@@ -51,7 +51,7 @@ Namespace Global.System.Data.OleDb
 
         ' Deferred, so that a transaction that only reads does not lock the file for other connections.
         Public Function BeginTransaction() As OleDbTransaction
-            Return New OleDbTransaction(Conexion.BeginTransaction(True))
+            Return New OleDbTransaction(Conexion.BeginTransaction(True), Me)
         End Function
 
         Public Sub Close()
@@ -65,9 +65,11 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbTransaction
         Private ReadOnly transaccion As SqliteTransaction
+        Public ReadOnly Property Connection As OleDbConnection
 
-        Friend Sub New(ByVal transaccion As SqliteTransaction)
+        Friend Sub New(ByVal transaccion As SqliteTransaction, ByVal connection As OleDbConnection)
             Me.transaccion = transaccion
+            Me.Connection = connection
         End Sub
 
         Public Sub Commit()
@@ -88,6 +90,11 @@ Namespace Global.System.Data.OleDb
         Public Sub New(ByVal commandText As String, ByVal connection As OleDbConnection)
             Me.CommandText = commandText
             Me.Connection = connection
+        End Sub
+
+        ' The SQLite connection runs every command inside its open transaction.
+        Public Sub New(ByVal commandText As String, ByVal connection As OleDbConnection, ByVal transaction As OleDbTransaction)
+            Me.New(commandText, connection)
         End Sub
 
         Private Function Comando() As SqliteCommand

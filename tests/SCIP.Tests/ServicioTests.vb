@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports SCIP
 
 ''' <summary>
@@ -8,9 +9,30 @@ Public Class ServicioTests
         BaseDeDatosNueva()
     End Sub
 
+    ''' <summary>The grid's rows as a table whose last row is a copy of the first with an empty cell.</summary>
+    Private Shared Function ConCeldaVacia(ByVal grilla As DataGridView, ByVal columna As String) As DataTable
+        Dim filas As New DataTable()
+        For Each c As DataGridViewColumn In grilla.Columns
+            filas.Columns.Add(c.DataPropertyName, GetType(Object))
+        Next
+        For Each r As DataGridViewRow In grilla.Rows
+            filas.Rows.Add(r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value).ToArray())
+        Next
+        filas.ImportRow(filas.Rows(0))
+        filas.Rows(filas.Rows.Count - 1)(columna) = DBNull.Value
+        Return filas
+    End Function
+
     <Fact>
     Public Sub ActualizaEntidadesDesdeElServicio()
+        ' A row that fails undoes the rows written before it.
         Dim f As New frmEntidad With {.Tag = "Actualizar"}
+        Abre(f)
+        f.grvEntidad.DataSource = ConCeldaVacia(f.grvEntidad, "cTipoPersona")
+        Assert.Equal({"No se actualizó las entidades."}, Responde(Sub() f.btnActualizar.PerformClick()))
+        Assert.Equal(0, Consulta("SELECT * FROM mctrEntidad WHERE cEntidad = 1002").Rows.Count)
+
+        f = New frmEntidad With {.Tag = "Actualizar"}
         Assert.Empty(Abre(f))
         Assert.Equal(1, f.grvEntidad.Rows.Count)
         Assert.Equal({"Se actualizó satisfactoriamente."}, Responde(Sub() f.btnActualizar.PerformClick()))
@@ -20,6 +42,11 @@ Public Class ServicioTests
     <Fact>
     Public Sub ActualizaFechasHabilesAgregandoYBorrando()
         Dim f As New frmFecha()
+        Abre(f)
+        f.grvFecha.DataSource = ConCeldaVacia(f.grvFecha, "fhabil")
+        Assert.Equal({"No se actualizó las entidades."}, Responde(Sub() f.btnActualizar.PerformClick()))
+        Assert.Equal(0, Consulta("SELECT fhabil FROM mcvrFechaHabil WHERE fhabil > #2026-12-14#").Rows.Count)
+        f = New frmFecha()
         Abre(f)
         Assert.Equal(2, f.grvFecha.Rows.Count)
         Responde(Sub() f.btnActualizar.PerformClick())
