@@ -436,9 +436,9 @@ Partial Public Class clsGlobal
 
                             If (IsNumeric(Campo)) Then
 
-                                ' Only values above zero reach the range check. Zero and negative
-                                ' numbers pass here whatever gblValorMinimo is.
-                                If (CBool(CDbl(Campo.Trim()) > 0)) Then
+                                ' Zero, the empty value of a number, passes here whatever
+                                ' gblValorMinimo is. Any other value, negatives too, gets the range check.
+                                If (CBool(CDbl(Campo.Trim()) <> 0)) Then
 
                                     If ((CDec(Campo) < gblValorMinimo) Or (gblValorMaximo < CDec(Campo))) Then
                                         lbReturn = False

@@ -103,6 +103,14 @@ Public Class CapturaTests
     End Sub
 
     <Fact>
+    Public Sub ProcesarRevisaElRangoDeUnNumeroQuePuedeIrVacio()
+        Call New clsGlobal().AddDelUpdRegistro("UPDATE mctrFormatoArchivo SET bPermiteVacio = 1, nLongitudMin = 1 WHERE cArchivo = 1 AND tNombreCampo = 'MontoCredito'")
+        Dim f As frmPrincipal = Procesa("BCO|14/12/2026|1|CON|" & vbCrLf & "BCO|14/12/2026|2|CON|-5" & vbCrLf)
+        Dim fila As DataGridViewRow = f.gvListaError.Rows.Cast(Of DataGridViewRow)().Single()
+        Assert.StartsWith("EL NUMERO DEL CAMPO DEBE SER DIFERENTE DE VACIO O NULO Y/O DEBE ESTAR ENTRE EL VALOR MINIMO DE: 1 ", fila.Cells("DescripcionError").Value)
+    End Sub
+
+    <Fact>
     Public Sub ProcesarResumeLosErroresSoloPasadosLosCincuenta()
         Dim f As frmPrincipal = Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf & String.Concat(Enumerable.Repeat("BCO|14/12/2026|1|CON" & vbCrLf, 50)))
         Dim errores As List(Of String) = f.gvListaError.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("DescripcionError").Value)).ToList()
