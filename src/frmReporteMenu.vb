@@ -209,7 +209,7 @@ Public Class frmReporteMenu
                             '21/11/2007 Obtiene el ultimo tipo de cambio segun la fecha de corte
                             strSQL = "SELECT Monto FROM TipoCambioDolar " & _
                                         "WHERE Tipo='C' " & _
-                                        "AND #" & dFechaCorte.ToString("yyyy-MM-dd") & "#"
+                                        "AND Fecha = #" & dFechaCorte.ToString("yyyy-MM-dd") & "#"
                             Dim RuleID As New DataTable("TipoCambio")
                             RuleID = objGlobal.GetDataTable(strSQL)
                             ' Only the Monto of the first row returned is kept.

@@ -29,6 +29,8 @@ Public Class ReporteTests
 
     <Fact>
     Public Sub ReporteDeConsultaMuestraSusFilas()
+        ' The rate is the one of the cut-off date, not that of another day.
+        Call New clsGlobal().AddDelUpdRegistro("UPDATE TipoCambioDolar SET Monto = 6.86 WHERE Fecha = #2026-12-11#")
         CapturaTests.Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf & "BCO|14/12/2026|2|CON|696" & vbCrLf & "BCO|14/12/2026|1|CON|100" & vbCrLf).Close()
         Dim reporte As frmReporteGeneral = AbreReporte("CIC", "1|1")
         Dim filas As DataTable = DirectCast(reporte.rpvReporteGeneral.grdDatos.DataSource, DataTable)
