@@ -215,6 +215,9 @@ Public Class frmReporte
 
     Private Sub btnEnviar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnviar.Click
 
+        ' A click while the send is still running is ignored.
+        If bgwEnvio.IsBusy Then Return
+
         ' Read before the Try, so the key must exist in appSettings or the handler fails outside
         ' any Catch.
         Dim UrlRegistroLlegadas As String = System.Configuration.ConfigurationManager.AppSettings("UrlRegistroLlegadas").Trim
@@ -401,8 +404,8 @@ Public Class frmReporte
 
                             ' The progress image is hidden again in bgwEnvio_RunWorkerCompleted.
                             pbxEnvio.Visible = True
-                            ' RunWorkerAsync throws InvalidOperationException if the worker is
-                            ' still busy from an earlier click.
+                            ' The worker is idle here: a click while it runs leaves at the start
+                            ' of this handler.
                             bgwEnvio.RunWorkerAsync(1)
 
                         Else

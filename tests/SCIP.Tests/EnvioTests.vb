@@ -33,6 +33,8 @@ Public Class EnvioTests
                      ElseIf TypeOf v Is frmReporte Then
                          reporte = DirectCast(v, frmReporte)
                          reporte.btnEnviar.PerformClick()
+                         ' A second click while the send runs changes nothing.
+                         If reporte.bgwEnvio.IsBusy Then reporte.btnEnviar.PerformClick()
                          Dim limite As Date = Now.AddSeconds(60)
                          While (reporte.bgwEnvio.IsBusy OrElse (reporte.pbxEnvio.Visible AndAlso Not reporte.IsDisposed)) AndAlso Now < limite
                              Application.DoEvents()
