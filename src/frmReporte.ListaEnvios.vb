@@ -94,7 +94,7 @@ Partial Public Class frmReporte
             Next
         Next
 
-        If bOk Then strMsjEnviado = "Los archivos fueron enviados satisfactoriamente."
+        If bOk AndAlso lista.Count > 0 Then strMsjEnviado = "Los archivos fueron enviados satisfactoriamente."
         Return lista
     End Function
 End Class

@@ -191,12 +191,12 @@ Public Class frmReporte
             End If
         Next
 
-        ' Only hash rows for the files that passed the version/Accion filter survive.
-        Dim drFiltrados As DataRow() = dtArchivoHash.Select("cArchivo in (" + cadena + ")")
+        ' Only hash rows for the files that passed the version/Accion filter survive. With none,
+        ' the table keeps the columns and no rows, and nothing is sent.
+        Dim drFiltrados As DataRow() = If(cadena = String.Empty, New DataRow() {}, dtArchivoHash.Select("cArchivo in (" + cadena + ")"))
 
-        ' CopyToDataTable throws InvalidOperationException on an empty array, so at least one hash
-        ' row must match.
-        dtArchivoHashInicial = drFiltrados.CopyToDataTable()
+        ' CopyToDataTable throws InvalidOperationException on an empty array.
+        dtArchivoHashInicial = If(drFiltrados.Length = 0, dtArchivoHash.Clone(), drFiltrados.CopyToDataTable())
 
         dtEntidadGrupo = dtGrupoEntidad
     End Sub

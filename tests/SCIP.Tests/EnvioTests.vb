@@ -112,6 +112,16 @@ Public Class EnvioTests
     End Sub
 
     <Fact>
+    Public Sub SinArchivosPorEnviarNoSeEnviaNada()
+        Call New clsGlobal().AddDelUpdRegistro("UPDATE mctrArchivo SET Accion = 0 WHERE cArchivo = 1")
+        Dim enviados As Integer = IO.Directory.GetFiles("/home/scip").Length
+        Dim mensajes As List(Of String) = Nothing
+        Assert.Empty(Envia(New Dictionary(Of String, String) From {{"ana.firma", "Firma#2027"}, {"beto.firma", "Firma#2028"}}, mensajes))
+        Assert.Empty(mensajes)
+        Assert.Equal(enviados, IO.Directory.GetFiles("/home/scip").Length)
+    End Sub
+
+    <Fact>
     Public Sub UnaFirmaCanceladaOUnFirmanteConLaClaveInicialNoEnvian()
         Dim servicio As New ServicioRecepcion.ServicioClient("EP_ServicioLlegadas")
         Dim antes As Decimal = servicio.MaxProceso(1001, 1, #12/14/2026#)
