@@ -394,7 +394,7 @@ Public Class clsGestionArchivo
                 strExtensionTxt = strNombreArchivoAux + ".txt"
                 CreaDirectorio(strRutaDirectorioProyecto & "\" & strNombreArchivoAux)
                 fiRutaDirectorioOrigen.CopyTo(strRutaDirectorioProyecto & "\" & strNombreArchivoAux & "\" & strNombreCompletoArchivo, True)
-                If Not strNombreExtension.ToLower().ToString() = ".txt" Then
+                If Not strNombreCompletoArchivo = strExtensionTxt Then
                     My.Computer.FileSystem.RenameFile(strRutaDirectorioProyecto & "\" & strNombreArchivoAux & "\" & strNombreCompletoArchivo, strExtensionTxt)
                 End If
                 dtTablaError = CreaSchema(dtTablaError, dtListaArchivos, strRutaDirectorioProyecto & "\" & strNombreArchivoAux, strExtensionTxt, strFecha, intcVersion, intcArchivo, strNombreArchivo, strNombreTabla, strIdentificadorArchivo, strSeparadorCampos, tSiglaEntidad, cTipoArchivo, strNombreExtension, strRutaArchivoAux & "\" & strNombreCompletoArchivo, cEntidad, cCodigoEntidad, cTipoEntidad, CodigoEnvio, strNombreArchivoAux)

@@ -87,6 +87,14 @@ Public Class CapturaTests
     End Sub
 
     <Fact>
+    Public Sub ProcesarCargaUnArchivoDeExtensionTxt()
+        Call New clsGlobal().AddDelUpdRegistro("UPDATE mctrArchivoNombreGrupo SET tArchivoNombreGrupoTipoDetalle = '.TXT' WHERE cArchivoNombreGrupo = 4")
+        Dim f As frmPrincipal = Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf, "CBCO20261214.TXT")
+        Assert.Equal(0, f.gvListaError.Rows.Count)
+        Assert.Equal(1, Consulta("SELECT * FROM Cartera").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub ProcesarListaLosErroresConSuFila()
         Dim f As frmPrincipal = Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf &
                                         "BCO|14/12/2026|1|CON" & vbCrLf &
