@@ -1029,7 +1029,8 @@ Public Class clsGestionArchivo
                         End If
                     Else
                         If (IncrementaFila = 0) Then
-                            strSentenciaExiste = "DELETE * FROM " & strTablaDeDatos & " WHERE " & strCondicionExisteCampoValidacion
+                            ' With no entity or send-date field to tell the rows apart, the whole table is the file's.
+                            strSentenciaExiste = "DELETE * FROM " & strTablaDeDatos & If(strCondicionExisteCampoValidacion = String.Empty, "", " WHERE " & strCondicionExisteCampoValidacion)
                             objGlobal.AddDelUpdRegistro(strSentenciaExiste)
                         End If
                     End If

@@ -95,6 +95,15 @@ Public Class CapturaTests
     End Sub
 
     <Fact>
+    Public Sub ProcesarDosVecesUnArchivoSinCamposDeEntidadNiFechaLoCargaUnaVez()
+        Call New clsGlobal().AddDelUpdRegistro("UPDATE mctrFormatoArchivo SET tValidaCampo = '', bFechaDelPeriodoDeEnvio = 0 WHERE cArchivo = 1")
+        For vez As Integer = 1 To 2
+            Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf & "BCO|14/12/2026|2|CON|20" & vbCrLf).Close()
+        Next
+        Assert.Equal(2, Consulta("SELECT * FROM Cartera").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub ProcesarListaLosErroresConSuFila()
         Dim f As frmPrincipal = Procesa("BCO|14/12/2026|1|CON|1500.50" & vbCrLf &
                                         "BCO|14/12/2026|1|CON" & vbCrLf &
