@@ -1459,7 +1459,7 @@ Public Class clsGestionArchivo
         strConsulta = "SELECT VRS.cVersion, ARC.cArchivo, ARC.tArchivoIdentificador, ARC.tArchivoIdentificadorParaEnvio, ARC.tTablaDeDatos, ARC.tArchivo, TAR.cTipoArchivo, TAR.tTipoArchivo, " & _
                       "ARC.tSeparadorDeCampos, PER.cPeriodicidad, PER.tPeriodicidad, MER.cMercado, MER.tMercado, PLZ.cPlazoId, PLZ.tPlazoDetalle, ARC.bActivo, ARC.dFechaCrea, ARC.tUsuarioCrea, ARC.dFechaModifica, ARC.tUsuarioModifica " & _
                       "FROM mctrVersion AS VRS, mctrArchivo AS ARC, mctrTipoArchivo AS TAR, mctrPeriodicidad AS PER, mctrMercado AS MER, mctrPlazo AS PLZ " & _
-                      "WHERE VRS.cVersion = ARC.cVersion And ARC.cTipoArchivo = TAR.cTipoArchivo And ARC.cPeriodicidad = PER.cPeriodicidad And ARC.cMercado = MER.cMercado ORDER BY ARC.cArchivo"
+                      "WHERE VRS.cVersion = ARC.cVersion And ARC.cTipoArchivo = TAR.cTipoArchivo And ARC.cPeriodicidad = PER.cPeriodicidad And ARC.cMercado = MER.cMercado And ARC.cPlazoId = PLZ.cPlazoId ORDER BY ARC.cArchivo"
 
         dtArchivo = objGlobal.GetDataTable(strConsulta)
         Return dtArchivo

@@ -26,6 +26,7 @@ CREATE TABLE mctrArchivo (
   cMercado INT,
   cOrigenDatos INT,
   cPeriodicidad INT,
+  cPlazoId INT,
   cTipoArchivo INT,
   cVersion INT,
   dFechaCrea DATETIME,
@@ -287,8 +288,8 @@ INSERT INTO mctrEntidad (cEntidad, cCodigoEntidad, tSiglaEntidad, CodigoEnvio, t
   VALUES (1, '001', 'ASF', 'ASF', 'Autoridad de Supervisión', 'REG', 1, 0, 0, 0, 90000, '', 0, '2024-01-01 00:00:00'),
          (1001, '1001', 'BCO', 'BCO', 'Banco de Prueba S.A.', 'BCO', 1, 0, 0, 0, 90000, '', 0, '2024-01-01 00:00:00');
 
-INSERT INTO mctrArchivo (cVersion, cArchivo, tArchivo, tTablaDeDatos, tArchivoIdentificador, tArchivoIdentificadorParaEnvio, tSeparadorDeCampos, cTipoArchivo, cPeriodicidad, cMercado, cOrigenDatos, bActivo, bPermiteVacio, Accion, dFechaCrea, tUsuarioCrea)
-  VALUES (1, 1, 'Cartera de créditos', 'Cartera', 'C', 'C', '|', 1, 1, 1, 1, 1, 0, 1, '2026-01-01 00:00:00', 'administrador');
+INSERT INTO mctrArchivo (cVersion, cArchivo, tArchivo, tTablaDeDatos, tArchivoIdentificador, tArchivoIdentificadorParaEnvio, tSeparadorDeCampos, cTipoArchivo, cPeriodicidad, cPlazoId, cMercado, cOrigenDatos, bActivo, bPermiteVacio, Accion, dFechaCrea, tUsuarioCrea)
+  VALUES (1, 1, 'Cartera de créditos', 'Cartera', 'C', 'C', '|', 1, 1, 1, 1, 1, 1, 0, 1, '2026-01-01 00:00:00', 'administrador');
 INSERT INTO mctrArchivoGrupo (cVersion, cArchivo, cGrupo) VALUES (1, 1, 1);
 INSERT INTO mctrArchivoEntidad (cVersion, cArchivo, cEntidad, cTipoEntidad, cCodigoEntidad, tSiglaEntidad, tUsuario, dUltimaModificacion)
   VALUES (1, 1, 1001, 'BCO', '1001', 'BCO', 'administrador', '2026-01-01 00:00:00');
@@ -325,8 +326,8 @@ INSERT INTO ArchivoReporte (IdReporte, cVersion, cArchivo, TipoInformacion, Peri
 
 -- The daily balance (file 2, BBCOyyyyMMdd.BAL, in the group 'Encaje legal') and the two-week reserve
 -- penalties report, which computes the reserve from the balance and the service's reserve data.
-INSERT INTO mctrArchivo (cVersion, cArchivo, tArchivo, tTablaDeDatos, tArchivoIdentificador, tArchivoIdentificadorParaEnvio, tSeparadorDeCampos, cTipoArchivo, cPeriodicidad, cMercado, cOrigenDatos, bActivo, bPermiteVacio, Accion, dFechaCrea, tUsuarioCrea)
-  VALUES (1, 2, 'Balance diario', 'BalanceDiario', 'B', 'B', '|', 1, 1, 1, 1, 1, 0, 1, '2026-01-01 00:00:00', 'administrador');
+INSERT INTO mctrArchivo (cVersion, cArchivo, tArchivo, tTablaDeDatos, tArchivoIdentificador, tArchivoIdentificadorParaEnvio, tSeparadorDeCampos, cTipoArchivo, cPeriodicidad, cPlazoId, cMercado, cOrigenDatos, bActivo, bPermiteVacio, Accion, dFechaCrea, tUsuarioCrea)
+  VALUES (1, 2, 'Balance diario', 'BalanceDiario', 'B', 'B', '|', 1, 1, 1, 1, 1, 1, 0, 1, '2026-01-01 00:00:00', 'administrador');
 INSERT INTO mctrArchivoGrupo (cVersion, cArchivo, cGrupo) VALUES (1, 2, 3);
 INSERT INTO MedioDeEnvio (cVersion, cArchivo, CodTipoEntidad, MedioEnvio) VALUES (1, 2, 'BCO', 'Windows');
 INSERT INTO mctrArchivoNombreGrupo (cArchivoNombreGrupo, tArchivoNombreGrupo, tArchivoNombreGrupoTipo, tArchivoNombreGrupoTipoDetalle)
