@@ -14,7 +14,7 @@ Partial Public Class clsGlobal
     ''' exception. dtTablaError must already define every column written below, because assigning an
     ''' unknown column name raises an error.
     ''' </summary>
-    Public Function GetMiTabla(ByVal dtTablaError As DataTable, ByVal strNombreCampo As String, ByVal strRutaArchivoCargar As String, ByVal strNombreArchivoOrigen As String, ByVal cVersion As Integer, ByVal cArchivo As Integer, ByVal tSeparador As String, ByVal dFecha As String, ByVal tSiglaEntidad As String, ByVal strNombreArchivo As String, ByVal cCodigoEntidad As String, ByVal cEntidad As Integer, ByVal cTipoEntidad As String, ByVal CodigoEnvio As String, ByVal nCampos As Integer, ByVal tNombreCampoGeneral As String, ByVal dtFormatoArchivo As DataTable, ByVal bBandera As Boolean, ByVal IncrementaFila As Integer) As DataTable
+    Public Function GetMiTabla(ByVal dtTablaError As DataTable, ByVal strNombreCampo As String, ByVal strRutaArchivoCargar As String, ByVal strNombreArchivoOrigen As String, ByVal cVersion As Integer, ByVal cArchivo As Integer, ByVal tSeparador As String, ByVal dFecha As String, ByVal tSiglaEntidad As String, ByVal strNombreArchivo As String, ByVal cCodigoEntidad As String, ByVal cEntidad As Integer, ByVal cTipoEntidad As String, ByVal CodigoEnvio As String, ByVal nCampos As Integer, ByVal tNombreCampoGeneral As String, ByVal dtFormatoArchivo As DataTable, ByRef bBandera As Boolean, ByVal IncrementaFila As Integer) As DataTable
         Dim grupo As New RangoDeFilas
         ' grupo.NumeroColumnas is quoted in the column-count messages as the number of columns
         ' each row must have. It comes straight from nCampos, so a wrong nCampos makes every row
