@@ -746,7 +746,7 @@ Public Class clsReporte
         lDetalleCentral = lDetalleCentral.Union(lCentralAgrupado).Union(lDetalleAgrupado).Union(lDetalleAnaliticaAgrupado).ToList()
 
 
-        Query = "SELECT B.CodEnvio, B.Periodo AS FechaCorte, B.CodCapitulo & B.CodGrupo & B.CodCuenta & '.' & B.CodSubCuenta & '.' & B.CodMoneda & '.' & B.CodCuentaAnalitica AS Cuenta, B.SaldoActual As Monto " & _
+        Query = "SELECT B.CodEnvio, B.Periodo AS FechaCorte, B.CodCapitulo & B.CodGrupo & B.CodCuenta & '.' & B.CodSubCuenta & '.' & B.CodMoneda & '.' & B.CodAnalitica AS Cuenta, B.SaldoActual As Monto " & _
                 "FROM ParametrosCuentasCuadre AS B ORDER BY 3"
 
         ldtBalance = Me.objGlobal.GetDataTable(Query)
@@ -965,7 +965,7 @@ Public Class clsReporte
         Dim lParametrosCuentasCuadre As List(Of CuadreCuentaContableEntidad)
         Dim lResultadoCuadre As List(Of CuadreCuentaContableEntidad)
         Query = "SELECT C.CodCapitulo, C.CodGrupo, C.CodCuenta, C.CodSubCuenta, C.Descripcion " & _
-                "FROM cicvCuentaContable WHERE LEFT(C.Tipo) = 'C' AS C ORDER BY 1, 2, 3, 4"
+                "FROM cicvCuentaContable AS C WHERE LEFT(C.Tipo, 1) = 'C' ORDER BY 1, 2, 3, 4"
         ldtParametrosCuentasCuadre = Me.objGlobal.GetDataTable(Query)
         lParametrosCuentasCuadre = New List(Of CuadreCuentaContableEntidad)
 
