@@ -197,10 +197,8 @@ Partial Public Class clsGlobal
     End Function
 
     ''' <summary>
-    ''' Errors surface only through pDescripcionError. Success leaves it unchanged.
-    ''' </summary>
-    ''' <summary>
-    ''' With oTrans the statement runs on its connection, inside it, and a failure reaches the caller.
+    ''' Errors surface only through pDescripcionError. Success leaves it unchanged. With oTrans the
+    ''' statement runs on its connection, inside it, and a failure reaches the caller instead.
     ''' </summary>
     Public Sub AddDelUpdRegistro(ByVal strConsulta As String, Optional ByVal oTrans As OleDb.OleDbTransaction = Nothing)
         If oTrans IsNot Nothing Then
